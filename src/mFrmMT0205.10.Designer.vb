@@ -1,0 +1,51 @@
+Partial Class mFrmMT0205
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl28ダミー1 As System.Windows.Forms.Label
+    Friend WithEvents lbl29ダミー2 As System.Windows.Forms.Label
+    Friend WithEvents lbl30ダミー3 As System.Windows.Forms.Label
+    Private WithEvents txt21特売From As NnsTextBox.NnsTextBox
+    Private WithEvents txt22委託From As NnsTextBox.NnsTextBox
+    Private WithEvents txt23移動先店舗From As NnsTextBox.NnsTextBox
+    Private WithEvents txt24年月From As NnsTextBox.NnsTextBox
+    Private WithEvents txt25伝票日付From As NnsTextBox.NnsTextBox
+    Private WithEvents txt26入荷日付From As NnsTextBox.NnsTextBox
+    Private WithEvents txt27発注日付From As NnsTextBox.NnsTextBox
+    Private WithEvents txt28ダミー1From As NnsTextBox.NnsTextBox
+    Private WithEvents txt29ダミー2From As NnsTextBox.NnsTextBox
+    Private WithEvents txt30ダミー3From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl21特売から As System.Windows.Forms.Label
+    Friend WithEvents lbl24年月から As System.Windows.Forms.Label
+    Friend WithEvents lbl22委託から As System.Windows.Forms.Label
+    Friend WithEvents lbl23移動先店舗から As System.Windows.Forms.Label
+    Friend WithEvents lbl25伝票日付から As System.Windows.Forms.Label
+    Friend WithEvents lbl26入荷日付から As System.Windows.Forms.Label
+    Friend WithEvents lbl27発注日付から As System.Windows.Forms.Label
+    Friend WithEvents lbl28ダミー1から As System.Windows.Forms.Label
+    Friend WithEvents lbl29ダミー2から As System.Windows.Forms.Label
+    Friend WithEvents lbl30ダミー3から As System.Windows.Forms.Label
+    Private WithEvents txt21特売To As NnsTextBox.NnsTextBox
+    Private WithEvents txt22委託To As NnsTextBox.NnsTextBox
+    Private WithEvents txt23移動先店舗To As NnsTextBox.NnsTextBox
+    Private WithEvents txt24年月To As NnsTextBox.NnsTextBox
+    Private WithEvents txt25伝票日付To As NnsTextBox.NnsTextBox
+    Private WithEvents txt26入荷日付To As NnsTextBox.NnsTextBox
+    Private WithEvents txt27発注日付To As NnsTextBox.NnsTextBox
+    Private WithEvents txt28ダミー1To As NnsTextBox.NnsTextBox
+    Private WithEvents txt29ダミー2To As NnsTextBox.NnsTextBox
+    Private WithEvents txt30ダミー3To As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl21特売迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl22委託迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl23移動先店舗迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl24年月迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl25伝票日付迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl26入荷日付迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl27発注日付迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl28ダミー1迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl29ダミー2迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl30ダミー3迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl21特売NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl22委託NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl23移動先店舗NmFrom As System.Windows.Forms.Label
+    Friend WithEvents lbl24年月NmFrom As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class mFrmMT0205
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CntFP As cntFkeyPanel.cntFkeyPanel
+    Private WithEvents txt2時間From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl2時間 As System.Windows.Forms.Label
+    Friend WithEvents lbl3店舗 As System.Windows.Forms.Label
+    Private WithEvents txt3店舗From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl4大分類 As System.Windows.Forms.Label
+    Private WithEvents txt4大分類From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl5分類 As System.Windows.Forms.Label
+    Private WithEvents txt5分類From As NnsTextBox.NnsTextBox
+    Friend WithEvents lblMemo1 As System.Windows.Forms.Label
+    Friend WithEvents CntHP As cntHaedPanel.cntHeadPanel
+    Friend WithEvents lbl処理区分 As System.Windows.Forms.Label
+    Friend WithEvents lbl6部門 As System.Windows.Forms.Label
+    Private WithEvents txt6部門From As NnsTextBox.NnsTextBox
+    Private WithEvents txt1日付From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl1日付 As System.Windows.Forms.Label
+    Friend WithEvents lbl7仕入 As System.Windows.Forms.Label
+    Friend WithEvents lbl8メーカー As System.Windows.Forms.Label
+    Friend WithEvents lbl9クラス As System.Windows.Forms.Label
+    Friend WithEvents lbl10商品 As System.Windows.Forms.Label
+    Friend WithEvents lbl11担当 As System.Windows.Forms.Label
+    Friend WithEvents lbl12顧客 As System.Windows.Forms.Label
+    Friend WithEvents lbl13客層 As System.Windows.Forms.Label
+    Friend WithEvents lbl14酒級 As System.Windows.Forms.Label
+    Friend WithEvents lbl16棚番号 As System.Windows.Forms.Label
+    Friend WithEvents lbl17端末番号 As System.Windows.Forms.Label
+    Private WithEvents txt7仕入From As NnsTextBox.NnsTextBox
+    Private WithEvents txt8メーカーFrom As NnsTextBox.NnsTextBox
+    Private WithEvents txt9クラスFrom As NnsTextBox.NnsTextBox
+    Private WithEvents txt10商品From As NnsTextBox.NnsTextBox
+    Private WithEvents txt10商品To As NnsTextBox.NnsTextBox
+    Private WithEvents txt9クラスTo As NnsTextBox.NnsTextBox
+    Private WithEvents txt8メーカーTo As NnsTextBox.NnsTextBox
+    Private WithEvents txt7仕入To As NnsTextBox.NnsTextBox
+    Private WithEvents txt1日付To As NnsTextBox.NnsTextBox
+    Private WithEvents txt6部門To As NnsTextBox.NnsTextBox
+    Private WithEvents txt5分類To As NnsTextBox.NnsTextBox
+    Private WithEvents txt4大分類To As NnsTextBox.NnsTextBox
+    Private WithEvents txt3店舗To As NnsTextBox.NnsTextBox
+    Private WithEvents txt2時間To As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl10商品から As System.Windows.Forms.Label
+    Friend WithEvents lbl9クラスから As System.Windows.Forms.Label
+    Friend WithEvents lbl8メーカーから As System.Windows.Forms.Label
+    Friend WithEvents lbl7仕入から As System.Windows.Forms.Label
+    Friend WithEvents lbl1日付から As System.Windows.Forms.Label
+    Friend WithEvents lbl6部門から As System.Windows.Forms.Label
+    Friend WithEvents lbl5分類から As System.Windows.Forms.Label
+    Friend WithEvents lbl4大分類から As System.Windows.Forms.Label
+    Friend WithEvents lbl3店舗から As System.Windows.Forms.Label
+End Class

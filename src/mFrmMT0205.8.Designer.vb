@@ -1,0 +1,56 @@
+Partial Class mFrmMT0205
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl2時間から As System.Windows.Forms.Label
+    Friend WithEvents lbl10商品迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl9クラス迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl8メーカー迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl7仕入迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl1日付迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl6部門迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl5分類迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl4大分類迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl3店舗迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl2時間迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl11担当迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl11担当から As System.Windows.Forms.Label
+    Private WithEvents txt11担当To As NnsTextBox.NnsTextBox
+    Private WithEvents txt11担当From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl12顧客迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl12顧客から As System.Windows.Forms.Label
+    Private WithEvents txt12顧客To As NnsTextBox.NnsTextBox
+    Private WithEvents txt12顧客From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl13客層迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl13客層から As System.Windows.Forms.Label
+    Private WithEvents txt13客層To As NnsTextBox.NnsTextBox
+    Private WithEvents txt13客層From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl14酒級迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl14酒級から As System.Windows.Forms.Label
+    Private WithEvents txt14酒級To As NnsTextBox.NnsTextBox
+    Private WithEvents txt14酒級From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl16棚番号迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl16棚番号から As System.Windows.Forms.Label
+    Private WithEvents txt16棚番号To As NnsTextBox.NnsTextBox
+    Private WithEvents txt16棚番号From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl17端末番号迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl17端末番号から As System.Windows.Forms.Label
+    Private WithEvents txt17端末番号To As NnsTextBox.NnsTextBox
+    Private WithEvents txt17端末番号From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl15レジ番号迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl15レジ番号から As System.Windows.Forms.Label
+    Private WithEvents txt15レジ番号To As NnsTextBox.NnsTextBox
+    Private WithEvents txt15レジ番号From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl15レジ番号 As System.Windows.Forms.Label
+    Friend WithEvents lbl18区分迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl18区分から As System.Windows.Forms.Label
+    Private WithEvents txt18区分To As NnsTextBox.NnsTextBox
+    Private WithEvents txt18区分From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl18区分 As System.Windows.Forms.Label
+    Friend WithEvents lbl19振替区分迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl19振替区分から As System.Windows.Forms.Label
+    Private WithEvents txt19振替区分To As NnsTextBox.NnsTextBox
+    Private WithEvents txt19振替区分From As NnsTextBox.NnsTextBox
+    Friend WithEvents lbl19振替区分 As System.Windows.Forms.Label
+    Friend WithEvents lbl20伝票番号迄 As System.Windows.Forms.Label
+    Friend WithEvents lbl20伝票番号から As System.Windows.Forms.Label
+End Class
