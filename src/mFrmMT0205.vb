@@ -164,7 +164,7 @@ Partial Public Class mFrmMT0205
     Private Const C_日付 As Integer = 1
     Private Const C_時間 As Integer = 2
     Private Const C_店舗 As Integer = 3
-    Private Const C_大分 As Integer = 4
+    Private Const C_大分類 As Integer = 4
     Private Const C_分類 As Integer = 5
     Private Const C_部門 As Integer = 6
     Private Const C_仕入 As Integer = 7
@@ -197,6 +197,7 @@ Partial Public Class mFrmMT0205
     Private Const C_ダミー2 As Integer = 29
     Private Const C_ダミー3 As Integer = 30
 
+    Private Const C_DEF As Integer = 0     '配列の先頭（ReDim (0) の要素）・項目指定なし
     Private Const C_基本 As Integer = 0
     Private Const C_バラ As Integer = 1
 

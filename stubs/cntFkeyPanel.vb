@@ -1,0 +1,121 @@
+' 社内ライブラリ cntFkeyPanel（画面下部のファンクションキーパネル：F1～F12 のボタン、
+' メッセージ行、進捗表示）の代替実装（stand-in）です。
+Namespace cntFkeyPanel
+
+    Public Class cntFkeyPanel
+        Inherits System.Windows.Forms.UserControl
+
+        ''' <summary>有効なキーが押された（e = キー番号 1～24）</summary>
+        Public Event cntFkey_Down(ByVal e As Integer)
+        ''' <summary>マウスが有効なキーに乗った（True）・離れた（False）</summary>
+        Public Event cntFkey_Mouse(ByVal e As Boolean, ByVal intI As Integer)
+
+        Public mcntFPintF_FUNC(24) As Boolean
+        Public mcntFPstrL_NAME(24) As String
+        Public mcntFPstrB_NAME(24) As String
+        Public mcntFPcolBColor(24) As Color
+        Public mcntFPcolFColor(24) As Color
+        Public mcntFPstrMsg As String
+        ''' <summary>(0) 最大値 (1) 現在値</summary>
+        Public mcntFPintPbar(1) As Integer
+
+        Private Const C_KeyCount As Integer = 12
+        Private mbtnKey(C_KeyCount) As Button
+        Private mlblMsg As Label
+        Private mlblCount As Label
+        Private mpgbBar As ProgressBar
+
+        ''' <summary>
+        ''' キーのボタン、メッセージ行、進捗表示を作ります。
+        ''' </summary>
+        Public Sub mcntFP_Init()
+            Me.Controls.Clear()
+            Me.BackColor = Color.LightSteelBlue
+            mlblMsg = New Label With {.AutoSize = False, .ForeColor = Color.Red, .Font = New Font("ＭＳ ゴシック", 12.0!, FontStyle.Bold)}
+            mlblMsg.SetBounds(4, 2, Me.Width - 330, 24)
+            mlblCount = New Label With {.AutoSize = False, .TextAlign = ContentAlignment.MiddleRight}
+            mlblCount.SetBounds(Me.Width - 322, 2, 120, 24)
+            mpgbBar = New ProgressBar
+            mpgbBar.SetBounds(Me.Width - 198, 4, 190, 20)
+            Me.Controls.AddRange(New Control() {mlblMsg, mlblCount, mpgbBar})
+            Dim intW As Integer = (Me.Width - 40) \ C_KeyCount
+            For i As Integer = 1 To C_KeyCount
+                mbtnKey(i) = New Button With {.Tag = i, .TabStop = False, .Font = New Font("ＭＳ ゴシック", 11.0!, FontStyle.Bold)}
+                ' ４つずつまとめて間を空ける
+                mbtnKey(i).SetBounds(4 + (i - 1) * intW + ((i - 1) \ 4) * 12, 30, intW - 4, Me.Height - 34)
+                AddHandler mbtnKey(i).Click, AddressOf subKey_Click
+                AddHandler mbtnKey(i).MouseEnter, AddressOf subKey_MouseEnter
+                AddHandler mbtnKey(i).MouseLeave, AddressOf subKey_MouseLeave
+                Me.Controls.Add(mbtnKey(i))
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' 表示の更新：1 キー、5 メッセージ、6 進捗
+        ''' </summary>
+        Public Sub cntsubFP_Disp(ByVal intMode As Integer)
+            If mlblMsg Is Nothing Then
+                Exit Sub
+            End If
+            Select Case intMode
+                Case 1
+                    For i As Integer = 1 To C_KeyCount
+                        Dim intKey As Integer = fncKeyNo(i)
+                        With mbtnKey(i)
+                            .Text = mcntFPstrL_NAME(intKey) & vbCrLf & mcntFPstrB_NAME(intKey)
+                            .Enabled = mcntFPintF_FUNC(intKey)
+                            If .Enabled AndAlso Not mcntFPcolBColor(intKey).IsEmpty Then
+                                .BackColor = mcntFPcolBColor(intKey)
+                                .ForeColor = mcntFPcolFColor(intKey)
+                            Else
+                                .BackColor = SystemColors.Control
+                                .ForeColor = SystemColors.ControlText
+                            End If
+                        End With
+                    Next
+                Case 5
+                    mlblMsg.Text = mcntFPstrMsg
+                Case 6
+                    mpgbBar.Maximum = Math.Max(mcntFPintPbar(0), 1)
+                    mpgbBar.Value = Math.Min(Math.Max(mcntFPintPbar(1), 0), mpgbBar.Maximum)
+                    If mcntFPintPbar(0) > 0 Then
+                        mlblCount.Text = mcntFPintPbar(1) & "/" & mcntFPintPbar(0) & " (" & (mcntFPintPbar(1) * 100 \ mcntFPintPbar(0)) & "%)"
+                    Else
+                        mlblCount.Text = ""
+                    End If
+            End Select
+            Me.Refresh()
+        End Sub
+
+        ''' <summary>
+        ''' キー intFkey が有効なら cntFkey_Down を起こします。
+        ''' </summary>
+        Public Sub cntFkey_Down_Chk(ByVal intFkey As Integer)
+            If intFkey >= 1 AndAlso intFkey <= 24 AndAlso mcntFPintF_FUNC(intFkey) Then
+                RaiseEvent cntFkey_Down(intFkey)
+            End If
+        End Sub
+
+        ''' <summary>ボタン位置 i に表示するキー番号</summary>
+        Private Function fncKeyNo(ByVal i As Integer) As Integer
+            Return i
+        End Function
+
+        Private Sub subKey_Click(ByVal sender As Object, ByVal e As EventArgs)
+            cntFkey_Down_Chk(fncKeyNo(CInt(CType(sender, Button).Tag)))
+        End Sub
+
+        Private Sub subKey_MouseEnter(ByVal sender As Object, ByVal e As EventArgs)
+            Dim intKey As Integer = fncKeyNo(CInt(CType(sender, Button).Tag))
+            If mcntFPintF_FUNC(intKey) Then
+                RaiseEvent cntFkey_Mouse(True, intKey)
+            End If
+        End Sub
+
+        Private Sub subKey_MouseLeave(ByVal sender As Object, ByVal e As EventArgs)
+            RaiseEvent cntFkey_Mouse(False, fncKeyNo(CInt(CType(sender, Button).Tag)))
+        End Sub
+
+    End Class
+
+End Namespace
