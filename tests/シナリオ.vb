@@ -14,6 +14,7 @@ Public Module modシナリオ起動
     Private mqueダイアログ As New Queue(Of Func(Of Form, Boolean))
     Private mstr失敗 As String = Nothing
     Private mbln実行済 As Boolean
+    Private mfrm主画面 As mFrmMT0205
 
     Public ReadOnly Property gstrリポジトリ As String
         Get
@@ -59,6 +60,7 @@ Public Module modシナリオ起動
                                            Dim frm As mFrmMT0205 = Application.OpenForms.OfType(Of mFrmMT0205)().FirstOrDefault()
                                            If mbln実行済 OrElse frm Is Nothing OrElse Not frm.Visible OrElse fncモーダル画面() IsNot Nothing Then Exit Sub
                                            mbln実行済 = True
+                                           mfrm主画面 = frm
                                            tmrDriver.Stop()
                                            Try
                                                mth.Invoke(Nothing, New Object() {frm})
@@ -71,8 +73,11 @@ Public Module modシナリオ起動
             AddHandler tmrDialog.Tick, AddressOf subダイアログ処理
             tmrDriver.Start()
             tmrDialog.Start()
+            AddHandler Application.ThreadException, Sub(sender, e) mstr失敗 = If(mstr失敗, e.Exception.ToString)
 
             ModMT0205_Main.main()
+            ' 閉じた主画面をここで破棄しておく（Mono では終了時のファイナライザでの破棄が落ちるため）
+            If mfrm主画面 IsNot Nothing Then mfrm主画面.Dispose()
 
             Dim mthAfter As MethodInfo = typ.GetMethod(mth.Name & "_終了後")
             If mstr失敗 Is Nothing AndAlso mthAfter IsNot Nothing Then mthAfter.Invoke(Nothing, Nothing)
@@ -97,6 +102,9 @@ Public Module modシナリオ起動
         For Each strFile As String In Directory.GetFiles(Path.Combine(gstrリポジトリ, "src", "INI"))
             File.Copy(strFile, Path.Combine(strTo, Path.GetFileName(strFile)), True)
         Next
+        ' 並行して作業するときは環境変数 MT0205_DB で別のデータベースを使います
+        Dim strDB As String = Environment.GetEnvironmentVariable("MT0205_DB")
+        If strDB IsNot Nothing Then gsub設定変更("Xmlオラクル", gstr接続文字列.Replace("Database=mt0205", "Database=" & strDB))
     End Sub
 
     ''' <summary>データベースを stubs/db のスキーマ・データ・見本で作り直します。</summary>
