@@ -102,7 +102,10 @@ Public Class FrmMT0205_設定
 
         If gobjPassWord.mintPassWord <> gintIniSuperPassWord Then
             MsgBox("パスワードが違います。処理を終了します。")
+            Me.Enabled = True   'Mono は使用不可のフォームを閉じないため
             Me.Close()
+        Else
+            Me.Enabled = True
         End If
 
 

@@ -129,18 +129,18 @@ Partial Public Class mFrmMT0205
         CntFP.mcntFPintF_FUNC(6) = True          '出力可
         CntFP.mcntFPstrL_NAME(6) = "F6"
         CntFP.mcntFPstrB_NAME(6) = "即印字"
-        CntFP.mcntFPcolBColor(7) = gcolB即印字
-        CntFP.mcntFPcolFColor(7) = gcolF即印字
+        CntFP.mcntFPcolBColor(6) = gcolB即印字
+        CntFP.mcntFPcolFColor(6) = gcolF即印字
         CntFP.mcntFPintF_FUNC(7) = True          '出力可
         CntFP.mcntFPstrL_NAME(7) = "F7"
         CntFP.mcntFPstrB_NAME(7) = "ＰＤＦ"
-        CntFP.mcntFPcolBColor(8) = gcolBＰＤＦ
-        CntFP.mcntFPcolFColor(8) = gcolFＰＤＦ
+        CntFP.mcntFPcolBColor(7) = gcolBＰＤＦ
+        CntFP.mcntFPcolFColor(7) = gcolFＰＤＦ
         CntFP.mcntFPintF_FUNC(8) = True          '出力可
         CntFP.mcntFPstrL_NAME(8) = "F8"
         CntFP.mcntFPstrB_NAME(8) = "ＣＳＶ"
-        CntFP.mcntFPcolBColor(9) = gcolBＣＳＶ
-        CntFP.mcntFPcolFColor(9) = gcolFＣＳＶ
+        CntFP.mcntFPcolBColor(8) = gcolBＣＳＶ
+        CntFP.mcntFPcolFColor(8) = gcolFＣＳＶ
 
         ' Slots 13 and 17 reuse the F1 and F5 labels with a trailing space and start disabled.
         CntFP.mcntFPintF_FUNC(13) = False

@@ -18,7 +18,8 @@ Partial Public Class mFrmMT0205
 
 #Region "ファンクションキー押下時の処理"
     ''' <summary>
-    ''' Keys: 1 closes, 3 clears, 5 previews, 6 prints, 7 writes a PDF and 8 writes a CSV. The
+    ''' Keys: 1 closes, 3 clears, 5 previews, 6 prints, 7 writes a PDF, 8 writes a CSV, 13 checks the
+    ''' staff and 17 opens the settings. The
     ''' progress bar and the message line are reset before any of them runs.
     ''' </summary>
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
@@ -161,6 +162,10 @@ Partial Public Class mFrmMT0205
                 End If
             End If
 
+        ElseIf e = F担当 Then               '//担当者
+            Call subTANTO_Get(True)
+        ElseIf e = F設定 Then               '//設定
+            Call New FrmMT0205_設定().Show(Me)  '使用不可のフォームは ShowDialog できないため
         End If
         e = Nothing
     End Sub
@@ -513,6 +518,7 @@ Partial Public Class mFrmMT0205
                 Case 14                                         '//酒級マスタ
                     mstrCd = Format(objFrmMs_Get.mlngOutCD, "####0")
                     mstrNm = gFrmMs_Get.mstrOutNM
+                    If intTag = 0 Then CntHP.mcntHP_NAME(8) = mstrCd '//担当者の選択をヘッダーへ
                     SelectNextControl(Me.ActiveControl, True, True, True, True)
 
                 Case 22

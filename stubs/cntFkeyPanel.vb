@@ -1,5 +1,5 @@
 ' 社内ライブラリ cntFkeyPanel（画面下部のファンクションキーパネル：F1～F12 のボタン、
-' メッセージ行、進捗表示）の代替実装（stand-in）です。
+' メッセージ行、進捗表示）の代替実装（stand-in）です。Shift を押している間はキー 13～24 の段を表示します。
 Namespace cntFkeyPanel
 
     Public Class cntFkeyPanel
@@ -24,6 +24,8 @@ Namespace cntFkeyPanel
         Private mlblMsg As Label
         Private mlblCount As Label
         Private mpgbBar As ProgressBar
+        ''' <summary>Shift を押している間 True（キー 13～24 の段）</summary>
+        Private mblnShift As Boolean
 
         ''' <summary>
         ''' キーのボタン、メッセージ行、進捗表示を作ります。
@@ -48,6 +50,9 @@ Namespace cntFkeyPanel
                 AddHandler mbtnKey(i).MouseLeave, AddressOf subKey_MouseLeave
                 Me.Controls.Add(mbtnKey(i))
             Next
+            ' Shift の押し離しは画面（KeyPreview）のキーで知る
+            AddHandler Me.FindForm().KeyDown, AddressOf subForm_KeyDown
+            AddHandler Me.FindForm().KeyUp, AddressOf subForm_KeyUp
         End Sub
 
         ''' <summary>
@@ -91,6 +96,9 @@ Namespace cntFkeyPanel
         ''' キー intFkey が有効なら cntFkey_Down を起こします。
         ''' </summary>
         Public Sub cntFkey_Down_Chk(ByVal intFkey As Integer)
+            If mblnShift AndAlso intFkey <= 12 Then
+                intFkey = intFkey + 12
+            End If
             If intFkey >= 1 AndAlso intFkey <= 24 AndAlso mcntFPintF_FUNC(intFkey) Then
                 RaiseEvent cntFkey_Down(intFkey)
             End If
@@ -98,8 +106,22 @@ Namespace cntFkeyPanel
 
         ''' <summary>ボタン位置 i に表示するキー番号</summary>
         Private Function fncKeyNo(ByVal i As Integer) As Integer
-            Return i
+            Return If(mblnShift, i + 12, i)
         End Function
+
+        Private Sub subForm_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+            If e.KeyCode = Keys.ShiftKey AndAlso Not mblnShift Then
+                mblnShift = True
+                cntsubFP_Disp(1)
+            End If
+        End Sub
+
+        Private Sub subForm_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
+            If e.KeyCode = Keys.ShiftKey Then
+                mblnShift = False
+                cntsubFP_Disp(1)
+            End If
+        End Sub
 
         Private Sub subKey_Click(ByVal sender As Object, ByVal e As EventArgs)
             cntFkey_Down_Chk(fncKeyNo(CInt(CType(sender, Button).Tag)))

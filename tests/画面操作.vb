@@ -4,6 +4,7 @@ Imports System.Reflection
 Public Module mod画面操作
 
     Private Const WM_KEYDOWN As Integer = &H100
+    Private Const WM_KEYUP As Integer = &H101
     Private Const WM_CHAR As Integer = &H102
 
     ''' <summary>名前でコントロールを探します（Private のテキストボックスも含みます）。</summary>
@@ -19,6 +20,13 @@ Public Module mod画面操作
     ''' <summary>キーを押します（フォームの KeyPreview を経てコントロールの KeyDown まで）。</summary>
     Public Sub gsubキー(ByVal ctl As Control, ByVal key As Keys)
         subメッセージ送信(ctl, WM_KEYDOWN, CInt(key))
+    End Sub
+
+    ''' <summary>Shift を押したままキーを押します（Shift の押し離しも画面へ送ります）。</summary>
+    Public Sub gsubShiftキー(ByVal ctl As Control, ByVal key As Keys)
+        subメッセージ送信(ctl, WM_KEYDOWN, Keys.ShiftKey)
+        gsubキー(ctl, key)
+        subメッセージ送信(ctl, WM_KEYUP, Keys.ShiftKey)
     End Sub
 
     ''' <summary>文字を１字ずつ打ちます（KeyPress を経て入力されます）。</summary>

@@ -1,0 +1,73 @@
+''' <summary>
+''' 担当者（Shift+F1 = F13）、設定画面（Shift+F5 = F17）、パスワード、キーの色
+''' </summary>
+Public Class 担当者設定Test
+
+    ''' <summary>パスワード画面に strPassWord を打って OK（Nothing なら取消）</summary>
+    Private Shared Sub subパスワード予約(ByVal strPassWord As String)
+        gsubダイアログ予約(Function(frm As Form)
+                         If Not TypeOf frm Is cls共通.mFrmPassWord Then Return False
+                         If strPassWord Is Nothing Then
+                             CType(frm.CancelButton, Button).PerformClick()
+                         Else
+                             gsub文字(frm.Controls.OfType(Of TextBox)().Single(), strPassWord)
+                             CType(frm.AcceptButton, Button).PerformClick()
+                         End If
+                         Return True
+                     End Function)
+    End Sub
+
+    <Fact>
+    Public Sub F13で担当者をパスワードで確認する()
+        subシナリオ実行("担当者設定Test.S_F13")
+    End Sub
+
+    Public Shared Sub S_F13_準備()
+        gsub設定変更("Xml担当者", "00002")
+    End Sub
+
+    Public Shared Sub S_F13(ByVal frm As mFrmMT0205)
+        ' 起動時はパスワード無しで確認済み
+        Assert.Equal("田中一郎", frm.CntHP.mcntHP_NAME(9))
+        frm.CntHP.mcntHP_NAME(9) = ""
+        subパスワード予約("1234")
+        gsubShiftキー(frm.ActiveControl, Keys.F1)
+        Assert.Equal({"00002", "田中一郎"}, {frm.CntHP.mcntHP_NAME(8), frm.CntHP.mcntHP_NAME(9)})
+        Assert.Equal(2L, glngIni担当者)
+    End Sub
+
+    <Fact>
+    Public Sub F17の設定画面はスーパーパスワードで開く()
+        subシナリオ実行("担当者設定Test.S_F17")
+    End Sub
+
+    Public Shared Sub S_F17(ByVal frm As mFrmMT0205)
+        ' 違うパスワードは文言を出して閉じる
+        Dim lst As New List(Of String)
+        subパスワード予約("1111")
+        gsubメッセージ予約(lst)
+        gsubShiftキー(frm.ActiveControl, Keys.F5)
+        Assert.Equal({"パスワードが違います。処理を終了します。"}, lst)
+        Assert.False(Application.OpenForms.OfType(Of FrmMT0205_設定)().Any())
+        ' 正しいパスワードなら使えるようになり、F1 で閉じる
+        subパスワード予約(CStr(gintIniSuperPassWord))
+        gsubShiftキー(frm.ActiveControl, Keys.F5)
+        Dim frm設定 As FrmMT0205_設定 = Application.OpenForms.OfType(Of FrmMT0205_設定)().Single()
+        Assert.True(frm設定.Enabled)
+        gsubキー(frm設定, Keys.F1)
+        Assert.False(Application.OpenForms.OfType(Of FrmMT0205_設定)().Any())
+    End Sub
+
+    <Fact>
+    Public Sub F6からF8はそれぞれの色で表示する()
+        subシナリオ実行("担当者設定Test.S_色")
+    End Sub
+
+    Public Shared Sub S_色(ByVal frm As mFrmMT0205)
+        With frm.CntFP
+            Assert.Equal({gcolB即印字, gcolBＰＤＦ, gcolBＣＳＶ}, { .mcntFPcolBColor(6), .mcntFPcolBColor(7), .mcntFPcolBColor(8)})
+            Assert.Equal({gcolF即印字, gcolFＰＤＦ, gcolFＣＳＶ}, { .mcntFPcolFColor(6), .mcntFPcolFColor(7), .mcntFPcolFColor(8)})
+        End With
+    End Sub
+
+End Class
