@@ -722,12 +722,10 @@ Partial Public Class mFrmMT0205
             End If
             '日付
             strline = strline & rowM("S_DATE").ToString & ","
-            '伝票
-            strline = strline & rowM("DENP").ToString & ","
             '仕入先
             strline = strline & rowM("SIIRE").ToString & ","
             m_strRegmfItems(0) = CType(rowM("SIIRE"), Integer)
-            rowName = gdtbTenpo.Rows.Find(m_strItems)
+            rowName = gdtbSiire.Rows.Find(m_strRegmfItems)
             If rowName Is Nothing Then
                 strline = strline & "未登録" & ","
             Else
@@ -747,6 +745,8 @@ Partial Public Class mFrmMT0205
             Else
                 strline = strline & "特売" & ","
             End If
+            '伝票
+            strline = strline & rowM("DENP").ToString & ","
             '行
             strline = strline & rowM("GYO").ToString & ","
             '担当者
@@ -770,10 +770,10 @@ Partial Public Class mFrmMT0205
             strline = strline & rowM("KOSU").ToString & ","
             '単価
             strline = strline & rowM("DKINS").ToString & ","
-            '売価
-            strline = strline & rowM("UKINS").ToString & ","
             '単価金額
             strline = strline & CStr(CDec(rowM("DKINS")) * CDec(rowM("KOSU"))) & ","
+            '売価
+            strline = strline & rowM("UKINS").ToString & ","
             '売価金額
             strline = strline & CStr(CDec(rowM("UKINS")) * CDec(rowM("KOSU"))) & ","
             'メモ1
