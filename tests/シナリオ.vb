@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports Npgsql
 
-' 試験はデータベースを作り直すので、１件ずつ順に実行します
+' 試験は同じ INI フォルダとデータベースを使うので、クラスを並行して実行しません
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
