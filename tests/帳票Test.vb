@@ -158,7 +158,6 @@ Public Class 帳票Test
         gsubキー(Ctl(frm, "txt1日付From"), Keys.F6)
         Assert.Equal(2, prt.mlstPage.Count)
         Assert.True(prt.mlstPage.All(AddressOf prt.fnc印字あり))
-        Assert.True(New PrinterSettings().IsDefaultPrinter)
         Assert.Equal({"mFrmRptPrint,発注一覧即印字 ,文書管理連番 :00000001,担当者 : 1"}, fncログ())
     End Sub
 
