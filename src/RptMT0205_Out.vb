@@ -101,7 +101,7 @@ Public Class RptMT0205_Out
                   If(CType(rowM("ITAK"), Integer) = 0, "直営", "委託"),
                   If(CType(rowM("TOKUBAI"), Integer) = 0, "通常", "特売"),
                   rowM("DENP").ToString, rowM("GYO").ToString,
-                  fnc名称(gdtbTanto, CType(rowM("TANTO"), Long)), fnc名称(gdtbBumon, CType(rowM("BUMON"), Integer)),
+                  rowM("TANTO").ToString, rowM("BUMON").ToString,
                   rowM("JAN").ToString, If(IsDBNull(rowM("JANNM")), "未登録", rowM("JANNM").ToString),
                   Format(dec数量, "#,##0.##"), Format(CDec(rowM("DKINS")), "#,##0.##"), Format(dec原価金額, "#,##0.##"),
                   Format(CDec(rowM("UKINS")), "#,##0.##"), Format(dec売価金額, "#,##0.##"), rowM("MEMO1").ToString})
