@@ -2,6 +2,9 @@ Imports System.IO
 Imports System.Reflection
 Imports Npgsql
 
+' 試験は同じ exe のフォルダ（INI）とデータベースを使うので、１件ずつ順に実行します
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' 試験は１件ずつ別のプロセス（mono MT0205.Tests.exe クラス.メソッド）で、プログラム本来の起動
 ''' （ModMT0205_Main.main）から動かします。試験の手順（シナリオ）は主画面が表示されてから
