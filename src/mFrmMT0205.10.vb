@@ -21,7 +21,7 @@ Partial Public Class mFrmMT0205
 		mconCONTROL = Me.ActiveControl
 		
 		'-- キャンセルボタンのフラグを確認（更新を行わない)
-		If Not (mblnChk_Cancel Or txt27発注日付To.NnsErrValue) Then
+		If Not (mblnChk_Cancel Or txt28ダミー1To.NnsErrValue) Then
 			
 			'-- 上限のチェック
 			If txt28ダミー1To.Text = vbNullString Then

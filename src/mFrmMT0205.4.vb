@@ -82,10 +82,11 @@ Partial Public Class mFrmMT0205
         Dim intMaxkoumoku As Integer
 
         For I = 1 To mintMax_項目
-            ' Only slots 1 through mintMax_項目 get Leave and GotFocus handlers. Any slot above that
-            ' gets none.
+            ' Only slots 1 through mintMax_項目 get Leave, GotFocus and DoubleClick handlers. Any slot
+            ' above that gets none.
             AddHandler cntTextBox(I).Leave, AddressOf subTextBox_Leave
             AddHandler cntTextBox(I).GotFocus, AddressOf subTextBox_GotFocus
+            AddHandler cntTextBox(I).DoubleClick, AddressOf subTextBox_DoubleClick
         Next
 
         ' Full-width spaces are removed only from the window title. The header at slot 0 keeps

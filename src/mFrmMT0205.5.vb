@@ -200,10 +200,10 @@ Partial Public Class mFrmMT0205
         intTagNo = fncChangeTagNo(intTag)
         intNo = intTagNo
         lblMemo1.Text = gudt項目Data(intNo).mstrMemo1
-        'ダミー項目の場合
-        If intNo > 31 Then
-            ' Numbers above 31 are shifted down by C_ダミー3, so a dummy item shows the memo of the
-            ' item it maps to.
+        '終了項目の場合
+        If intNo > 30 Then
+            ' To boxes (31 and above) are shifted down by C_ダミー3, so a To box shows the memo of
+            ' its item.
             lblMemo1.Text = gudt項目Data(intNo - C_ダミー3).mstrMemo1
         End If
     End Sub
@@ -224,6 +224,9 @@ Partial Public Class mFrmMT0205
 
                 'ホームキーが押された場合
             ElseIf e.KeyCode = System.Windows.Forms.Keys.Home Then
+                ' As in subTextBox_DoubleClick, mintkey is set before the calendar opens because
+                ' subCalender_close writes the picked date into cntTextBox(mintkey).
+                mintkey = fncChangeTagNo(CInt(Me.ActiveControl.Tag))
                 ' Home on a date or year-month box opens the calendar. From boxes use intMode_S.
                 If cntTextBox(1).Focused Then subCalender_show(intMode_S, 1, 1)
                 If cntTextBox(C_年月).Focused Then subCalender_show(intMode_S, 1, C_年月)
@@ -240,9 +243,9 @@ Partial Public Class mFrmMT0205
                 '===2008.08.04 ADD
                 Dim intTag = CInt(Me.ActiveControl.Tag)
                 Dim intTagNo = fncChangeTagNo(intTag)
-                ' This uses the same mapping above 31 as subメモ設定, so Home and the memo resolve to
+                ' This uses the same mapping above 30 as subメモ設定, so Home and the memo resolve to
                 ' the same item.
-                If intTagNo > 31 Then
+                If intTagNo > 30 Then
                     subHome_Key_Down(intTagNo - C_ダミー3)
                 Else
                     subHome_Key_Down(intTagNo)
