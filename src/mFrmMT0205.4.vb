@@ -174,7 +174,6 @@ Partial Public Class mFrmMT0205
         Call subTANTO_Get(False)
 
         '★担当者未入力エラー時の処理
-        CntHP.mcntHP_NAME(8) = glngIni担当者
         ' Asks for the staff code again while the value in header slot 8 is zero or less.
         Do While CLng(CntHP.mcntHP_NAME(8)) <= 0
             Call subTANTO_Get(False)

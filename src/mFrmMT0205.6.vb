@@ -518,7 +518,7 @@ Partial Public Class mFrmMT0205
                 Case 14                                         '//酒級マスタ
                     mstrCd = Format(objFrmMs_Get.mlngOutCD, "####0")
                     mstrNm = gFrmMs_Get.mstrOutNM
-                    If intTag = 0 Then CntHP.mcntHP_NAME(8) = mstrCd '//担当者の選択をヘッダーへ
+                    If intTag = 0 Then CntHP.mcntHP_NAME(8) = mstrCd : mintHomeFlag = 0 '//担当者の選択はヘッダーへ（入力欄へは入れない）
                     SelectNextControl(Me.ActiveControl, True, True, True, True)
 
                 Case 22

@@ -17,6 +17,16 @@ Public Class 担当者設定Test
                      End Function)
     End Sub
 
+    ''' <summary>担当者の検索画面でコード strCD の行を選ぶ</summary>
+    Private Shared Sub sub担当者選択予約(ByVal strCD As String)
+        gsubダイアログ予約(Function(f As Form)
+                         Dim lvw As ListView = CType(Ctl(f, "lvw一覧"), ListView)
+                         lvw.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = strCD).Selected = True
+                         CType(Ctl(f, "btnOK"), Button).PerformClick()
+                         Return True
+                     End Function)
+    End Sub
+
     <Fact>
     Public Sub F13で担当者をパスワードで確認する()
         subシナリオ実行("担当者設定Test.S_F13")
@@ -34,6 +44,40 @@ Public Class 担当者設定Test
         gsubShiftキー(frm.ActiveControl, Keys.F1)
         Assert.Equal({"00002", "田中一郎"}, {frm.CntHP.mcntHP_NAME(8), frm.CntHP.mcntHP_NAME(9)})
         Assert.Equal(2L, glngIni担当者)
+        ' 違うパスワードはメッセージ 31 の後、担当者の検索画面で選んだ担当者がヘッダーへ入る
+        Dim lst As New List(Of String)
+        subパスワード予約("9999")
+        gsubメッセージ予約(lst)
+        sub担当者選択予約("3")
+        gsubShiftキー(frm.ActiveControl, Keys.F1)
+        Assert.Equal({"パスワードが違います。"}, lst)
+        Assert.Equal("3", frm.CntHP.mcntHP_NAME(8))
+        Assert.Equal("0", Ctl(frm, "txt3店舗From").Text)
+        ' 次の F13 でその担当者（パスワード無し）を確認する
+        gsubShiftキー(frm.ActiveControl, Keys.F1)
+        Assert.Equal({"00003", "高橋次郎"}, {frm.CntHP.mcntHP_NAME(8), frm.CntHP.mcntHP_NAME(9)})
+    End Sub
+
+    <Fact>
+    Public Sub 担当者が無ければ起動時に検索画面で選ぶ()
+        subシナリオ実行("担当者設定Test.S_担当者無し")
+    End Sub
+
+    Public Shared Sub S_担当者無し_準備()
+        gsub設定変更("Xml担当者", "00000")
+        sub担当者選択予約("2")
+    End Sub
+
+    Public Shared Sub S_担当者無し(ByVal frm As mFrmMT0205)
+        Assert.Equal({"2", "マスタが登録されていません。"}, {frm.CntHP.mcntHP_NAME(8), frm.CntHP.mcntHP_NAME(9)})
+        subパスワード予約("1234")
+        gsubShiftキー(frm.ActiveControl, Keys.F1)
+        Assert.Equal({"00002", "田中一郎"}, {frm.CntHP.mcntHP_NAME(8), frm.CntHP.mcntHP_NAME(9)})
+    End Sub
+
+    ''' <summary>終了時に使用中の担当者を設定へ書き戻す</summary>
+    Public Shared Sub S_担当者無し_終了後()
+        Assert.Contains("<Xml担当者>00002</Xml担当者>", IO.File.ReadAllText(gstr設定ファイル))
     End Sub
 
     <Fact>

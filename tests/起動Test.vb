@@ -12,7 +12,7 @@ Public Class 起動Test
         Dim strToday As String = Format(gobjCommDB.mintSYSDATE, "0000/00/00")
         Assert.Equal("MT0205発注一覧", frm.Text)
         With frm.CntHP
-            Assert.Equal({"発注一覧", "1", "1", "1", "管理者"}, { .mcntHP_NAME(0), .mcntHP_NAME(4), .mcntHP_NAME(6), .mcntHP_NAME(8), .mcntHP_NAME(9)})
+            Assert.Equal({"発注一覧", "1", "1", "00001", "管理者"}, { .mcntHP_NAME(0), .mcntHP_NAME(4), .mcntHP_NAME(6), .mcntHP_NAME(8), .mcntHP_NAME(9)})
         End With
         With frm.CntFP
             Assert.Equal({"終了", "中止", "表示", "即印字", "ＰＤＦ", "ＣＳＶ"}, {1, 3, 5, 6, 7, 8}.Select(Function(i) .mcntFPstrB_NAME(i)).ToArray)
