@@ -105,9 +105,6 @@ Public Module modシナリオ起動
         For Each strFile As String In Directory.GetFiles(Path.Combine(gstrリポジトリ, "src", "INI"))
             File.Copy(strFile, Path.Combine(strTo, Path.GetFileName(strFile)), True)
         Next
-        ' 並行して作業するときは環境変数 MT0205_DB で別のデータベースを使います
-        Dim strDB As String = Environment.GetEnvironmentVariable("MT0205_DB")
-        If strDB IsNot Nothing Then gsub設定変更("Xmlオラクル", gstr接続文字列.Replace("Database=mt0205", "Database=" & strDB))
     End Sub
 
     ''' <summary>データベースを stubs/db のスキーマ・データ・見本で作り直します。</summary>
