@@ -102,8 +102,8 @@ Public Class FrmMT0205_設定
 
         If gobjPassWord.mintPassWord <> gintIniSuperPassWord Then
             MsgBox("パスワードが違います。処理を終了します。")
-            Me.Enabled = True   'Mono は使用不可のフォームを閉じないため
             Me.Close()
+            Me.Dispose()    'Mono は使用不可のフォーム（や他のモーダル画面の後ろのフォーム）を Close で閉じないため
         Else
             Me.Enabled = True
         End If

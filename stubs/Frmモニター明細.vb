@@ -56,6 +56,10 @@ Namespace Frmモニター明細
 
         Private WithEvents mbtn中止 As New Button With {.Text = "中止", .Location = New Point(80, 48), .Size = New Size(80, 28)}
         Private mbln中止 As Boolean
+        Private WithEvents mtmr検索 As New Timer With {.Interval = 50}
+        Private mtsk検索 As Threading.Tasks.Task
+        Private mdtbM As DataTable
+        Private mdtbT As DataTable
 
         Public Sub New()
             Me.Text = "モニター"
@@ -79,7 +83,7 @@ Namespace Frmモニター明細
         Protected Overrides Sub OnVisibleChanged(ByVal e As EventArgs)
             MyBase.OnVisibleChanged(e)
             If Me.Visible Then
-                Me.BeginInvoke(New MethodInvoker(AddressOf sub検索))
+                sub検索()
             End If
         End Sub
 
@@ -89,30 +93,38 @@ Namespace Frmモニター明細
         End Sub
 
         ''' <summary>
-        ''' 条件で発注明細を検索し、明細・合計と件数を設定して閉じます。中止されたときは件数を負にします。
+        ''' 条件で発注明細の検索を始めます。中止されたときは件数を負にします。
         ''' </summary>
-        Private Async Sub sub検索()
+        Private Sub sub検索()
             Dim lstPara As New List(Of Object)
             Dim strWhere As String = fncWhere(lstPara)
-            Dim dtbM As New DataTable
-            Dim dtbT As New DataTable
 
+            mdtbM = New DataTable
+            mdtbT = New DataTable
             mbln中止 = False
             mbtn中止.Enabled = True
-            Await Threading.Tasks.Task.Run(
+            mtsk検索 = Threading.Tasks.Task.Run(
                 Sub()
-                    If gblnGeT明細 Then fncFill(gcnnMate, dtbM, C_明細SQL & strWhere & fncOrderBy(), lstPara.ToArray)
-                    If gblnGet合計 Then fncFill(gcnnMate, dtbT, C_合計SQL & strWhere & " HAVING count(*) > 0", lstPara.ToArray)
+                    If gblnGeT明細 Then fncFill(gcnnMate, mdtbM, C_明細SQL & strWhere & fncOrderBy(), lstPara.ToArray)
+                    If gblnGet合計 Then fncFill(gcnnMate, mdtbT, C_合計SQL & strWhere & " HAVING count(*) > 0", lstPara.ToArray)
                 End Sub)
-            gdtbOutTableM = dtbM
-            gdtbOutTableT = dtbT
-            gintRowCoM = dtbM.Rows.Count
-            gintRowCoT = dtbT.Rows.Count
+            mtmr検索.Start()
+        End Sub
+
+        ''' <summary>検索が終わったら明細・合計と件数を設定して閉じます（タイマーで終わりを待ちます）。</summary>
+        Private Sub mtmr検索_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mtmr検索.Tick
+            If Not mtsk検索.IsCompleted Then Exit Sub
+            mtmr検索.Stop()
+            mtsk検索.Wait()
+            gdtbOutTableM = mdtbM
+            gdtbOutTableT = mdtbT
+            gintRowCoM = mdtbM.Rows.Count
+            gintRowCoT = mdtbT.Rows.Count
             If mbln中止 Then
                 gintRowCoM = -1
                 gintRowCoT = -1
             End If
-            Me.Close()
+            Me.DialogResult = DialogResult.OK     '閉じる（Mono は他のモーダル画面が前面にあると Close を受け付けないため）
         End Sub
 
         ''' <summary>
