@@ -1,20 +1,24 @@
 #!/usr/bin/env bash
 # MT0205 を起動します（./run.sh）。./run.sh test はビルドして試験を実行します。
-# PostgreSQL を起動し、データベースが無ければ stubs/db から作ります。画面が無い機械では Xvfb の上で動かします。
+# PostgreSQL を起動し、データベースが無ければ stubs/db から作ります。画面が無い機械では Xvfb の上で動かします
+# （起動には :99 を、openbox があればウィンドウマネージャーと一緒に使い、試験にはウィンドウマネージャー無しの :98 を使います）。
 set -euo pipefail
 cd "$(dirname "$0")"
 stubs/db/setup.sh
 export MONO_IOMAP=all FONTCONFIG_FILE="$PWD/stubs/fonts.conf"
-if [ -z "${DISPLAY:-}" ]; then
-  if [ ! -e /tmp/.X11-unix/X99 ]; then
-    Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
-    for _ in $(seq 50); do [ -e /tmp/.X11-unix/X99 ] && break; sleep 0.1; done
+xvfb() {
+  if [ ! -e "/tmp/.X11-unix/X${1#:}" ]; then
+    Xvfb "$1" -screen 0 1280x1024x24 >/dev/null 2>&1 &
+    for _ in $(seq 50); do [ -e "/tmp/.X11-unix/X${1#:}" ] && break; sleep 0.1; done
+    if [ "${2:-}" = wm ] && command -v openbox >/dev/null; then DISPLAY="$1" openbox >/dev/null 2>&1 & fi
   fi
-  export DISPLAY=:99
-fi
+  export DISPLAY="$1"
+}
 if [ "${1:-}" = test ]; then
+  [ -n "${DISPLAY:-}" ] || xvfb :98
   dotnet test tests/MT0205.Tests.vbproj
 else
+  [ -n "${DISPLAY:-}" ] || xvfb :99 wm
   dotnet build src/MT0205.vbproj -c Release -v q -nologo -clp:ErrorsOnly
   cd src/bin/Release/net48
   exec mono MT0205.exe
