@@ -1,13 +1,15 @@
 #!/usr/bin/env bash
 # MT0205 を起動します（./run.sh）。./run.sh test はビルドして試験を実行します。
 # PostgreSQL を起動し、データベースが無ければ stubs/db から作ります。画面が無い機械では Xvfb の上で動かします
-# （起動には :99 を、openbox があればウィンドウマネージャーと一緒に使い、試験にはウィンドウマネージャー無しの :98 を使います）。
+# （起動には :99 を、openbox があればウィンドウマネージャーと一緒に使い、試験には常にウィンドウマネージャー無しの :98 を使います）。
 set -euo pipefail
 cd "$(dirname "$0")"
 stubs/db/setup.sh
 export MONO_IOMAP=all FONTCONFIG_FILE="$PWD/stubs/fonts.conf"
 xvfb() {
-  if [ ! -e "/tmp/.X11-unix/X${1#:}" ]; then
+  local lock="/tmp/.X${1#:}-lock"
+  if ! { [ -e "$lock" ] && [ -d "/proc/$(tr -d ' ' <"$lock")" ]; }; then
+    rm -f "$lock" "/tmp/.X11-unix/X${1#:}"  # 前回の Xvfb が残したロックとソケット
     Xvfb "$1" -screen 0 1280x1024x24 >/dev/null 2>&1 &
     for _ in $(seq 50); do [ -e "/tmp/.X11-unix/X${1#:}" ] && break; sleep 0.1; done
     if [ "${2:-}" = wm ] && command -v openbox >/dev/null; then DISPLAY="$1" openbox >/dev/null 2>&1 & fi
@@ -15,7 +17,7 @@ xvfb() {
   export DISPLAY="$1"
 }
 if [ "${1:-}" = test ]; then
-  [ -n "${DISPLAY:-}" ] || xvfb :98
+  xvfb :98
   dotnet test tests/MT0205.Tests.vbproj
 else
   [ -n "${DISPLAY:-}" ] || xvfb :99 wm
