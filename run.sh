@@ -8,7 +8,8 @@ stubs/db/setup.sh
 export MONO_IOMAP=all FONTCONFIG_FILE="$PWD/stubs/fonts.conf"
 xvfb() {
   local lock="/tmp/.X${1#:}-lock"
-  if ! { [ -e "$lock" ] && [ -d "/proc/$(tr -d ' ' <"$lock")" ]; }; then
+  local state; state=$(cut -d' ' -f3 "/proc/$(tr -d ' ' <"$lock" 2>/dev/null)/stat" 2>/dev/null || true)
+  if [ -z "$state" ] || [ "$state" = Z ]; then
     rm -f "$lock" "/tmp/.X11-unix/X${1#:}"  # 前回の Xvfb が残したロックとソケット
     Xvfb "$1" -screen 0 1280x1024x24 >/dev/null 2>&1 &
     for _ in $(seq 50); do [ -e "/tmp/.X11-unix/X${1#:}" ] && break; sleep 0.1; done
