@@ -8,7 +8,9 @@ stubs/db/setup.sh
 export MONO_IOMAP=all FONTCONFIG_FILE="$PWD/stubs/fonts.conf"
 xvfb() {
   local lock="/tmp/.X${1#:}-lock"
-  local state; state=$(cut -d' ' -f3 "/proc/$(tr -d ' ' <"$lock" 2>/dev/null)/stat" 2>/dev/null || true)
+  local pid="" state=""
+  [ -e "$lock" ] && pid=$(tr -d ' ' <"$lock")
+  [ -n "$pid" ] && state=$(cut -d' ' -f3 "/proc/$pid/stat" 2>/dev/null || true)
   if [ -z "$state" ] || [ "$state" = Z ]; then
     rm -f "$lock" "/tmp/.X11-unix/X${1#:}"  # 前回の Xvfb が残したロックとソケット
     Xvfb "$1" -screen 0 1280x1024x24 >/dev/null 2>&1 &
