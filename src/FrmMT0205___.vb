@@ -103,9 +103,6 @@ Public Class FrmMT0205_設定
         If gobjPassWord.mintPassWord <> gintIniSuperPassWord Then
             MsgBox("パスワードが違います。処理を終了します。")
             Me.Close()
-            Me.Dispose()    'Mono は使用不可のフォーム（や他のモーダル画面の後ろのフォーム）を Close で閉じないため
-        Else
-            Me.Enabled = True
         End If
 
 

@@ -165,7 +165,7 @@ Partial Public Class mFrmMT0205
         ElseIf e = F担当 Then               '//担当者
             Call subTANTO_Get(True)
         ElseIf e = F設定 Then               '//設定
-            Call New FrmMT0205_設定().Show(Me)  '使用不可のフォームは ShowDialog できないため
+            Call New FrmMT0205_設定() With {.Enabled = True}.ShowDialog(Me)  '使用不可のフォームは ShowDialog できないため
         End If
         e = Nothing
     End Sub

@@ -53,6 +53,10 @@ Namespace cntFkeyPanel
             ' Shift の押し離しは画面（KeyPreview）のキーで知る
             AddHandler Me.FindForm().KeyDown, AddressOf subForm_KeyDown
             AddHandler Me.FindForm().KeyUp, AddressOf subForm_KeyUp
+            ' ダイアログの間に離した Shift は画面へ来ないので、画面へ戻ったときに段を合わせる
+            ' （Mono はモーダル画面を閉じても Activated を起こさず、画面を使用可能へ戻す）
+            AddHandler Me.FindForm().Activated, AddressOf subForm_Activated
+            AddHandler Me.FindForm().EnabledChanged, AddressOf subForm_Activated
         End Sub
 
         ''' <summary>
@@ -119,6 +123,15 @@ Namespace cntFkeyPanel
         Private Sub subForm_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs)
             If e.KeyCode = Keys.ShiftKey Then
                 mblnShift = False
+                cntsubFP_Disp(1)
+            End If
+        End Sub
+
+        ''' <summary>画面へ戻ったとき：その時に Shift を押しているかで段を決めます。</summary>
+        Private Sub subForm_Activated(ByVal sender As Object, ByVal e As EventArgs)
+            Dim blnShift As Boolean = (Control.ModifierKeys And Keys.Shift) = Keys.Shift
+            If blnShift <> mblnShift Then
+                mblnShift = blnShift
                 cntsubFP_Disp(1)
             End If
         End Sub

@@ -41,9 +41,10 @@ Public Class 担当者設定Test
         Assert.Equal("田中一郎", frm.CntHP.mcntHP_NAME(9))
         frm.CntHP.mcntHP_NAME(9) = ""
         subパスワード予約("1234")
-        gsubShiftキー(frm.ActiveControl, Keys.F1)
+        gsubShiftキー(frm.ActiveControl, Keys.F1, True)
         Assert.Equal({"00002", "田中一郎"}, {frm.CntHP.mcntHP_NAME(8), frm.CntHP.mcntHP_NAME(9)})
         Assert.Equal(2L, glngIni担当者)
+        sub通常の段(frm)
         ' 違うパスワードはメッセージ 31 の後、担当者の検索画面で選んだ担当者がヘッダーへ入る
         Dim lst As New List(Of String)
         subパスワード予約("9999")
@@ -56,6 +57,12 @@ Public Class 担当者設定Test
         ' 次の F13 でその担当者（パスワード無し）を確認する
         gsubShiftキー(frm.ActiveControl, Keys.F1)
         Assert.Equal({"00003", "高橋次郎"}, {frm.CntHP.mcntHP_NAME(8), frm.CntHP.mcntHP_NAME(9)})
+    End Sub
+
+    ''' <summary>キーが Shift の無い段（F1 終了）を表示していること</summary>
+    Private Shared Sub sub通常の段(ByVal frm As mFrmMT0205)
+        Dim btnF1 As Button = frm.CntFP.Controls.OfType(Of Button)().Single(Function(b) CInt(b.Tag) = 1)
+        Assert.Equal("F1" & vbCrLf & "終了", btnF1.Text)
     End Sub
 
     <Fact>
@@ -90,16 +97,23 @@ Public Class 担当者設定Test
         Dim lst As New List(Of String)
         subパスワード予約("1111")
         gsubメッセージ予約(lst)
-        gsubShiftキー(frm.ActiveControl, Keys.F5)
+        gsubShiftキー(frm.ActiveControl, Keys.F5, True)
         Assert.Equal({"パスワードが違います。処理を終了します。"}, lst)
         Assert.False(Application.OpenForms.OfType(Of FrmMT0205_設定)().Any())
+        sub通常の段(frm)
         ' 正しいパスワードなら使えるようになり、F1 で閉じる
+        Dim bln使用可 As Boolean
         subパスワード予約(CStr(gintIniSuperPassWord))
-        gsubShiftキー(frm.ActiveControl, Keys.F5)
-        Dim frm設定 As FrmMT0205_設定 = Application.OpenForms.OfType(Of FrmMT0205_設定)().Single()
-        Assert.True(frm設定.Enabled)
-        gsubキー(frm設定, Keys.F1)
+        gsubダイアログ予約(Function(f As Form)
+                         If Not TypeOf f Is FrmMT0205_設定 Then Return False
+                         bln使用可 = f.Enabled
+                         gsubキー(f, Keys.F1)
+                         Return True
+                     End Function)
+        gsubShiftキー(frm.ActiveControl, Keys.F5, True)
+        Assert.True(bln使用可)
         Assert.False(Application.OpenForms.OfType(Of FrmMT0205_設定)().Any())
+        sub通常の段(frm)
     End Sub
 
     <Fact>

@@ -22,11 +22,14 @@ Public Module mod画面操作
         subメッセージ送信(ctl, WM_KEYDOWN, CInt(key))
     End Sub
 
-    ''' <summary>Shift を押したままキーを押します（Shift の押し離しも画面へ送ります）。</summary>
-    Public Sub gsubShiftキー(ByVal ctl As Control, ByVal key As Keys)
+    ''' <summary>
+    ''' Shift を押したままキーを押します（Shift の押し離しも画面へ送ります）。blnダイアログ なら、Shift は
+    ''' そのキーが開いたダイアログの上で離したことになり、画面へは離したことを送りません。
+    ''' </summary>
+    Public Sub gsubShiftキー(ByVal ctl As Control, ByVal key As Keys, Optional ByVal blnダイアログ As Boolean = False)
         subメッセージ送信(ctl, WM_KEYDOWN, Keys.ShiftKey)
         gsubキー(ctl, key)
-        subメッセージ送信(ctl, WM_KEYUP, Keys.ShiftKey)
+        If Not blnダイアログ Then subメッセージ送信(ctl, WM_KEYUP, Keys.ShiftKey)
     End Sub
 
     ''' <summary>文字を１字ずつ打ちます（KeyPress を経て入力されます）。</summary>
