@@ -55,8 +55,7 @@ Namespace cntFkeyPanel
             AddHandler Me.FindForm().KeyUp, AddressOf subForm_KeyUp
             ' ダイアログの間に離した Shift は画面へ来ないので、画面へ戻ったときに段を合わせる
             ' （Mono はモーダル画面を閉じても Activated を起こさず、画面を使用可能へ戻す）
-            AddHandler Me.FindForm().Activated, AddressOf subForm_Activated
-            AddHandler Me.FindForm().EnabledChanged, AddressOf subForm_Activated
+            AddHandler Me.FindForm().EnabledChanged, AddressOf subForm_EnabledChanged
         End Sub
 
         ''' <summary>
@@ -127,8 +126,8 @@ Namespace cntFkeyPanel
             End If
         End Sub
 
-        ''' <summary>画面へ戻ったとき：その時に Shift を押しているかで段を決めます。</summary>
-        Private Sub subForm_Activated(ByVal sender As Object, ByVal e As EventArgs)
+        ''' <summary>画面が使用可能に戻ったとき（モーダル画面が閉じたとき）：その時に Shift を押しているかで段を決めます。</summary>
+        Private Sub subForm_EnabledChanged(ByVal sender As Object, ByVal e As EventArgs)
             Dim blnShift As Boolean = (Control.ModifierKeys And Keys.Shift) = Keys.Shift
             If blnShift <> mblnShift Then
                 mblnShift = blnShift
