@@ -309,6 +309,7 @@ Module ModMT0205_Main
         ' ShowDialog blocks until the main screen closes, so everything below is shutdown work
         ' that runs only after that.
         frm.ShowDialog()
+        frm.Dispose()   '解放しないと Mono が終了時の後始末で、解放済みのフォントを使って落ちる
         frm = Nothing
 
         ' Only these three values are written back to the settings object; other globals changed

@@ -17,7 +17,6 @@ Public Module modシナリオ起動
     Private mqueダイアログ As New Queue(Of Func(Of Form, Boolean))
     Private mstr失敗 As String = Nothing
     Private mbln実行済 As Boolean
-    Private mfrm主画面 As mFrmMT0205
 
     Public ReadOnly Property gstrリポジトリ As String
         Get
@@ -63,7 +62,6 @@ Public Module modシナリオ起動
                                            Dim frm As mFrmMT0205 = Application.OpenForms.OfType(Of mFrmMT0205)().FirstOrDefault()
                                            If mbln実行済 OrElse frm Is Nothing OrElse Not frm.Visible OrElse fncモーダル画面() IsNot Nothing Then Exit Sub
                                            mbln実行済 = True
-                                           mfrm主画面 = frm
                                            tmrDriver.Stop()
                                            Try
                                                mth.Invoke(Nothing, New Object() {frm})
@@ -79,8 +77,6 @@ Public Module modシナリオ起動
             AddHandler Application.ThreadException, Sub(sender, e) mstr失敗 = If(mstr失敗, e.Exception.ToString)
 
             ModMT0205_Main.main()
-            ' 閉じた主画面をここで破棄しておく（Mono では終了時のファイナライザでの破棄が落ちるため）
-            If mfrm主画面 IsNot Nothing Then mfrm主画面.Dispose()
 
             Dim mthAfter As MethodInfo = typ.GetMethod(mth.Name & "_終了後")
             If mstr失敗 Is Nothing AndAlso mthAfter IsNot Nothing Then mthAfter.Invoke(Nothing, Nothing)
