@@ -133,6 +133,21 @@ Namespace cntFkeyPanel
                 mblnShift = blnShift
                 cntsubFP_Disp(1)
             End If
+            ' 閉じたモーダル画面のループが終わった後で、画面のどの項目もキーを受けていなければ入力中の項目へ戻す
+            ' （ウィンドウマネージャーの無い X では Mono が戻さない）。一度目の呼出しはまだそのループの中で起きる
+            Dim frm As Form = Me.FindForm()
+            If frm.Enabled AndAlso frm.IsHandleCreated Then
+                frm.BeginInvoke(New MethodInvoker(Sub()
+                                                      If frm.IsHandleCreated Then frm.BeginInvoke(New MethodInvoker(AddressOf subFocus戻し))
+                                                  End Sub))
+            End If
+        End Sub
+
+        Private Sub subFocus戻し()
+            Dim frm As Form = Me.FindForm()
+            If frm.IsHandleCreated AndAlso Not frm.ContainsFocus AndAlso frm.ActiveControl IsNot Nothing Then
+                frm.ActiveControl.Focus()
+            End If
         End Sub
 
         Private Sub subKey_Click(ByVal sender As Object, ByVal e As EventArgs)
