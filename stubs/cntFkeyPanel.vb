@@ -126,15 +126,14 @@ Namespace cntFkeyPanel
             End If
         End Sub
 
-        ''' <summary>画面が使用可能に戻ったとき（モーダル画面が閉じたとき）：その時に Shift を押しているかで段を決めます。</summary>
+        ''' <summary>画面が使用可能に戻ったとき（モーダル画面が閉じたとき）：その時に Shift を押しているかで段を決め、キーを画面へ戻します。</summary>
         Private Sub subForm_EnabledChanged(ByVal sender As Object, ByVal e As EventArgs)
             Dim blnShift As Boolean = (Control.ModifierKeys And Keys.Shift) = Keys.Shift
             If blnShift <> mblnShift Then
                 mblnShift = blnShift
                 cntsubFP_Disp(1)
             End If
-            ' 閉じたモーダル画面のループが終わった後で、画面のどの項目もキーを受けていなければ入力中の項目へ戻す
-            ' （ウィンドウマネージャーの無い X では Mono が戻さない）。一度目の呼出しはまだそのループの中で起きる
+            ' 一度目の呼出しはまだモーダル画面のループの中で起きるので、もう一度後へ回す
             Dim frm As Form = Me.FindForm()
             If frm.Enabled AndAlso frm.IsHandleCreated Then
                 frm.BeginInvoke(New MethodInvoker(Sub()
@@ -143,6 +142,10 @@ Namespace cntFkeyPanel
             End If
         End Sub
 
+        ''' <summary>
+        ''' 画面のどの項目もキーを受けていなければ、入力中の項目へキーを戻します
+        ''' （ウィンドウマネージャーの無い X では、Mono はモーダル画面を閉じてもキーを戻さない）。
+        ''' </summary>
         Private Sub subFocus戻し()
             Dim frm As Form = Me.FindForm()
             If frm.IsHandleCreated AndAlso Not frm.ContainsFocus AndAlso frm.ActiveControl IsNot Nothing Then
