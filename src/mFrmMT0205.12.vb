@@ -329,7 +329,7 @@ Partial Public Class mFrmMT0205
             Case C_伝票番号 : Return Nothing '### 20080528
             Case C_特売 : Return Nothing '### 20080528
             Case C_委託 : Return Nothing '### 20080528
-            Case C_移動先店舗 : Return Nothing '### 20080528
+            Case C_移動先店舗 : Return gdtbTenpo
             Case C_年月 : Return Nothing '### 20080528
             Case C_伝票日付 : Return Nothing '### 20080528
             Case C_入荷日付 : Return Nothing '### 20080528

@@ -46,8 +46,7 @@ Public Class CSV書出Test
     End Sub
 
     Public Shared Sub S_該当無し_準備()
-        Dim strFile As String = Path.Combine(Application.StartupPath, "INI", "MT0205_fax発注.xml")
-        File.WriteAllText(strFile, File.ReadAllText(strFile, mencShift_JIS).Replace(",店舗,1,3,12,100,1,1,3,1,0,,1,", ",店舗,1,3,12,100,1,1,3,1,0,,0,"), mencShift_JIS)
+        gsub画面定義変更(",店舗,1,3,12,100,1,1,3,1,0,,1,", ",店舗,1,3,12,100,1,1,3,1,0,,0,")
     End Sub
 
     Public Shared Sub S_該当無し(ByVal frm As mFrmMT0205)

@@ -141,6 +141,13 @@ Public Module modシナリオ起動
         xml.Save(gstr設定ファイル)
     End Sub
 
+    ''' <summary>画面定義（Shift_JIS）の strOld を strNew に置き換えます（_準備 で使います）。</summary>
+    Public Sub gsub画面定義変更(ByVal strOld As String, ByVal strNew As String)
+        Dim strFile As String = Path.Combine(Application.StartupPath, "INI", "MT0205_fax発注.xml")
+        Dim enc As Text.Encoding = Text.Encoding.GetEncoding("Shift_JIS")
+        File.WriteAllText(strFile, File.ReadAllText(strFile, enc).Replace(strOld, strNew), enc)
+    End Sub
+
     ''' <summary>次に開くダイアログの処理を登録します。</summary>
     Public Sub gsubダイアログ予約(ByVal fnc As Func(Of Form, Boolean))
         mqueダイアログ.Enqueue(fnc)

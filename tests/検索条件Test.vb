@@ -98,12 +98,33 @@ Public Class 検索条件Test
 
     Public Shared Sub S_コンボ(ByVal frm As mFrmMT0205)
         ' 画面定義で２番目に使う項目が店舗なので、店舗のコンボは cboS2
-        Dim cbo As ComboBox = CType(Ctl(frm, "cboS2"), ComboBox)
+        sub一覧の２行目(CType(Ctl(frm, "cboS2"), ComboBox))
+        Assert.Equal({"2", "駅前店"}, fnc名称(frm, "txt3店舗From", "lbl3店舗NmFrom"))
+    End Sub
+
+    <Fact>
+    Public Sub 移動先店舗のコンボで店舗を選ぶ()
+        subシナリオ実行("検索条件Test.S_移動先店舗")
+    End Sub
+
+    Public Shared Sub S_移動先店舗_準備()
+        gsub画面定義変更(",移動先店舗,0,23,0,0,0,0,", ",移動先店舗,1,23,12,564,17,1,")
+    End Sub
+
+    Public Shared Sub S_移動先店舗(ByVal frm As mFrmMT0205)
+        ' ８番目に使う項目（伝票番号の次）なので cboS8
+        Dim cbo As ComboBox = CType(Ctl(frm, "cboS8"), ComboBox)
+        Assert.True(cbo.Visible)
+        sub一覧の２行目(cbo)
+        Assert.Equal({"2", "駅前店"}, fnc名称(frm, "txt23移動先店舗From", "lbl23移動先店舗NmFrom"))
+    End Sub
+
+    ''' <summary>コンボの一覧を開き、２行目をクリックします。</summary>
+    Private Shared Sub sub一覧の２行目(ByVal cbo As ComboBox)
         cbo.DroppedDown = True
         Dim lst As Control = CType(GetType(ComboBox).GetField("listbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(cbo), Control)
         subマウス(lst, WM_LBUTTONDOWN, 5, cbo.ItemHeight + 3)
         subマウス(lst, WM_LBUTTONUP, 5, cbo.ItemHeight + 3)
-        Assert.Equal({"2", "駅前店"}, fnc名称(frm, "txt3店舗From", "lbl3店舗NmFrom"))
     End Sub
 
     <Fact>
@@ -217,9 +238,7 @@ Public Class 検索条件Test
 
     ''' <summary>画面定義でダミー1（日付の欄）を使うようにします。</summary>
     Public Shared Sub S_ダミー1_準備()
-        Dim strFile As String = IO.Path.Combine(Application.StartupPath, "INI", "MT0205_fax発注.xml")
-        Dim enc As Text.Encoding = Text.Encoding.GetEncoding("Shift_JIS")
-        IO.File.WriteAllText(strFile, IO.File.ReadAllText(strFile, enc).Replace(",ダミー1,0,28,0,0,0,0,", ",ダミー1,1,28,12,564,17,1,"), enc)
+        gsub画面定義変更(",ダミー1,0,28,0,0,0,0,", ",ダミー1,1,28,12,564,17,1,")
     End Sub
 
     Public Shared Sub S_ダミー1(ByVal frm As mFrmMT0205)
