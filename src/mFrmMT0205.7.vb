@@ -109,8 +109,8 @@ Partial Public Class mFrmMT0205
         End If
 
         ' Runs on every path, including the home-value and cancel paths, so passed values are
-        ' order-checked too. The comparison is between the two box texts as String values.
-        If txt3店舗From.Text > txt3店舗To.Text Then
+        ' order-checked too. The codes are compared as numbers, so 5 comes before 10.
+        If Val(txt3店舗From.Text) > Val(txt3店舗To.Text) Then
             With gobjCommDB
                 ' If the message cannot be fetched, mcntFPstrMsg keeps its previous text. The
                 ' panel is still redrawn, focus returns to To and the error flag is set.
@@ -221,7 +221,7 @@ Partial Public Class mFrmMT0205
             End If
         End If
         ' Same order check as the store item; message code 16, 16 is shared by every item.
-        If txt4大分類From.Text > txt4大分類To.Text Then
+        If Val(txt4大分類From.Text) > Val(txt4大分類To.Text) Then
             With gobjCommDB
                 If .FncGET_MSG(16, 16) Then
                     Me.CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -325,7 +325,7 @@ Partial Public Class mFrmMT0205
                 End If
             End If
         End If
-        If txt5分類From.Text > txt5分類To.Text Then
+        If Val(txt5分類From.Text) > Val(txt5分類To.Text) Then
             With gobjCommDB
                 If .FncGET_MSG(16, 16) Then
                     Me.CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -430,7 +430,7 @@ Partial Public Class mFrmMT0205
                 End If
             End If
         End If
-        If txt6部門From.Text > txt6部門To.Text Then
+        If Val(txt6部門From.Text) > Val(txt6部門To.Text) Then
             With gobjCommDB
                 If .FncGET_MSG(16, 16) Then
                     Me.CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -536,7 +536,7 @@ Partial Public Class mFrmMT0205
             End If
         End If
 
-        If txt7仕入From.Text > txt7仕入To.Text Then
+        If Val(txt7仕入From.Text) > Val(txt7仕入To.Text) Then
             With gobjCommDB
                 If .FncGET_MSG(16, 16) Then
                     Me.CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -642,7 +642,7 @@ Partial Public Class mFrmMT0205
             End If
         End If
 
-        If txt8メーカーFrom.Text > txt8メーカーTo.Text Then
+        If Val(txt8メーカーFrom.Text) > Val(txt8メーカーTo.Text) Then
             With gobjCommDB
                 If .FncGET_MSG(16, 16) Then
                     Me.CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -746,7 +746,7 @@ Partial Public Class mFrmMT0205
             End If
         End If
 
-        If txt9クラスFrom.Text > txt9クラスTo.Text Then
+        If Val(txt9クラスFrom.Text) > Val(txt9クラスTo.Text) Then
             With gobjCommDB
                 If .FncGET_MSG(16, 16) Then
                     Me.CntFP.mcntFPstrMsg = .mstrMsg_1

@@ -191,10 +191,9 @@ Partial Public Class mFrmMT0205
 			
 		End If
 		
-		' Text is compared as strings, character by character, not as numbers, so From and To only
-		' order by value when both hold codes of the same length. This check runs after every
-		' branch above, including cancel, error and the default fill.
-		If txt10商品From.Text > txt10商品To.Text Then
+		' The codes are compared as numbers, so 5 comes before 10 whatever their lengths. This check
+		' runs after every branch above, including cancel, error and the default fill.
+		If Val(txt10商品From.Text) > Val(txt10商品To.Text) Then
 			
 			' If the message cannot be loaded, mcntFPstrMsg keeps its previous text and that text
 			' is shown.
@@ -307,7 +306,7 @@ Partial Public Class mFrmMT0205
 			
 		End If
 		
-		If txt11担当From.Text > txt11担当To.Text Then
+		If Val(txt11担当From.Text) > Val(txt11担当To.Text) Then
 			
 			If gobjCommDB.FncGET_MSG(16, 16) = True Then
 				CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
@@ -431,7 +430,7 @@ Partial Public Class mFrmMT0205
 			
 		End If
 		
-		If txt12顧客From.Text > txt12顧客To.Text Then
+		If Val(txt12顧客From.Text) > Val(txt12顧客To.Text) Then
 			
 			If gobjCommDB.FncGET_MSG(16, 16) = True Then
 				CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
@@ -492,7 +491,7 @@ Partial Public Class mFrmMT0205
 			' Unlike the product, staff, customer and register handlers, this range check is
 			' skipped when the cancel flag or NnsErrValue is set. It still runs after an empty
 			' field has been filled with its default.
-			If txt13客層From.Text > txt13客層To.Text Then
+			If Val(txt13客層From.Text) > Val(txt13客層To.Text) Then
 				
 				If gobjCommDB.FncGET_MSG(16, 16) = True Then
 					CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
@@ -551,7 +550,7 @@ Partial Public Class mFrmMT0205
 				mblnERR_On = True
 			End If
 			
-			If txt14酒級From.Text > txt14酒級To.Text Then
+			If Val(txt14酒級From.Text) > Val(txt14酒級To.Text) Then
 				
 				If gobjCommDB.FncGET_MSG(16, 16) = True Then
 					CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1
@@ -740,9 +739,9 @@ Partial Public Class mFrmMT0205
 			
 		End If
 		
-		' Same string comparison as the other ranges; it also runs when the cancel flag or
+		' Same numeric comparison as the other ranges; it also runs when the cancel flag or
 		' NnsErrValue skipped the lookup.
-		If txt15レジ番号From.Text > txt15レジ番号To.Text Then
+		If Val(txt15レジ番号From.Text) > Val(txt15レジ番号To.Text) Then
 			
 			If gobjCommDB.FncGET_MSG(16, 16) = True Then
 				CntFP.mcntFPstrMsg = gobjCommDB.mstrMsg_1

@@ -54,10 +54,10 @@ Partial Public Class mFrmMT0205
 				mblnERR_On = True
 			End If
 
-			' The two Text values are compared as strings. The order is checked only when the To
+			' The two Text values are compared as numbers. The order is checked only when the To
 			' box loses focus, so a From value changed later is not rechecked until To is left
 			' again.
-			If txt16棚番号From.Text > txt16棚番号To.Text Then
+			If Val(txt16棚番号From.Text) > Val(txt16棚番号To.Text) Then
 				With gobjCommDB
 					' If FncGET_MSG returns False, mcntFPstrMsg keeps its previous text, and that
 					' text is shown again.
@@ -115,7 +115,7 @@ Partial Public Class mFrmMT0205
 				mblnERR_On = True
 			End If
 
-			If txt17端末番号From.Text > txt17端末番号To.Text Then
+			If Val(txt17端末番号From.Text) > Val(txt17端末番号To.Text) Then
 				With gobjCommDB
 					If .FncGET_MSG(16, 16) = True Then CntFP.mcntFPstrMsg = .mstrMsg_1
 				End With
@@ -170,7 +170,7 @@ Partial Public Class mFrmMT0205
 				mblnERR_On = True
 			End If
 
-			If txt18区分From.Text > txt18区分To.Text Then
+			If Val(txt18区分From.Text) > Val(txt18区分To.Text) Then
 				With gobjCommDB
 					If .FncGET_MSG(16, 16) = True Then CntFP.mcntFPstrMsg = .mstrMsg_1
 				End With
@@ -222,7 +222,7 @@ Partial Public Class mFrmMT0205
 				mblnERR_On = True
 			End If
 
-			If txt19振替区分From.Text > txt19振替区分To.Text Then
+			If Val(txt19振替区分From.Text) > Val(txt19振替区分To.Text) Then
 				With gobjCommDB
 					If .FncGET_MSG(16, 16) = True Then CntFP.mcntFPstrMsg = .mstrMsg_1
 				End With
@@ -274,7 +274,7 @@ Partial Public Class mFrmMT0205
 				mblnERR_On = True
 			End If
 
-			If txt20伝票番号From.Text > txt20伝票番号To.Text Then
+			If Val(txt20伝票番号From.Text) > Val(txt20伝票番号To.Text) Then
 				With gobjCommDB
 					If .FncGET_MSG(16, 16) = True Then CntFP.mcntFPstrMsg = .mstrMsg_1
 				End With
@@ -489,7 +489,7 @@ Partial Public Class mFrmMT0205
 		' Unlike the other To handlers, this order check sits outside the cancel and NnsErrValue
 		' guard, so it also runs after a cancel, after a NnsErrValue skip and after the
 		' mintHomeFlag copy.
-		If txt23移動先店舗From.Text > txt23移動先店舗To.Text Then
+		If Val(txt23移動先店舗From.Text) > Val(txt23移動先店舗To.Text) Then
 			With gobjCommDB
 				If .FncGET_MSG(16, 16) = True Then CntFP.mcntFPstrMsg = .mstrMsg_1
 			End With

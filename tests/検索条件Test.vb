@@ -42,6 +42,16 @@ Public Class 検索条件Test
         gsub入力(frm, "txt6部門To", "20")
         Assert.Equal("", frm.CntFP.mcntFPstrMsg)
         Assert.NotSame(Ctl(frm, "txt6部門To"), frm.ActiveControl)
+        ' 桁数の違うコードも数として比べる（9 ～ 10 は正しく、20 ～ 3 は逆）
+        For Each strItem As String In {"txt6部門", "txt10商品", "txt20伝票番号"}
+            gsub入力(frm, strItem & "From", "9")
+            gsub入力(frm, strItem & "To", "10")
+            Assert.True(String.IsNullOrEmpty(frm.CntFP.mcntFPstrMsg), strItem)
+            Assert.NotSame(Ctl(frm, strItem & "To"), frm.ActiveControl)
+        Next
+        gsub入力(frm, "txt20伝票番号From", "20")
+        gsub入力(frm, "txt20伝票番号To", "3")
+        Assert.Equal("入力オーバーです。開始が終了を超えています。", frm.CntFP.mcntFPstrMsg)
     End Sub
 
     <Fact>
