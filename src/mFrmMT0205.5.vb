@@ -27,9 +27,9 @@ Partial Public Class mFrmMT0205
 
         '項目の設定
         txt1日付From.Text = Format(gintSTART_Date, "0000/00/00")
-        ' This takes the first four characters of the start time as HHMM. A six-digit value such
-        ' as 143059 gives 1430, which shows as 14:30.
-        txt2時間From.Text = Format(CInt(Mid(gintSTART_Time, 1, 4)), "00:00")
+        ' The start time is padded to six digits (hhmmss) and its first four taken as HHMM, so
+        ' 143059 gives 1430, which shows as 14:30, and 93059 gives 0930, which shows as 09:30.
+        txt2時間From.Text = Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00")
         ' The value 99999 makes the store range come from the item defaults. Any other value sets
         ' both From and To to that one store, as the To branch below also does.
         If gintIni処理店舗 = 99999 Then
@@ -69,7 +69,7 @@ Partial Public Class mFrmMT0205
         txt30ダミー3From.Text = gudt項目Data(C_ダミー3).mlngInitFrom
 
         txt1日付To.Text = Format(gintSTART_Date, "0000/00/00")
-        txt2時間To.Text = Format(CInt(Mid(gintSTART_Time, 1, 4)), "00:00")
+        txt2時間To.Text = Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00")
         If gintIni処理店舗 = 99999 Then
             txt3店舗To.Text = gudt項目Data(3).mlngInitTo
         Else

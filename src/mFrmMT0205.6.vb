@@ -663,9 +663,9 @@ Partial Public Class mFrmMT0205
         Me.mconCONTROL = Me.ActiveControl
         If mblnChk_Cancel = True Or Me.txt2時間From.NnsErrValue = True Then
         ElseIf Me.txt2時間From.Text = System.String.Empty Then
-            ' The first four characters of the start time are read as hhmm, so text starting
-            ' "1030" shows as "10:30".
-            Me.txt2時間From.Text = Format(CInt(Mid(gintSTART_Time, 1, 4)), "00:00")
+            ' The first four digits of the six-digit start time are read as hhmm, so 103000
+            ' shows as "10:30" and 93000 as "09:30".
+            Me.txt2時間From.Text = Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00")
             Me.txt2時間From.Focus()
             mblnERR_On = True
         End If
@@ -680,7 +680,7 @@ Partial Public Class mFrmMT0205
         If mblnChk_Cancel = True Or Me.txt2時間To.NnsErrValue = True Then
         Else
             If Me.txt2時間To.Text = System.String.Empty Then
-                Me.txt2時間To.Text = Format(CInt(Mid(gintSTART_Time, 1, 4)), "00:00")
+                Me.txt2時間To.Text = Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00")
                 Me.txt2時間To.Focus()
                 mblnERR_On = True
             End If

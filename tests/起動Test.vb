@@ -29,4 +29,21 @@ Public Class 起動Test
         Assert.Contains("<Xml担当者>00001</Xml担当者>", IO.File.ReadAllText(gstr設定ファイル))
     End Sub
 
+    <Fact>
+    Public Sub 十時前の起動でも時間は時分で始まる()
+        subシナリオ実行("起動Test.S_十時前")
+    End Sub
+
+    ''' <summary>データベースの時計（システム時刻）が 8 時台になる時間帯で接続します。</summary>
+    Public Shared Sub S_十時前_準備()
+        Dim intOffset As Integer = (8 - Date.UtcNow.Hour + 24) Mod 24
+        If intOffset > 14 Then intOffset -= 24
+        gsub設定変更("Xmlオラクル", gstr接続文字列 & ";Timezone=Etc/GMT" & If(intOffset > 0, "-", "+") & Math.Abs(intOffset))
+    End Sub
+
+    Public Shared Sub S_十時前(ByVal frm As mFrmMT0205)
+        Assert.Matches("^0[89]:[0-5][0-9]$", Ctl(frm, "txt2時間From").Text)
+        Assert.Equal(Ctl(frm, "txt2時間From").Text, Ctl(frm, "txt2時間To").Text)
+    End Sub
+
 End Class
