@@ -36,8 +36,9 @@ Partial Public Class mFrmMT0205
         ElseIf e = 3 Then
             sub画面初期化()                 '//クリアー
         ElseIf e = 5 Then                   '//プレビュー
-            ' While the error flag is set, output is refused and message 17 is shown.
-            If mblnERR_On Then
+            ' While the error flag is set, or the staff in the header is not the one subTANTO_OK
+            ' confirmed, output is refused and message 17 is shown.
+            If mblnERR_On Or CntHP.mcntHP_NAME(8) <> Format(glngIni担当者, "00000") Then
                 With gobjCommDB
                     If .FncGET_MSG(17, 17) Then
                         Me.CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -64,7 +65,7 @@ Partial Public Class mFrmMT0205
             End If
 
         ElseIf e = 6 Then                   '//印刷
-            If mblnERR_On Then
+            If mblnERR_On Or CntHP.mcntHP_NAME(8) <> Format(glngIni担当者, "00000") Then
                 With gobjCommDB
                     If .FncGET_MSG(17, 17) Then
                         Me.CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -90,7 +91,7 @@ Partial Public Class mFrmMT0205
             End If
 
         ElseIf e = 7 Then                   '//ＰＤＦ書出し
-            If mblnERR_On Then
+            If mblnERR_On Or CntHP.mcntHP_NAME(8) <> Format(glngIni担当者, "00000") Then
                 With gobjCommDB
                     If .FncGET_MSG(17, 17) Then
                         Me.CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -135,7 +136,7 @@ Partial Public Class mFrmMT0205
             End If
 
         ElseIf e = 8 Then                   'ＣＳＶ書出し
-            If mblnERR_On Then
+            If mblnERR_On Or CntHP.mcntHP_NAME(8) <> Format(glngIni担当者, "00000") Then
                 With gobjCommDB
                     If .FncGET_MSG(17, 17) Then
                         Me.CntFP.mcntFPstrMsg = .mstrMsg_1
@@ -543,8 +544,8 @@ Partial Public Class mFrmMT0205
         Dim objTANTO_Check As Boolean
         Dim lngTANTO As Long
 
-        ' The error flag is raised first and only subTANTO_OK clears it, so the output keys stay
-        ' blocked until an operator is confirmed.
+        ' The error flag is raised first and subTANTO_OK clears it. Leaving any box clears it too,
+        ' so the output keys also refuse while the header's staff is not the confirmed one.
         mblnERR_On = True
         ' While a lookup is in progress, the check is skipped, but the header is still redrawn and
         ' the cancel flag is cleared.

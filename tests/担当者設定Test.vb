@@ -77,6 +77,10 @@ Public Class 担当者設定Test
 
     Public Shared Sub S_担当者無し(ByVal frm As mFrmMT0205)
         Assert.Equal({"2", "マスタが登録されていません。"}, {frm.CntHP.mcntHP_NAME(8), frm.CntHP.mcntHP_NAME(9)})
+        ' 確認されていない担当者では、欄を抜けた後も出力しない
+        gsub入力(frm, "txt1日付From", "20261201")
+        gsubキー(Ctl(frm, "txt1日付From"), Keys.F8)
+        Assert.Equal("入力エラーがあるため出力できません。", frm.CntFP.mcntFPstrMsg)
         subパスワード予約("1234")
         gsubShiftキー(frm.ActiveControl, Keys.F1)
         Assert.Equal({"00002", "田中一郎"}, {frm.CntHP.mcntHP_NAME(8), frm.CntHP.mcntHP_NAME(9)})
