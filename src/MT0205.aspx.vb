@@ -235,8 +235,8 @@ Partial Public Class mFrmMT0205
                         'Add 2014.10.21 Byte数を格納
                         Me.txt2時間From.NnsMaxByte = gudt項目Data(i).mintNnsMaxByte
                         Me.txt2時間To.NnsMaxByte = gudt項目Data(i).mintNnsMaxByte
-                        Me.txt2時間From.NnsMaxByte = gudt項目Data(i).mintNnsMaxByte
-                        Me.txt2時間To.NnsMaxByte = gudt項目Data(i).mintNnsMaxByte
+                        Me.txt2時間From.MaxLength = gudt項目Data(i).mintNnsMaxByte
+                        Me.txt2時間To.MaxLength = gudt項目Data(i).mintNnsMaxByte
                     End If
                 ' The store item is the only one whose contents depend on gintIni処理店舗 beyond the
                 ' mTxtBox choice. Under 99999 it is editable with configured defaults; otherwise

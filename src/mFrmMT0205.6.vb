@@ -60,6 +60,7 @@ Partial Public Class mFrmMT0205
                 If mdecRec_Cnt > 0 Then
                     gintPrintType = 1
                     ofrmPrint.ShowDialog()
+                    ofrmPrint.Dispose()
                     ofrmPrint = Nothing
                 End If
             End If
@@ -86,6 +87,7 @@ Partial Public Class mFrmMT0205
                 If mdecRec_Cnt > 0 Then
                     gintPrintType = 2
                     ofrmPrint.ShowDialog()
+                    ofrmPrint.Dispose()
                     ofrmPrint = Nothing
                 End If
             End If
@@ -123,6 +125,7 @@ Partial Public Class mFrmMT0205
                     If intRtn = 0 Then
                         gintPrintType = 3
                         ofrmPrint.ShowDialog()
+                        ofrmPrint.Dispose()
                         ofrmPrint = Nothing
                     End If
 

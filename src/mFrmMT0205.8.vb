@@ -39,7 +39,7 @@ Partial Public Class mFrmMT0205
 			If gudt項目Data(C_商品).mintToTxtFlag = 1 Then
 				
 				' The name is looked up only when a single store is chosen; with a store range the
-				' label keeps whatever it last showed.
+				' label is cleared.
 				If txt3店舗From.Text = txt3店舗To.Text Then
 					Dim intTenpo As Integer
 					Dim lngCD As Long
@@ -69,6 +69,8 @@ Partial Public Class mFrmMT0205
 							End If
 						End If
 					End With
+				Else
+					lbl10商品NmFrom.Text = vbNullString
 				End If
 				
 			Else
@@ -158,6 +160,8 @@ Partial Public Class mFrmMT0205
 							End If
 						End If
 					End With
+				Else
+					lbl10商品NmTo.Text = vbNullString
 				End If
 				
 			Else
