@@ -572,9 +572,8 @@ Partial Public Class mFrmMT0205
 					' If the settings fetch fails, the date fields are left as they were and no
 					' message is shown.
 					If blnRtn = True Then
-						' Slashes are removed before conversion, so "2023/04" becomes 202304. Text
-						' that is not numeric after trimming makes CInt throw, and nothing in this
-						' handler catches it.
+						' Slashes are removed before conversion, so "2023/04" becomes 202304. Replace
+						' gives Nothing for empty text, which CInt reads as 0 (no year-month).
 						Dim StrHAT1 As Integer = CInt(Replace(txt24年月From.Text.Trim, "/", ""))
 						Dim StrEND1 As Integer
 						If gudt項目Data(C_年月).mintToTxtFlag = 1 Then
