@@ -20,7 +20,8 @@ Partial Public Class mFrmMT0205
             m_bln = gobjSystm.fncシステム_get()
             If m_bln Then
                 ' After the "/" is removed the text must be all digits, e.g. "2014/04" becomes
-                ' 201404. Replace gives Nothing for empty text, which CInt reads as 0 (no year-month).
+                ' 201404. Replace gives Nothing for empty text, which CInt reads as 0 (no
+                ' year-month).
                 intFrom = CInt(Replace(txt24年月From.Text.Trim, "/", ""))
                 intTo = CInt(Replace(txt24年月To.Text.Trim, "/", ""))
                 '取得した年月から日付を算出する
