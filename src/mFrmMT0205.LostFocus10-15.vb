@@ -1,9 +1,9 @@
 Option Strict Off
 Option Explicit On
 Imports NnsTextBox.NnsTextBox
-Imports cntHaedPanel.cntPanel
-Imports cntFkeyPanel.cntPanel
-Imports ActiveReports
+Imports cntHaedPanel.cntHeadPanel
+Imports cntFkeyPanel.cntFkeyPanel
+Imports DataDynamics.ActiveReports
 Partial Public Class mFrmMT0205
 	Inherits System.Windows.Forms.Form
 	

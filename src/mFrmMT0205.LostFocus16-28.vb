@@ -1,5 +1,5 @@
 Imports System.Data.OracleClient
-Imports ActiveReports
+Imports DataDynamics.ActiveReports
 Imports System.Data.SqlClient
 
 Partial Public Class mFrmMT0205

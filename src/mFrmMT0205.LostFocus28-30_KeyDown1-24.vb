@@ -4,7 +4,7 @@ Option Explicit On
 Imports NnsTextBox
 Imports MT0205.ModMT0205_Main
 Imports clsSYSTM
-Imports cls共通処理
+Imports cls共通
 
 Partial Public Class mFrmMT0205
 	Inherits System.Windows.Forms.Form

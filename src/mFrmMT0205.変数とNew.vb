@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Imports ActiveReports
+Imports DataDynamics.ActiveReports
 Imports System
 Imports System.Drawing
 Imports System.Windows.Forms

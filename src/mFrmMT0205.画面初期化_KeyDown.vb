@@ -4,7 +4,7 @@ Imports cntFkeyPanel86
 Imports cntHaedPanel
 Imports cntHaedPanel86
 Imports System.Exception
-Imports ActiveReports.Viewer
+Imports DataDynamics.ActiveReports.Viewer
 Imports clsBUMON
 Imports clsSIIRE
 Imports clsMAKER

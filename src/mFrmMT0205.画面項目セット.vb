@@ -1,16 +1,16 @@
 Imports System.Drawing.Printing
 
-Imports ShohinMasterBasic.clsCommDB
-Imports ShohinMasterBasic.clsBUMON
-Imports ShohinMasterBasic.clsTANTO
-Imports ShohinMasterBasic.clsSNAME '顧客名称マスタ
-Imports ShohinMasterBasic.cls共通処理
-Imports ShohinMasterBasic.clsMAKER '追加
-Imports ShohinMasterBasic.clsCLASS '追加
-Imports ShohinMasterBasic.clsTENPO
-Imports ShohinMasterBasic.clsSIIRE
-Imports ShohinMasterBasic.clsSYSTM
-Imports ShohinMasterBasic.clsKMF '2015.0208ADD
+Imports clsCommDB
+Imports clsBUMON
+Imports clsTANTO
+Imports clsSNAME '顧客名称マスタ
+Imports cls共通
+Imports clsMAKER '追加
+Imports clsCLASS '追加
+Imports clsTENPO
+Imports clsSIIRE
+Imports clsSYSTM
+Imports clsKMF '2015.0208ADD
 
 Partial Public Class mFrmMT0205
     Inherits System.Windows.Forms.Form
