@@ -291,9 +291,9 @@ Partial Class mFrmMT0205
         Me.lbl2時間.BackColor = System.Drawing.Color.Transparent
         Me.lbl2時間.Enabled = False
         Me.lbl2時間.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl2時間.Location = New System.Drawing.Point(C_顧客, 117)
+        Me.lbl2時間.Location = New System.Drawing.Point(12, 117)
         Me.lbl2時間.Name = "lbl2時間"
-        Me.lbl2時間.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl2時間.Size = New System.Drawing.Size(150, 22)
         Me.lbl2時間.TabIndex = 0
         Me.lbl2時間.Text = "時間:"
         Me.lbl2時間.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -304,9 +304,9 @@ Partial Class mFrmMT0205
         Me.lbl3店舗.BackColor = System.Drawing.Color.Transparent
         Me.lbl3店舗.Enabled = False
         Me.lbl3店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl3店舗.Location = New System.Drawing.Point(C_顧客, 139)
+        Me.lbl3店舗.Location = New System.Drawing.Point(12, 139)
         Me.lbl3店舗.Name = "lbl3店舗"
-        Me.lbl3店舗.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl3店舗.Size = New System.Drawing.Size(150, 22)
         Me.lbl3店舗.TabIndex = 0
         Me.lbl3店舗.Text = "店舗:"
         Me.lbl3店舗.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -317,9 +317,9 @@ Partial Class mFrmMT0205
         Me.lbl4大分類.BackColor = System.Drawing.Color.Transparent
         Me.lbl4大分類.Enabled = False
         Me.lbl4大分類.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl4大分類.Location = New System.Drawing.Point(C_顧客, 161)
+        Me.lbl4大分類.Location = New System.Drawing.Point(12, 161)
         Me.lbl4大分類.Name = "lbl4大分類"
-        Me.lbl4大分類.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl4大分類.Size = New System.Drawing.Size(150, 22)
         Me.lbl4大分類.TabIndex = 0
         Me.lbl4大分類.Text = "大分類:"
         Me.lbl4大分類.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -330,9 +330,9 @@ Partial Class mFrmMT0205
         Me.lbl5分類.BackColor = System.Drawing.Color.Transparent
         Me.lbl5分類.Enabled = False
         Me.lbl5分類.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl5分類.Location = New System.Drawing.Point(C_顧客, 183)
+        Me.lbl5分類.Location = New System.Drawing.Point(12, 183)
         Me.lbl5分類.Name = "lbl5分類"
-        Me.lbl5分類.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl5分類.Size = New System.Drawing.Size(150, 22)
         Me.lbl5分類.TabIndex = 0
         Me.lbl5分類.Text = "分類:"
         Me.lbl5分類.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -353,7 +353,7 @@ Partial Class mFrmMT0205
         Me.lblMemo1.ForeColor = System.Drawing.Color.Blue
         Me.lblMemo1.Location = New System.Drawing.Point(8, 592)
         Me.lblMemo1.Name = "lblMemo1"
-        Me.lblMemo1.Size = New System.Drawing.Size(996, C_年月)
+        Me.lblMemo1.Size = New System.Drawing.Size(996, 24)
         Me.lblMemo1.TabIndex = 0
         Me.lblMemo1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -496,9 +496,9 @@ Partial Class mFrmMT0205
         Me.lbl6部門.BackColor = System.Drawing.Color.Transparent
         Me.lbl6部門.Enabled = False
         Me.lbl6部門.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl6部門.Location = New System.Drawing.Point(C_顧客, 205)
+        Me.lbl6部門.Location = New System.Drawing.Point(12, 205)
         Me.lbl6部門.Name = "lbl6部門"
-        Me.lbl6部門.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl6部門.Size = New System.Drawing.Size(150, 22)
         Me.lbl6部門.TabIndex = 8
         Me.lbl6部門.Text = "部門:"
         Me.lbl6部門.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -569,9 +569,9 @@ Partial Class mFrmMT0205
         Me.lbl1日付.BackColor = System.Drawing.Color.Transparent
         Me.lbl1日付.Enabled = False
         Me.lbl1日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl1日付.Location = New System.Drawing.Point(C_顧客, 95)
+        Me.lbl1日付.Location = New System.Drawing.Point(12, 95)
         Me.lbl1日付.Name = "lbl1日付"
-        Me.lbl1日付.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl1日付.Size = New System.Drawing.Size(150, 22)
         Me.lbl1日付.TabIndex = 56
         Me.lbl1日付.Text = "日付:"
         Me.lbl1日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -582,9 +582,9 @@ Partial Class mFrmMT0205
         Me.lbl7仕入.BackColor = System.Drawing.Color.Transparent
         Me.lbl7仕入.Enabled = False
         Me.lbl7仕入.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl7仕入.Location = New System.Drawing.Point(C_顧客, 227)
+        Me.lbl7仕入.Location = New System.Drawing.Point(12, 227)
         Me.lbl7仕入.Name = "lbl7仕入"
-        Me.lbl7仕入.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl7仕入.Size = New System.Drawing.Size(150, 22)
         Me.lbl7仕入.TabIndex = 59
         Me.lbl7仕入.Text = "仕入:"
         Me.lbl7仕入.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -595,9 +595,9 @@ Partial Class mFrmMT0205
         Me.lbl8メーカー.BackColor = System.Drawing.Color.Transparent
         Me.lbl8メーカー.Enabled = False
         Me.lbl8メーカー.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl8メーカー.Location = New System.Drawing.Point(C_顧客, 249)
+        Me.lbl8メーカー.Location = New System.Drawing.Point(12, 249)
         Me.lbl8メーカー.Name = "lbl8メーカー"
-        Me.lbl8メーカー.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl8メーカー.Size = New System.Drawing.Size(150, 22)
         Me.lbl8メーカー.TabIndex = 60
         Me.lbl8メーカー.Text = "メーカー:"
         Me.lbl8メーカー.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -608,9 +608,9 @@ Partial Class mFrmMT0205
         Me.lbl9クラス.BackColor = System.Drawing.Color.Transparent
         Me.lbl9クラス.Enabled = False
         Me.lbl9クラス.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl9クラス.Location = New System.Drawing.Point(C_顧客, 271)
+        Me.lbl9クラス.Location = New System.Drawing.Point(12, 271)
         Me.lbl9クラス.Name = "lbl9クラス"
-        Me.lbl9クラス.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl9クラス.Size = New System.Drawing.Size(150, 22)
         Me.lbl9クラス.TabIndex = 61
         Me.lbl9クラス.Text = "クラス:"
         Me.lbl9クラス.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -621,9 +621,9 @@ Partial Class mFrmMT0205
         Me.lbl10商品.BackColor = System.Drawing.Color.Transparent
         Me.lbl10商品.Enabled = False
         Me.lbl10商品.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl10商品.Location = New System.Drawing.Point(C_顧客, 293)
+        Me.lbl10商品.Location = New System.Drawing.Point(12, 293)
         Me.lbl10商品.Name = "lbl10商品"
-        Me.lbl10商品.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl10商品.Size = New System.Drawing.Size(150, 22)
         Me.lbl10商品.TabIndex = 62
         Me.lbl10商品.Text = "商品:"
         Me.lbl10商品.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -636,7 +636,7 @@ Partial Class mFrmMT0205
         Me.lbl11担当.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl11担当.Location = New System.Drawing.Point(58, 570)
         Me.lbl11担当.Name = "lbl11担当"
-        Me.lbl11担当.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl11担当.Size = New System.Drawing.Size(150, 22)
         Me.lbl11担当.TabIndex = 63
         Me.lbl11担当.Text = "担当:"
         Me.lbl11担当.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -649,7 +649,7 @@ Partial Class mFrmMT0205
         Me.lbl12顧客.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl12顧客.Location = New System.Drawing.Point(58, 570)
         Me.lbl12顧客.Name = "lbl12顧客"
-        Me.lbl12顧客.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl12顧客.Size = New System.Drawing.Size(150, 22)
         Me.lbl12顧客.TabIndex = 64
         Me.lbl12顧客.Text = "顧客:"
         Me.lbl12顧客.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -662,7 +662,7 @@ Partial Class mFrmMT0205
         Me.lbl13客層.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl13客層.Location = New System.Drawing.Point(58, 570)
         Me.lbl13客層.Name = "lbl13客層"
-        Me.lbl13客層.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl13客層.Size = New System.Drawing.Size(150, 22)
         Me.lbl13客層.TabIndex = 65
         Me.lbl13客層.Text = "客層:"
         Me.lbl13客層.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -675,7 +675,7 @@ Partial Class mFrmMT0205
         Me.lbl14酒級.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl14酒級.Location = New System.Drawing.Point(58, 570)
         Me.lbl14酒級.Name = "lbl14酒級"
-        Me.lbl14酒級.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl14酒級.Size = New System.Drawing.Size(150, 22)
         Me.lbl14酒級.TabIndex = 66
         Me.lbl14酒級.Text = "酒級:"
         Me.lbl14酒級.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -688,7 +688,7 @@ Partial Class mFrmMT0205
         Me.lbl16棚番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl16棚番号.Location = New System.Drawing.Point(58, 570)
         Me.lbl16棚番号.Name = "lbl16棚番号"
-        Me.lbl16棚番号.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl16棚番号.Size = New System.Drawing.Size(150, 22)
         Me.lbl16棚番号.TabIndex = 68
         Me.lbl16棚番号.Text = "棚番号:"
         Me.lbl16棚番号.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -701,7 +701,7 @@ Partial Class mFrmMT0205
         Me.lbl17端末番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl17端末番号.Location = New System.Drawing.Point(58, 570)
         Me.lbl17端末番号.Name = "lbl17端末番号"
-        Me.lbl17端末番号.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl17端末番号.Size = New System.Drawing.Size(150, 22)
         Me.lbl17端末番号.TabIndex = 69
         Me.lbl17端末番号.Text = "端末番号:"
         Me.lbl17端末番号.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -13,7 +13,7 @@ Partial Class mFrmMT0205
         Me.lbl26入荷日付NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl26入荷日付NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lbl26入荷日付NmTo.Name = "lbl26入荷日付NmTo"
-        Me.lbl26入荷日付NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl26入荷日付NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl26入荷日付NmTo.TabIndex = 242
         Me.lbl26入荷日付NmTo.Text = "test1"
         Me.lbl26入荷日付NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -27,7 +27,7 @@ Partial Class mFrmMT0205
         Me.lbl27発注日付NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl27発注日付NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lbl27発注日付NmTo.Name = "lbl27発注日付NmTo"
-        Me.lbl27発注日付NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl27発注日付NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl27発注日付NmTo.TabIndex = 242
         Me.lbl27発注日付NmTo.Text = "test1"
         Me.lbl27発注日付NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -41,7 +41,7 @@ Partial Class mFrmMT0205
         Me.lbl28ダミー1NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl28ダミー1NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lbl28ダミー1NmTo.Name = "lbl28ダミー1NmTo"
-        Me.lbl28ダミー1NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl28ダミー1NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl28ダミー1NmTo.TabIndex = 242
         Me.lbl28ダミー1NmTo.Text = "test1"
         Me.lbl28ダミー1NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -55,7 +55,7 @@ Partial Class mFrmMT0205
         Me.lbl29ダミー2NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl29ダミー2NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lbl29ダミー2NmTo.Name = "lbl29ダミー2NmTo"
-        Me.lbl29ダミー2NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl29ダミー2NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl29ダミー2NmTo.TabIndex = 242
         Me.lbl29ダミー2NmTo.Text = "test1"
         Me.lbl29ダミー2NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -69,7 +69,7 @@ Partial Class mFrmMT0205
         Me.lbl30ダミー3NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl30ダミー3NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lbl30ダミー3NmTo.Name = "lbl30ダミー3NmTo"
-        Me.lbl30ダミー3NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl30ダミー3NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl30ダミー3NmTo.TabIndex = 242
         Me.lbl30ダミー3NmTo.Text = "test1"
         Me.lbl30ダミー3NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -82,7 +82,7 @@ Partial Class mFrmMT0205
         Me.lbl21特売Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl21特売Note.Location = New System.Drawing.Point(199, 573)
         Me.lbl21特売Note.Name = "lbl21特売Note"
-        Me.lbl21特売Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl21特売Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl21特売Note.TabIndex = 243
         Me.lbl21特売Note.Text = "note"
         Me.lbl21特売Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -95,7 +95,7 @@ Partial Class mFrmMT0205
         Me.lbl22委託Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl22委託Note.Location = New System.Drawing.Point(254, 574)
         Me.lbl22委託Note.Name = "lbl22委託Note"
-        Me.lbl22委託Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl22委託Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl22委託Note.TabIndex = 244
         Me.lbl22委託Note.Text = "note"
         Me.lbl22委託Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -108,7 +108,7 @@ Partial Class mFrmMT0205
         Me.lbl23移動先店舗Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl23移動先店舗Note.Location = New System.Drawing.Point(227, 572)
         Me.lbl23移動先店舗Note.Name = "lbl23移動先店舗Note"
-        Me.lbl23移動先店舗Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl23移動先店舗Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl23移動先店舗Note.TabIndex = 245
         Me.lbl23移動先店舗Note.Text = "note"
         Me.lbl23移動先店舗Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -121,7 +121,7 @@ Partial Class mFrmMT0205
         Me.lbl24年月Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl24年月Note.Location = New System.Drawing.Point(245, 572)
         Me.lbl24年月Note.Name = "lbl24年月Note"
-        Me.lbl24年月Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl24年月Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl24年月Note.TabIndex = 246
         Me.lbl24年月Note.Text = "note"
         Me.lbl24年月Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -134,7 +134,7 @@ Partial Class mFrmMT0205
         Me.lbl25伝票日付Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl25伝票日付Note.Location = New System.Drawing.Point(245, 577)
         Me.lbl25伝票日付Note.Name = "lbl25伝票日付Note"
-        Me.lbl25伝票日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl25伝票日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl25伝票日付Note.TabIndex = 247
         Me.lbl25伝票日付Note.Text = "note"
         Me.lbl25伝票日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -147,7 +147,7 @@ Partial Class mFrmMT0205
         Me.lbl26入荷日付Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl26入荷日付Note.Location = New System.Drawing.Point(245, 577)
         Me.lbl26入荷日付Note.Name = "lbl26入荷日付Note"
-        Me.lbl26入荷日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl26入荷日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl26入荷日付Note.TabIndex = 247
         Me.lbl26入荷日付Note.Text = "note"
         Me.lbl26入荷日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -160,7 +160,7 @@ Partial Class mFrmMT0205
         Me.lbl27発注日付Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl27発注日付Note.Location = New System.Drawing.Point(245, 577)
         Me.lbl27発注日付Note.Name = "lbl27発注日付Note"
-        Me.lbl27発注日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl27発注日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl27発注日付Note.TabIndex = 247
         Me.lbl27発注日付Note.Text = "note"
         Me.lbl27発注日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -173,7 +173,7 @@ Partial Class mFrmMT0205
         Me.lbl28ダミー1Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl28ダミー1Note.Location = New System.Drawing.Point(245, 577)
         Me.lbl28ダミー1Note.Name = "lbl28ダミー1Note"
-        Me.lbl28ダミー1Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl28ダミー1Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl28ダミー1Note.TabIndex = 247
         Me.lbl28ダミー1Note.Text = "note"
         Me.lbl28ダミー1Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -186,7 +186,7 @@ Partial Class mFrmMT0205
         Me.lbl29ダミー2Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl29ダミー2Note.Location = New System.Drawing.Point(245, 577)
         Me.lbl29ダミー2Note.Name = "lbl29ダミー2Note"
-        Me.lbl29ダミー2Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl29ダミー2Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl29ダミー2Note.TabIndex = 247
         Me.lbl29ダミー2Note.Text = "note"
         Me.lbl29ダミー2Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -199,7 +199,7 @@ Partial Class mFrmMT0205
         Me.lbl30ダミー3Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl30ダミー3Note.Location = New System.Drawing.Point(245, 577)
         Me.lbl30ダミー3Note.Name = "lbl30ダミー3Note"
-        Me.lbl30ダミー3Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl30ダミー3Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl30ダミー3Note.TabIndex = 247
         Me.lbl30ダミー3Note.Text = "note"
         Me.lbl30ダミー3Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -225,7 +225,7 @@ Partial Class mFrmMT0205
         '
         Me.rbn4_1.AutoSize = True
         Me.rbn4_1.Enabled = False
-        Me.rbn4_1.Location = New System.Drawing.Point(531, C_入荷日付)
+        Me.rbn4_1.Location = New System.Drawing.Point(531, 26)
         Me.rbn4_1.Name = "rbn4_1"
         Me.rbn4_1.Size = New System.Drawing.Size(92, 16)
         Me.rbn4_1.TabIndex = 204
@@ -238,7 +238,7 @@ Partial Class mFrmMT0205
         '
         Me.rbn3_1.AutoSize = True
         Me.rbn3_1.Enabled = False
-        Me.rbn3_1.Location = New System.Drawing.Point(365, C_入荷日付)
+        Me.rbn3_1.Location = New System.Drawing.Point(365, 26)
         Me.rbn3_1.Name = "rbn3_1"
         Me.rbn3_1.Size = New System.Drawing.Size(92, 16)
         Me.rbn3_1.TabIndex = 203
@@ -251,7 +251,7 @@ Partial Class mFrmMT0205
         '
         Me.rbn2_1.AutoSize = True
         Me.rbn2_1.Enabled = False
-        Me.rbn2_1.Location = New System.Drawing.Point(199, C_入荷日付)
+        Me.rbn2_1.Location = New System.Drawing.Point(199, 26)
         Me.rbn2_1.Name = "rbn2_1"
         Me.rbn2_1.Size = New System.Drawing.Size(92, 16)
         Me.rbn2_1.TabIndex = 202
@@ -264,7 +264,7 @@ Partial Class mFrmMT0205
         '
         Me.rbn1_1.AutoSize = True
         Me.rbn1_1.Enabled = False
-        Me.rbn1_1.Location = New System.Drawing.Point(C_発注_T, C_入荷日付)
+        Me.rbn1_1.Location = New System.Drawing.Point(33, 26)
         Me.rbn1_1.Name = "rbn1_1"
         Me.rbn1_1.Size = New System.Drawing.Size(92, 16)
         Me.rbn1_1.TabIndex = 201
@@ -292,7 +292,7 @@ Partial Class mFrmMT0205
         '
         Me.rbn4_2.AutoSize = True
         Me.rbn4_2.Enabled = False
-        Me.rbn4_2.Location = New System.Drawing.Point(531, C_入荷日付)
+        Me.rbn4_2.Location = New System.Drawing.Point(531, 26)
         Me.rbn4_2.Name = "rbn4_2"
         Me.rbn4_2.Size = New System.Drawing.Size(92, 16)
         Me.rbn4_2.TabIndex = 204
@@ -305,7 +305,7 @@ Partial Class mFrmMT0205
         '
         Me.rbn3_2.AutoSize = True
         Me.rbn3_2.Enabled = False
-        Me.rbn3_2.Location = New System.Drawing.Point(365, C_入荷日付)
+        Me.rbn3_2.Location = New System.Drawing.Point(365, 26)
         Me.rbn3_2.Name = "rbn3_2"
         Me.rbn3_2.Size = New System.Drawing.Size(92, 16)
         Me.rbn3_2.TabIndex = 203
@@ -318,7 +318,7 @@ Partial Class mFrmMT0205
         '
         Me.rbn2_2.AutoSize = True
         Me.rbn2_2.Enabled = False
-        Me.rbn2_2.Location = New System.Drawing.Point(199, C_入荷日付)
+        Me.rbn2_2.Location = New System.Drawing.Point(199, 26)
         Me.rbn2_2.Name = "rbn2_2"
         Me.rbn2_2.Size = New System.Drawing.Size(92, 16)
         Me.rbn2_2.TabIndex = 202
@@ -331,7 +331,7 @@ Partial Class mFrmMT0205
         '
         Me.rbn1_2.AutoSize = True
         Me.rbn1_2.Enabled = False
-        Me.rbn1_2.Location = New System.Drawing.Point(C_発注_T, C_入荷日付)
+        Me.rbn1_2.Location = New System.Drawing.Point(33, 26)
         Me.rbn1_2.Name = "rbn1_2"
         Me.rbn1_2.Size = New System.Drawing.Size(92, 16)
         Me.rbn1_2.TabIndex = 201
@@ -360,9 +360,9 @@ Partial Class mFrmMT0205
         '
         Me.cboE9.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboE9.FormattingEnabled = True
-        Me.cboE9.Location = New System.Drawing.Point(C_ダミー2, 326)
+        Me.cboE9.Location = New System.Drawing.Point(29, 326)
         Me.cboE9.Name = "cboE9"
-        Me.cboE9.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboE9.Size = New System.Drawing.Size(19, 28)
         Me.cboE9.TabIndex = 291
         Me.cboE9.Tag = "9"
         Me.cboE9.Visible = False
@@ -373,7 +373,7 @@ Partial Class mFrmMT0205
         Me.cboS9.FormattingEnabled = True
         Me.cboS9.Location = New System.Drawing.Point(9, 326)
         Me.cboS9.Name = "cboS9"
-        Me.cboS9.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboS9.Size = New System.Drawing.Size(19, 28)
         Me.cboS9.TabIndex = 290
         Me.cboS9.Tag = "9"
         Me.cboS9.Visible = False
@@ -382,9 +382,9 @@ Partial Class mFrmMT0205
         '
         Me.cboE10.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboE10.FormattingEnabled = True
-        Me.cboE10.Location = New System.Drawing.Point(C_ダミー2, 354)
+        Me.cboE10.Location = New System.Drawing.Point(29, 354)
         Me.cboE10.Name = "cboE10"
-        Me.cboE10.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboE10.Size = New System.Drawing.Size(19, 28)
         Me.cboE10.TabIndex = 289
         Me.cboE10.Tag = "10"
         Me.cboE10.Visible = False
@@ -395,7 +395,7 @@ Partial Class mFrmMT0205
         Me.cboS10.FormattingEnabled = True
         Me.cboS10.Location = New System.Drawing.Point(9, 354)
         Me.cboS10.Name = "cboS10"
-        Me.cboS10.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboS10.Size = New System.Drawing.Size(19, 28)
         Me.cboS10.TabIndex = 288
         Me.cboS10.Tag = "10"
         Me.cboS10.Visible = False
@@ -404,9 +404,9 @@ Partial Class mFrmMT0205
         '
         Me.cboE3.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboE3.FormattingEnabled = True
-        Me.cboE3.Location = New System.Drawing.Point(C_ダミー2, 122)
+        Me.cboE3.Location = New System.Drawing.Point(29, 122)
         Me.cboE3.Name = "cboE3"
-        Me.cboE3.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboE3.Size = New System.Drawing.Size(19, 28)
         Me.cboE3.TabIndex = 287
         Me.cboE3.Tag = "3"
         Me.cboE3.Visible = False
@@ -417,7 +417,7 @@ Partial Class mFrmMT0205
         Me.cboS3.FormattingEnabled = True
         Me.cboS3.Location = New System.Drawing.Point(8, 122)
         Me.cboS3.Name = "cboS3"
-        Me.cboS3.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboS3.Size = New System.Drawing.Size(19, 28)
         Me.cboS3.TabIndex = 286
         Me.cboS3.Tag = "3"
         Me.cboS3.Visible = False
@@ -426,9 +426,9 @@ Partial Class mFrmMT0205
         '
         Me.cboE4.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboE4.FormattingEnabled = True
-        Me.cboE4.Location = New System.Drawing.Point(C_ダミー2, 150)
+        Me.cboE4.Location = New System.Drawing.Point(29, 150)
         Me.cboE4.Name = "cboE4"
-        Me.cboE4.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboE4.Size = New System.Drawing.Size(19, 28)
         Me.cboE4.TabIndex = 285
         Me.cboE4.Tag = "4"
         Me.cboE4.Visible = False
@@ -439,7 +439,7 @@ Partial Class mFrmMT0205
         Me.cboS4.FormattingEnabled = True
         Me.cboS4.Location = New System.Drawing.Point(8, 150)
         Me.cboS4.Name = "cboS4"
-        Me.cboS4.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboS4.Size = New System.Drawing.Size(19, 28)
         Me.cboS4.TabIndex = 284
         Me.cboS4.Tag = "4"
         Me.cboS4.Visible = False
@@ -448,9 +448,9 @@ Partial Class mFrmMT0205
         '
         Me.cboE5.Font = New System.Drawing.Font("HGPｺﾞｼｯｸE", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboE5.FormattingEnabled = True
-        Me.cboE5.Location = New System.Drawing.Point(C_ダミー2, 178)
+        Me.cboE5.Location = New System.Drawing.Point(29, 178)
         Me.cboE5.Name = "cboE5"
-        Me.cboE5.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboE5.Size = New System.Drawing.Size(19, 28)
         Me.cboE5.TabIndex = 283
         Me.cboE5.Tag = "5"
         Me.cboE5.Visible = False
@@ -461,7 +461,7 @@ Partial Class mFrmMT0205
         Me.cboS5.FormattingEnabled = True
         Me.cboS5.Location = New System.Drawing.Point(8, 178)
         Me.cboS5.Name = "cboS5"
-        Me.cboS5.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboS5.Size = New System.Drawing.Size(19, 28)
         Me.cboS5.TabIndex = 282
         Me.cboS5.Tag = "5"
         Me.cboS5.Visible = False
@@ -470,9 +470,9 @@ Partial Class mFrmMT0205
         '
         Me.cboE6.Font = New System.Drawing.Font("HGPｺﾞｼｯｸE", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboE6.FormattingEnabled = True
-        Me.cboE6.Location = New System.Drawing.Point(C_ダミー2, 242)
+        Me.cboE6.Location = New System.Drawing.Point(29, 242)
         Me.cboE6.Name = "cboE6"
-        Me.cboE6.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboE6.Size = New System.Drawing.Size(19, 28)
         Me.cboE6.TabIndex = 281
         Me.cboE6.Tag = "6"
         Me.cboE6.Visible = False
@@ -483,7 +483,7 @@ Partial Class mFrmMT0205
         Me.cboS6.FormattingEnabled = True
         Me.cboS6.Location = New System.Drawing.Point(9, 242)
         Me.cboS6.Name = "cboS6"
-        Me.cboS6.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboS6.Size = New System.Drawing.Size(19, 28)
         Me.cboS6.TabIndex = 280
         Me.cboS6.Tag = "6"
         Me.cboS6.Visible = False
@@ -492,9 +492,9 @@ Partial Class mFrmMT0205
         '
         Me.cboE7.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboE7.FormattingEnabled = True
-        Me.cboE7.Location = New System.Drawing.Point(C_ダミー2, 270)
+        Me.cboE7.Location = New System.Drawing.Point(29, 270)
         Me.cboE7.Name = "cboE7"
-        Me.cboE7.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboE7.Size = New System.Drawing.Size(19, 28)
         Me.cboE7.TabIndex = 279
         Me.cboE7.Tag = "7"
         Me.cboE7.Visible = False
@@ -505,7 +505,7 @@ Partial Class mFrmMT0205
         Me.cboS7.FormattingEnabled = True
         Me.cboS7.Location = New System.Drawing.Point(9, 270)
         Me.cboS7.Name = "cboS7"
-        Me.cboS7.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboS7.Size = New System.Drawing.Size(19, 28)
         Me.cboS7.TabIndex = 278
         Me.cboS7.Tag = "7"
         Me.cboS7.Visible = False
@@ -514,9 +514,9 @@ Partial Class mFrmMT0205
         '
         Me.cboE8.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboE8.FormattingEnabled = True
-        Me.cboE8.Location = New System.Drawing.Point(C_ダミー2, 298)
+        Me.cboE8.Location = New System.Drawing.Point(29, 298)
         Me.cboE8.Name = "cboE8"
-        Me.cboE8.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboE8.Size = New System.Drawing.Size(19, 28)
         Me.cboE8.TabIndex = 277
         Me.cboE8.Tag = "8"
         Me.cboE8.Visible = False
@@ -527,7 +527,7 @@ Partial Class mFrmMT0205
         Me.cboS8.FormattingEnabled = True
         Me.cboS8.Location = New System.Drawing.Point(9, 298)
         Me.cboS8.Name = "cboS8"
-        Me.cboS8.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboS8.Size = New System.Drawing.Size(19, 28)
         Me.cboS8.TabIndex = 276
         Me.cboS8.Tag = "8"
         Me.cboS8.Visible = False
@@ -536,9 +536,9 @@ Partial Class mFrmMT0205
         '
         Me.cboE2.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboE2.FormattingEnabled = True
-        Me.cboE2.Location = New System.Drawing.Point(C_ダミー2, 94)
+        Me.cboE2.Location = New System.Drawing.Point(29, 94)
         Me.cboE2.Name = "cboE2"
-        Me.cboE2.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboE2.Size = New System.Drawing.Size(19, 28)
         Me.cboE2.TabIndex = 275
         Me.cboE2.Tag = "2"
         Me.cboE2.Visible = False
@@ -547,9 +547,9 @@ Partial Class mFrmMT0205
         '
         Me.cboE1.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboE1.FormattingEnabled = True
-        Me.cboE1.Location = New System.Drawing.Point(C_ダミー2, 66)
+        Me.cboE1.Location = New System.Drawing.Point(29, 66)
         Me.cboE1.Name = "cboE1"
-        Me.cboE1.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboE1.Size = New System.Drawing.Size(19, 28)
         Me.cboE1.TabIndex = 274
         Me.cboE1.Tag = "1"
         Me.cboE1.Visible = False
@@ -560,7 +560,7 @@ Partial Class mFrmMT0205
         Me.cboS2.FormattingEnabled = True
         Me.cboS2.Location = New System.Drawing.Point(8, 94)
         Me.cboS2.Name = "cboS2"
-        Me.cboS2.Size = New System.Drawing.Size(C_振替区分, 28)
+        Me.cboS2.Size = New System.Drawing.Size(19, 28)
         Me.cboS2.TabIndex = 273
         Me.cboS2.Tag = "2"
         Me.cboS2.Visible = False
@@ -573,7 +573,7 @@ Partial Class mFrmMT0205
         Me.cboS1.Location = New System.Drawing.Point(8, 66)
         Me.cboS1.Name = "cboS1"
         Me.cboS1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.cboS1.Size = New System.Drawing.Size(C_伝票番号, 28)
+        Me.cboS1.Size = New System.Drawing.Size(20, 28)
         Me.cboS1.TabIndex = 272
         Me.cboS1.Tag = "1"
         Me.cboS1.Visible = False

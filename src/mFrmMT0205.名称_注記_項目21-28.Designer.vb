@@ -12,7 +12,7 @@ Partial Public Class mFrmMT0205
         '
         Me.lbl1日付Note.Location = New System.Drawing.Point(168, 121)
         Me.lbl1日付Note.Name = "lbl1日付Note"
-        Me.lbl1日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl1日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl1日付Note.TabIndex = 168
         Me.lbl1日付Note.Text = "note"
         Me.lbl1日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -25,7 +25,7 @@ Partial Public Class mFrmMT0205
         Me.lbl2時間Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl2時間Note.Location = New System.Drawing.Point(168, 164)
         Me.lbl2時間Note.Name = "lbl2時間Note"
-        Me.lbl2時間Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl2時間Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl2時間Note.TabIndex = 169
         Me.lbl2時間Note.Text = "note"
         Me.lbl2時間Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -38,7 +38,7 @@ Partial Public Class mFrmMT0205
         Me.lbl3店舗Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl3店舗Note.Location = New System.Drawing.Point(168, 206)
         Me.lbl3店舗Note.Name = "lbl3店舗Note"
-        Me.lbl3店舗Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl3店舗Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl3店舗Note.TabIndex = 170
         Me.lbl3店舗Note.Text = "note"
         Me.lbl3店舗Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -51,7 +51,7 @@ Partial Public Class mFrmMT0205
         Me.lbl4大分類Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl4大分類Note.Location = New System.Drawing.Point(168, 250)
         Me.lbl4大分類Note.Name = "lbl4大分類Note"
-        Me.lbl4大分類Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl4大分類Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl4大分類Note.TabIndex = 171
         Me.lbl4大分類Note.Text = "note"
         Me.lbl4大分類Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -64,7 +64,7 @@ Partial Public Class mFrmMT0205
         Me.lbl5分類Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl5分類Note.Location = New System.Drawing.Point(168, 298)
         Me.lbl5分類Note.Name = "lbl5分類Note"
-        Me.lbl5分類Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl5分類Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl5分類Note.TabIndex = 172
         Me.lbl5分類Note.Text = "note"
         Me.lbl5分類Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -77,7 +77,7 @@ Partial Public Class mFrmMT0205
         Me.lbl6部門Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl6部門Note.Location = New System.Drawing.Point(168, 351)
         Me.lbl6部門Note.Name = "lbl6部門Note"
-        Me.lbl6部門Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl6部門Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl6部門Note.TabIndex = 173
         Me.lbl6部門Note.Text = "note"
         Me.lbl6部門Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -90,7 +90,7 @@ Partial Public Class mFrmMT0205
         Me.lbl7仕入Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl7仕入Note.Location = New System.Drawing.Point(168, 394)
         Me.lbl7仕入Note.Name = "lbl7仕入Note"
-        Me.lbl7仕入Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl7仕入Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl7仕入Note.TabIndex = 174
         Me.lbl7仕入Note.Text = "note"
         Me.lbl7仕入Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -103,7 +103,7 @@ Partial Public Class mFrmMT0205
         Me.lbl8メーカーNote.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl8メーカーNote.Location = New System.Drawing.Point(168, 445)
         Me.lbl8メーカーNote.Name = "lbl8メーカーNote"
-        Me.lbl8メーカーNote.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl8メーカーNote.Size = New System.Drawing.Size(730, 15)
         Me.lbl8メーカーNote.TabIndex = 175
         Me.lbl8メーカーNote.Text = "note"
         Me.lbl8メーカーNote.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -116,7 +116,7 @@ Partial Public Class mFrmMT0205
         Me.lbl9クラスNote.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl9クラスNote.Location = New System.Drawing.Point(168, 489)
         Me.lbl9クラスNote.Name = "lbl9クラスNote"
-        Me.lbl9クラスNote.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl9クラスNote.Size = New System.Drawing.Size(730, 15)
         Me.lbl9クラスNote.TabIndex = 176
         Me.lbl9クラスNote.Text = "note"
         Me.lbl9クラスNote.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -129,7 +129,7 @@ Partial Public Class mFrmMT0205
         Me.lbl10商品Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl10商品Note.Location = New System.Drawing.Point(168, 536)
         Me.lbl10商品Note.Name = "lbl10商品Note"
-        Me.lbl10商品Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl10商品Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl10商品Note.TabIndex = 177
         Me.lbl10商品Note.Text = "note"
         Me.lbl10商品Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -143,7 +143,7 @@ Partial Public Class mFrmMT0205
         Me.lbl20伝票番号NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl20伝票番号NmFrom.Location = New System.Drawing.Point(203, 576)
         Me.lbl20伝票番号NmFrom.Name = "lbl20伝票番号NmFrom"
-        Me.lbl20伝票番号NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl20伝票番号NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl20伝票番号NmFrom.TabIndex = 187
         Me.lbl20伝票番号NmFrom.Text = "test1"
         Me.lbl20伝票番号NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -157,7 +157,7 @@ Partial Public Class mFrmMT0205
         Me.lbl19振替区分NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl19振替区分NmFrom.Location = New System.Drawing.Point(203, 576)
         Me.lbl19振替区分NmFrom.Name = "lbl19振替区分NmFrom"
-        Me.lbl19振替区分NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl19振替区分NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl19振替区分NmFrom.TabIndex = 186
         Me.lbl19振替区分NmFrom.Text = "test1"
         Me.lbl19振替区分NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -171,7 +171,7 @@ Partial Public Class mFrmMT0205
         Me.lbl18区分NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl18区分NmFrom.Location = New System.Drawing.Point(203, 576)
         Me.lbl18区分NmFrom.Name = "lbl18区分NmFrom"
-        Me.lbl18区分NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl18区分NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl18区分NmFrom.TabIndex = 185
         Me.lbl18区分NmFrom.Text = "test1"
         Me.lbl18区分NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -185,7 +185,7 @@ Partial Public Class mFrmMT0205
         Me.lbl17端末番号NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl17端末番号NmFrom.Location = New System.Drawing.Point(203, 576)
         Me.lbl17端末番号NmFrom.Name = "lbl17端末番号NmFrom"
-        Me.lbl17端末番号NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl17端末番号NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl17端末番号NmFrom.TabIndex = 184
         Me.lbl17端末番号NmFrom.Text = "test1"
         Me.lbl17端末番号NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -199,7 +199,7 @@ Partial Public Class mFrmMT0205
         Me.lbl16棚番号NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl16棚番号NmFrom.Location = New System.Drawing.Point(203, 576)
         Me.lbl16棚番号NmFrom.Name = "lbl16棚番号NmFrom"
-        Me.lbl16棚番号NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl16棚番号NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl16棚番号NmFrom.TabIndex = 183
         Me.lbl16棚番号NmFrom.Text = "test1"
         Me.lbl16棚番号NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -213,7 +213,7 @@ Partial Public Class mFrmMT0205
         Me.lbl15レジ番号NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl15レジ番号NmFrom.Location = New System.Drawing.Point(203, 576)
         Me.lbl15レジ番号NmFrom.Name = "lbl15レジ番号NmFrom"
-        Me.lbl15レジ番号NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl15レジ番号NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl15レジ番号NmFrom.TabIndex = 182
         Me.lbl15レジ番号NmFrom.Text = "test1"
         Me.lbl15レジ番号NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -227,7 +227,7 @@ Partial Public Class mFrmMT0205
         Me.lbl14酒級NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl14酒級NmFrom.Location = New System.Drawing.Point(203, 576)
         Me.lbl14酒級NmFrom.Name = "lbl14酒級NmFrom"
-        Me.lbl14酒級NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl14酒級NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl14酒級NmFrom.TabIndex = 181
         Me.lbl14酒級NmFrom.Text = "test1"
         Me.lbl14酒級NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -241,7 +241,7 @@ Partial Public Class mFrmMT0205
         Me.lbl13客層NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl13客層NmFrom.Location = New System.Drawing.Point(203, 576)
         Me.lbl13客層NmFrom.Name = "lbl13客層NmFrom"
-        Me.lbl13客層NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl13客層NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl13客層NmFrom.TabIndex = 180
         Me.lbl13客層NmFrom.Text = "test1"
         Me.lbl13客層NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -255,7 +255,7 @@ Partial Public Class mFrmMT0205
         Me.lbl12顧客NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl12顧客NmFrom.Location = New System.Drawing.Point(203, 576)
         Me.lbl12顧客NmFrom.Name = "lbl12顧客NmFrom"
-        Me.lbl12顧客NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl12顧客NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl12顧客NmFrom.TabIndex = 179
         Me.lbl12顧客NmFrom.Text = "test1"
         Me.lbl12顧客NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -269,7 +269,7 @@ Partial Public Class mFrmMT0205
         Me.lbl11担当NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl11担当NmFrom.Location = New System.Drawing.Point(203, 576)
         Me.lbl11担当NmFrom.Name = "lbl11担当NmFrom"
-        Me.lbl11担当NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl11担当NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl11担当NmFrom.TabIndex = 178
         Me.lbl11担当NmFrom.Text = "test1"
         Me.lbl11担当NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -282,7 +282,7 @@ Partial Public Class mFrmMT0205
         Me.lbl20伝票番号NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl20伝票番号NmTo.Location = New System.Drawing.Point(738, 576)
         Me.lbl20伝票番号NmTo.Name = "lbl20伝票番号NmTo"
-        Me.lbl20伝票番号NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl20伝票番号NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl20伝票番号NmTo.TabIndex = 197
         Me.lbl20伝票番号NmTo.Text = "test1"
         Me.lbl20伝票番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -294,7 +294,7 @@ Partial Public Class mFrmMT0205
         Me.lbl19振替区分NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl19振替区分NmTo.Location = New System.Drawing.Point(738, 576)
         Me.lbl19振替区分NmTo.Name = "lbl19振替区分NmTo"
-        Me.lbl19振替区分NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl19振替区分NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl19振替区分NmTo.TabIndex = 196
         Me.lbl19振替区分NmTo.Text = "test1"
         Me.lbl19振替区分NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -306,7 +306,7 @@ Partial Public Class mFrmMT0205
         Me.lbl18区分NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl18区分NmTo.Location = New System.Drawing.Point(738, 576)
         Me.lbl18区分NmTo.Name = "lbl18区分NmTo"
-        Me.lbl18区分NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl18区分NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl18区分NmTo.TabIndex = 195
         Me.lbl18区分NmTo.Text = "test1"
         Me.lbl18区分NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -318,7 +318,7 @@ Partial Public Class mFrmMT0205
         Me.lbl17端末番号NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl17端末番号NmTo.Location = New System.Drawing.Point(738, 576)
         Me.lbl17端末番号NmTo.Name = "lbl17端末番号NmTo"
-        Me.lbl17端末番号NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl17端末番号NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl17端末番号NmTo.TabIndex = 194
         Me.lbl17端末番号NmTo.Text = "test1"
         Me.lbl17端末番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -330,7 +330,7 @@ Partial Public Class mFrmMT0205
         Me.lbl16棚番号NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl16棚番号NmTo.Location = New System.Drawing.Point(738, 576)
         Me.lbl16棚番号NmTo.Name = "lbl16棚番号NmTo"
-        Me.lbl16棚番号NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl16棚番号NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl16棚番号NmTo.TabIndex = 193
         Me.lbl16棚番号NmTo.Text = "test1"
         Me.lbl16棚番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -342,7 +342,7 @@ Partial Public Class mFrmMT0205
         Me.lbl15レジ番号NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl15レジ番号NmTo.Location = New System.Drawing.Point(738, 576)
         Me.lbl15レジ番号NmTo.Name = "lbl15レジ番号NmTo"
-        Me.lbl15レジ番号NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl15レジ番号NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl15レジ番号NmTo.TabIndex = 192
         Me.lbl15レジ番号NmTo.Text = "test1"
         Me.lbl15レジ番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -354,7 +354,7 @@ Partial Public Class mFrmMT0205
         Me.lbl14酒級NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl14酒級NmTo.Location = New System.Drawing.Point(738, 576)
         Me.lbl14酒級NmTo.Name = "lbl14酒級NmTo"
-        Me.lbl14酒級NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl14酒級NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl14酒級NmTo.TabIndex = 191
         Me.lbl14酒級NmTo.Text = "test1"
         Me.lbl14酒級NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -366,7 +366,7 @@ Partial Public Class mFrmMT0205
         Me.lbl13客層NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl13客層NmTo.Location = New System.Drawing.Point(738, 576)
         Me.lbl13客層NmTo.Name = "lbl13客層NmTo"
-        Me.lbl13客層NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl13客層NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl13客層NmTo.TabIndex = 190
         Me.lbl13客層NmTo.Text = "test1"
         Me.lbl13客層NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -378,7 +378,7 @@ Partial Public Class mFrmMT0205
         Me.lbl12顧客NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl12顧客NmTo.Location = New System.Drawing.Point(738, 576)
         Me.lbl12顧客NmTo.Name = "lbl12顧客NmTo"
-        Me.lbl12顧客NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl12顧客NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl12顧客NmTo.TabIndex = 189
         Me.lbl12顧客NmTo.Text = "test1"
         Me.lbl12顧客NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -390,7 +390,7 @@ Partial Public Class mFrmMT0205
         Me.lbl11担当NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl11担当NmTo.Location = New System.Drawing.Point(738, 576)
         Me.lbl11担当NmTo.Name = "lbl11担当NmTo"
-        Me.lbl11担当NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl11担当NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl11担当NmTo.TabIndex = 188
         Me.lbl11担当NmTo.Text = "test1"
         Me.lbl11担当NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -402,7 +402,7 @@ Partial Public Class mFrmMT0205
         Me.lbl11担当Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl11担当Note.Location = New System.Drawing.Point(413, 576)
         Me.lbl11担当Note.Name = "lbl11担当Note"
-        Me.lbl11担当Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl11担当Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl11担当Note.TabIndex = 198
         Me.lbl11担当Note.Text = "note"
         Me.lbl11担当Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -415,7 +415,7 @@ Partial Public Class mFrmMT0205
         Me.lbl12顧客Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl12顧客Note.Location = New System.Drawing.Point(413, 576)
         Me.lbl12顧客Note.Name = "lbl12顧客Note"
-        Me.lbl12顧客Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl12顧客Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl12顧客Note.TabIndex = 199
         Me.lbl12顧客Note.Text = "note"
         Me.lbl12顧客Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -428,7 +428,7 @@ Partial Public Class mFrmMT0205
         Me.lbl13客層Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl13客層Note.Location = New System.Drawing.Point(413, 576)
         Me.lbl13客層Note.Name = "lbl13客層Note"
-        Me.lbl13客層Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl13客層Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl13客層Note.TabIndex = 200
         Me.lbl13客層Note.Text = "note"
         Me.lbl13客層Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -441,7 +441,7 @@ Partial Public Class mFrmMT0205
         Me.lbl14酒級Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl14酒級Note.Location = New System.Drawing.Point(413, 576)
         Me.lbl14酒級Note.Name = "lbl14酒級Note"
-        Me.lbl14酒級Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl14酒級Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl14酒級Note.TabIndex = 201
         Me.lbl14酒級Note.Text = "note"
         Me.lbl14酒級Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -454,7 +454,7 @@ Partial Public Class mFrmMT0205
         Me.lbl15レジ番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl15レジ番号Note.Location = New System.Drawing.Point(413, 576)
         Me.lbl15レジ番号Note.Name = "lbl15レジ番号Note"
-        Me.lbl15レジ番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl15レジ番号Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl15レジ番号Note.TabIndex = 202
         Me.lbl15レジ番号Note.Text = "note"
         Me.lbl15レジ番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -467,7 +467,7 @@ Partial Public Class mFrmMT0205
         Me.lbl16棚番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl16棚番号Note.Location = New System.Drawing.Point(413, 576)
         Me.lbl16棚番号Note.Name = "lbl16棚番号Note"
-        Me.lbl16棚番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl16棚番号Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl16棚番号Note.TabIndex = 203
         Me.lbl16棚番号Note.Text = "note"
         Me.lbl16棚番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -480,7 +480,7 @@ Partial Public Class mFrmMT0205
         Me.lbl17端末番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl17端末番号Note.Location = New System.Drawing.Point(413, 576)
         Me.lbl17端末番号Note.Name = "lbl17端末番号Note"
-        Me.lbl17端末番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl17端末番号Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl17端末番号Note.TabIndex = 204
         Me.lbl17端末番号Note.Text = "note"
         Me.lbl17端末番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -493,7 +493,7 @@ Partial Public Class mFrmMT0205
         Me.lbl18区分Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl18区分Note.Location = New System.Drawing.Point(413, 576)
         Me.lbl18区分Note.Name = "lbl18区分Note"
-        Me.lbl18区分Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl18区分Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl18区分Note.TabIndex = 205
         Me.lbl18区分Note.Text = "note"
         Me.lbl18区分Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -506,7 +506,7 @@ Partial Public Class mFrmMT0205
         Me.lbl19振替区分Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl19振替区分Note.Location = New System.Drawing.Point(413, 576)
         Me.lbl19振替区分Note.Name = "lbl19振替区分Note"
-        Me.lbl19振替区分Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl19振替区分Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl19振替区分Note.TabIndex = 206
         Me.lbl19振替区分Note.Text = "note"
         Me.lbl19振替区分Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -519,7 +519,7 @@ Partial Public Class mFrmMT0205
         Me.lbl20伝票番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl20伝票番号Note.Location = New System.Drawing.Point(413, 576)
         Me.lbl20伝票番号Note.Name = "lbl20伝票番号Note"
-        Me.lbl20伝票番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl20伝票番号Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl20伝票番号Note.TabIndex = 207
         Me.lbl20伝票番号Note.Text = "note"
         Me.lbl20伝票番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -530,9 +530,9 @@ Partial Public Class mFrmMT0205
         Me.lbl21特売.BackColor = System.Drawing.Color.Transparent
         Me.lbl21特売.Enabled = False
         Me.lbl21特売.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl21特売.Location = New System.Drawing.Point(C_顧客, 572)
+        Me.lbl21特売.Location = New System.Drawing.Point(12, 572)
         Me.lbl21特売.Name = "lbl21特売"
-        Me.lbl21特売.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl21特売.Size = New System.Drawing.Size(150, 22)
         Me.lbl21特売.TabIndex = 208
         Me.lbl21特売.Text = "商品:"
         Me.lbl21特売.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -543,9 +543,9 @@ Partial Public Class mFrmMT0205
         Me.lbl22委託.BackColor = System.Drawing.Color.Transparent
         Me.lbl22委託.Enabled = False
         Me.lbl22委託.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl22委託.Location = New System.Drawing.Point(C_顧客, 572)
+        Me.lbl22委託.Location = New System.Drawing.Point(12, 572)
         Me.lbl22委託.Name = "lbl22委託"
-        Me.lbl22委託.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl22委託.Size = New System.Drawing.Size(150, 22)
         Me.lbl22委託.TabIndex = 209
         Me.lbl22委託.Text = "商品:"
         Me.lbl22委託.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -556,9 +556,9 @@ Partial Public Class mFrmMT0205
         Me.lbl23移動先店舗.BackColor = System.Drawing.Color.Transparent
         Me.lbl23移動先店舗.Enabled = False
         Me.lbl23移動先店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl23移動先店舗.Location = New System.Drawing.Point(C_発注日付, 572)
+        Me.lbl23移動先店舗.Location = New System.Drawing.Point(27, 572)
         Me.lbl23移動先店舗.Name = "lbl23移動先店舗"
-        Me.lbl23移動先店舗.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl23移動先店舗.Size = New System.Drawing.Size(150, 22)
         Me.lbl23移動先店舗.TabIndex = 210
         Me.lbl23移動先店舗.Text = "商品:"
         Me.lbl23移動先店舗.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -569,9 +569,9 @@ Partial Public Class mFrmMT0205
         Me.lbl24年月.BackColor = System.Drawing.Color.Transparent
         Me.lbl24年月.Enabled = False
         Me.lbl24年月.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl24年月.Location = New System.Drawing.Point(C_発注日付, 572)
+        Me.lbl24年月.Location = New System.Drawing.Point(27, 572)
         Me.lbl24年月.Name = "lbl24年月"
-        Me.lbl24年月.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl24年月.Size = New System.Drawing.Size(150, 22)
         Me.lbl24年月.TabIndex = 211
         Me.lbl24年月.Text = "商品:"
         Me.lbl24年月.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -582,9 +582,9 @@ Partial Public Class mFrmMT0205
         Me.lbl25伝票日付.BackColor = System.Drawing.Color.Transparent
         Me.lbl25伝票日付.Enabled = False
         Me.lbl25伝票日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl25伝票日付.Location = New System.Drawing.Point(C_発注日付, 572)
+        Me.lbl25伝票日付.Location = New System.Drawing.Point(27, 572)
         Me.lbl25伝票日付.Name = "lbl25伝票日付"
-        Me.lbl25伝票日付.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl25伝票日付.Size = New System.Drawing.Size(150, 22)
         Me.lbl25伝票日付.TabIndex = 212
         Me.lbl25伝票日付.Text = "商品:"
         Me.lbl25伝票日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -595,9 +595,9 @@ Partial Public Class mFrmMT0205
         Me.lbl26入荷日付.BackColor = System.Drawing.Color.Transparent
         Me.lbl26入荷日付.Enabled = False
         Me.lbl26入荷日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl26入荷日付.Location = New System.Drawing.Point(C_発注日付, 403)
+        Me.lbl26入荷日付.Location = New System.Drawing.Point(27, 403)
         Me.lbl26入荷日付.Name = "lbl26入荷日付"
-        Me.lbl26入荷日付.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl26入荷日付.Size = New System.Drawing.Size(150, 22)
         Me.lbl26入荷日付.TabIndex = 212
         Me.lbl26入荷日付.Text = "伝票日付:"
         Me.lbl26入荷日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -608,9 +608,9 @@ Partial Public Class mFrmMT0205
         Me.lbl27発注日付.BackColor = System.Drawing.Color.Transparent
         Me.lbl27発注日付.Enabled = False
         Me.lbl27発注日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl27発注日付.Location = New System.Drawing.Point(C_発注日付, 381)
+        Me.lbl27発注日付.Location = New System.Drawing.Point(27, 381)
         Me.lbl27発注日付.Name = "lbl27発注日付"
-        Me.lbl27発注日付.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl27発注日付.Size = New System.Drawing.Size(150, 22)
         Me.lbl27発注日付.TabIndex = 212
         Me.lbl27発注日付.Text = "入荷日付:"
         Me.lbl27発注日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -621,9 +621,9 @@ Partial Public Class mFrmMT0205
         Me.lbl28ダミー1.BackColor = System.Drawing.Color.Transparent
         Me.lbl28ダミー1.Enabled = False
         Me.lbl28ダミー1.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl28ダミー1.Location = New System.Drawing.Point(C_発注日付, 359)
+        Me.lbl28ダミー1.Location = New System.Drawing.Point(27, 359)
         Me.lbl28ダミー1.Name = "lbl28ダミー1"
-        Me.lbl28ダミー1.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl28ダミー1.Size = New System.Drawing.Size(150, 22)
         Me.lbl28ダミー1.TabIndex = 212
         Me.lbl28ダミー1.Text = "発注日付:"
         Me.lbl28ダミー1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -634,9 +634,9 @@ Partial Public Class mFrmMT0205
         Me.lbl29ダミー2.BackColor = System.Drawing.Color.Transparent
         Me.lbl29ダミー2.Enabled = False
         Me.lbl29ダミー2.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl29ダミー2.Location = New System.Drawing.Point(C_発注日付, 337)
+        Me.lbl29ダミー2.Location = New System.Drawing.Point(27, 337)
         Me.lbl29ダミー2.Name = "lbl29ダミー2"
-        Me.lbl29ダミー2.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl29ダミー2.Size = New System.Drawing.Size(150, 22)
         Me.lbl29ダミー2.TabIndex = 212
         Me.lbl29ダミー2.Text = "ダミー1:"
         Me.lbl29ダミー2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -647,9 +647,9 @@ Partial Public Class mFrmMT0205
         Me.lbl30ダミー3.BackColor = System.Drawing.Color.Transparent
         Me.lbl30ダミー3.Enabled = False
         Me.lbl30ダミー3.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl30ダミー3.Location = New System.Drawing.Point(C_発注日付, 315)
+        Me.lbl30ダミー3.Location = New System.Drawing.Point(27, 315)
         Me.lbl30ダミー3.Name = "lbl30ダミー3"
-        Me.lbl30ダミー3.Size = New System.Drawing.Size(150, C_委託)
+        Me.lbl30ダミー3.Size = New System.Drawing.Size(150, 22)
         Me.lbl30ダミー3.TabIndex = 212
         Me.lbl30ダミー3.Text = "ダミー2:"
         Me.lbl30ダミー3.TextAlign = System.Drawing.ContentAlignment.MiddleRight

@@ -257,7 +257,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl10商品から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl10商品から.Location = New System.Drawing.Point(436, 512)
         Me.lbl10商品から.Name = "lbl10商品から"
-        Me.lbl10商品から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl10商品から.Size = New System.Drawing.Size(73, 22)
         Me.lbl10商品から.TabIndex = 93
         Me.lbl10商品から.Text = "から"
         Me.lbl10商品から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -270,7 +270,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl9クラスから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl9クラスから.Location = New System.Drawing.Point(436, 465)
         Me.lbl9クラスから.Name = "lbl9クラスから"
-        Me.lbl9クラスから.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl9クラスから.Size = New System.Drawing.Size(73, 22)
         Me.lbl9クラスから.TabIndex = 92
         Me.lbl9クラスから.Text = "から"
         Me.lbl9クラスから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -283,7 +283,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl8メーカーから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl8メーカーから.Location = New System.Drawing.Point(436, 415)
         Me.lbl8メーカーから.Name = "lbl8メーカーから"
-        Me.lbl8メーカーから.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl8メーカーから.Size = New System.Drawing.Size(73, 22)
         Me.lbl8メーカーから.TabIndex = 91
         Me.lbl8メーカーから.Text = "から"
         Me.lbl8メーカーから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -296,7 +296,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl7仕入から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl7仕入から.Location = New System.Drawing.Point(436, 372)
         Me.lbl7仕入から.Name = "lbl7仕入から"
-        Me.lbl7仕入から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl7仕入から.Size = New System.Drawing.Size(73, 22)
         Me.lbl7仕入から.TabIndex = 90
         Me.lbl7仕入から.Text = "から"
         Me.lbl7仕入から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -309,7 +309,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl1日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl1日付から.Location = New System.Drawing.Point(436, 95)
         Me.lbl1日付から.Name = "lbl1日付から"
-        Me.lbl1日付から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl1日付から.Size = New System.Drawing.Size(73, 22)
         Me.lbl1日付から.TabIndex = 89
         Me.lbl1日付から.Text = "から"
         Me.lbl1日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -322,7 +322,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl6部門から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl6部門から.Location = New System.Drawing.Point(436, 327)
         Me.lbl6部門から.Name = "lbl6部門から"
-        Me.lbl6部門から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl6部門から.Size = New System.Drawing.Size(73, 22)
         Me.lbl6部門から.TabIndex = 88
         Me.lbl6部門から.Text = "から"
         Me.lbl6部門から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -335,7 +335,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl5分類から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl5分類から.Location = New System.Drawing.Point(436, 274)
         Me.lbl5分類から.Name = "lbl5分類から"
-        Me.lbl5分類から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl5分類から.Size = New System.Drawing.Size(73, 22)
         Me.lbl5分類から.TabIndex = 85
         Me.lbl5分類から.Text = "から"
         Me.lbl5分類から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -348,7 +348,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl4大分類から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl4大分類から.Location = New System.Drawing.Point(436, 229)
         Me.lbl4大分類から.Name = "lbl4大分類から"
-        Me.lbl4大分類から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl4大分類から.Size = New System.Drawing.Size(73, 22)
         Me.lbl4大分類から.TabIndex = 84
         Me.lbl4大分類から.Text = "から"
         Me.lbl4大分類から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -361,7 +361,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl3店舗から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl3店舗から.Location = New System.Drawing.Point(436, 182)
         Me.lbl3店舗から.Name = "lbl3店舗から"
-        Me.lbl3店舗から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl3店舗から.Size = New System.Drawing.Size(73, 22)
         Me.lbl3店舗から.TabIndex = 87
         Me.lbl3店舗から.Text = "から"
         Me.lbl3店舗から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -374,7 +374,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl2時間から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl2時間から.Location = New System.Drawing.Point(436, 141)
         Me.lbl2時間から.Name = "lbl2時間から"
-        Me.lbl2時間から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl2時間から.Size = New System.Drawing.Size(73, 22)
         Me.lbl2時間から.TabIndex = 86
         Me.lbl2時間から.Text = "から"
         Me.lbl2時間から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -387,7 +387,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl10商品迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl10商品迄.Location = New System.Drawing.Point(707, 512)
         Me.lbl10商品迄.Name = "lbl10商品迄"
-        Me.lbl10商品迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl10商品迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl10商品迄.TabIndex = 103
         Me.lbl10商品迄.Text = "迄"
         Me.lbl10商品迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -400,7 +400,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl9クラス迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl9クラス迄.Location = New System.Drawing.Point(707, 272)
         Me.lbl9クラス迄.Name = "lbl9クラス迄"
-        Me.lbl9クラス迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl9クラス迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl9クラス迄.TabIndex = 102
         Me.lbl9クラス迄.Text = "迄"
         Me.lbl9クラス迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -413,7 +413,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl8メーカー迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl8メーカー迄.Location = New System.Drawing.Point(707, 250)
         Me.lbl8メーカー迄.Name = "lbl8メーカー迄"
-        Me.lbl8メーカー迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl8メーカー迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl8メーカー迄.TabIndex = 101
         Me.lbl8メーカー迄.Text = "迄"
         Me.lbl8メーカー迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -426,7 +426,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl7仕入迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl7仕入迄.Location = New System.Drawing.Point(707, 228)
         Me.lbl7仕入迄.Name = "lbl7仕入迄"
-        Me.lbl7仕入迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl7仕入迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl7仕入迄.TabIndex = 100
         Me.lbl7仕入迄.Text = "迄"
         Me.lbl7仕入迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -439,7 +439,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl1日付迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl1日付迄.Location = New System.Drawing.Point(707, 96)
         Me.lbl1日付迄.Name = "lbl1日付迄"
-        Me.lbl1日付迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl1日付迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl1日付迄.TabIndex = 99
         Me.lbl1日付迄.Text = "迄"
         Me.lbl1日付迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -452,7 +452,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl6部門迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl6部門迄.Location = New System.Drawing.Point(707, 206)
         Me.lbl6部門迄.Name = "lbl6部門迄"
-        Me.lbl6部門迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl6部門迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl6部門迄.TabIndex = 98
         Me.lbl6部門迄.Text = "迄"
         Me.lbl6部門迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -465,7 +465,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl5分類迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl5分類迄.Location = New System.Drawing.Point(707, 184)
         Me.lbl5分類迄.Name = "lbl5分類迄"
-        Me.lbl5分類迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl5分類迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl5分類迄.TabIndex = 95
         Me.lbl5分類迄.Text = "迄"
         Me.lbl5分類迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -478,7 +478,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl4大分類迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl4大分類迄.Location = New System.Drawing.Point(707, 162)
         Me.lbl4大分類迄.Name = "lbl4大分類迄"
-        Me.lbl4大分類迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl4大分類迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl4大分類迄.TabIndex = 94
         Me.lbl4大分類迄.Text = "迄"
         Me.lbl4大分類迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -491,7 +491,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl3店舗迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl3店舗迄.Location = New System.Drawing.Point(707, 140)
         Me.lbl3店舗迄.Name = "lbl3店舗迄"
-        Me.lbl3店舗迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl3店舗迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl3店舗迄.TabIndex = 97
         Me.lbl3店舗迄.Text = "迄"
         Me.lbl3店舗迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -504,7 +504,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl2時間迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl2時間迄.Location = New System.Drawing.Point(707, 118)
         Me.lbl2時間迄.Name = "lbl2時間迄"
-        Me.lbl2時間迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl2時間迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl2時間迄.TabIndex = 96
         Me.lbl2時間迄.Text = "迄"
         Me.lbl2時間迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -517,7 +517,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl11担当迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl11担当迄.Location = New System.Drawing.Point(649, 570)
         Me.lbl11担当迄.Name = "lbl11担当迄"
-        Me.lbl11担当迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl11担当迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl11担当迄.TabIndex = 107
         Me.lbl11担当迄.Text = "迄"
         Me.lbl11担当迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -530,7 +530,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl11担当から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl11担当から.Location = New System.Drawing.Point(436, 570)
         Me.lbl11担当から.Name = "lbl11担当から"
-        Me.lbl11担当から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl11担当から.Size = New System.Drawing.Size(73, 22)
         Me.lbl11担当から.TabIndex = 106
         Me.lbl11担当から.Text = "から"
         Me.lbl11担当から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -601,7 +601,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl12顧客迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl12顧客迄.Location = New System.Drawing.Point(649, 570)
         Me.lbl12顧客迄.Name = "lbl12顧客迄"
-        Me.lbl12顧客迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl12顧客迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl12顧客迄.TabIndex = 111
         Me.lbl12顧客迄.Text = "迄"
         Me.lbl12顧客迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -614,7 +614,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl12顧客から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl12顧客から.Location = New System.Drawing.Point(436, 570)
         Me.lbl12顧客から.Name = "lbl12顧客から"
-        Me.lbl12顧客から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl12顧客から.Size = New System.Drawing.Size(73, 22)
         Me.lbl12顧客から.TabIndex = 110
         Me.lbl12顧客から.Text = "から"
         Me.lbl12顧客から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -685,7 +685,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl13客層迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl13客層迄.Location = New System.Drawing.Point(649, 570)
         Me.lbl13客層迄.Name = "lbl13客層迄"
-        Me.lbl13客層迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl13客層迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl13客層迄.TabIndex = 115
         Me.lbl13客層迄.Text = "迄"
         Me.lbl13客層迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -698,7 +698,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl13客層から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl13客層から.Location = New System.Drawing.Point(436, 570)
         Me.lbl13客層から.Name = "lbl13客層から"
-        Me.lbl13客層から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl13客層から.Size = New System.Drawing.Size(73, 22)
         Me.lbl13客層から.TabIndex = 114
         Me.lbl13客層から.Text = "から"
         Me.lbl13客層から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -769,7 +769,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl14酒級迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl14酒級迄.Location = New System.Drawing.Point(649, 570)
         Me.lbl14酒級迄.Name = "lbl14酒級迄"
-        Me.lbl14酒級迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl14酒級迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl14酒級迄.TabIndex = 119
         Me.lbl14酒級迄.Text = "迄"
         Me.lbl14酒級迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -782,7 +782,7 @@ Private Sub InitializeComponentPart2()
         Me.lbl14酒級から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl14酒級から.Location = New System.Drawing.Point(436, 570)
         Me.lbl14酒級から.Name = "lbl14酒級から"
-        Me.lbl14酒級から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl14酒級から.Size = New System.Drawing.Size(73, 22)
         Me.lbl14酒級から.TabIndex = 118
         Me.lbl14酒級から.Text = "から"
         Me.lbl14酒級から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

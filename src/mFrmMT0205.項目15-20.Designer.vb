@@ -15,7 +15,7 @@ Partial Class mFrmMT0205
         Me.lbl16棚番号迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl16棚番号迄.Location = New System.Drawing.Point(649, 570)
         Me.lbl16棚番号迄.Name = "lbl16棚番号迄"
-        Me.lbl16棚番号迄.Size = New System.Drawing.Size(Me.C_売上_T, Me.C_委託)
+        Me.lbl16棚番号迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl16棚番号迄.TabIndex = 123
         Me.lbl16棚番号迄.Text = "迄"
         Me.lbl16棚番号迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -28,7 +28,7 @@ Partial Class mFrmMT0205
         Me.lbl16棚番号から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl16棚番号から.Location = New System.Drawing.Point(436, 570)
         Me.lbl16棚番号から.Name = "lbl16棚番号から"
-        Me.lbl16棚番号から.Size = New System.Drawing.Size(73, Me.C_委託)
+        Me.lbl16棚番号から.Size = New System.Drawing.Size(73, 22)
         Me.lbl16棚番号から.TabIndex = 122
         Me.lbl16棚番号から.Text = "から"
         Me.lbl16棚番号から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -99,7 +99,7 @@ Partial Class mFrmMT0205
         Me.lbl17端末番号迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl17端末番号迄.Location = New System.Drawing.Point(649, 570)
         Me.lbl17端末番号迄.Name = "lbl17端末番号迄"
-        Me.lbl17端末番号迄.Size = New System.Drawing.Size(Me.C_売上_T, Me.C_委託)
+        Me.lbl17端末番号迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl17端末番号迄.TabIndex = 127
         Me.lbl17端末番号迄.Text = "迄"
         Me.lbl17端末番号迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -112,7 +112,7 @@ Partial Class mFrmMT0205
         Me.lbl17端末番号から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl17端末番号から.Location = New System.Drawing.Point(436, 570)
         Me.lbl17端末番号から.Name = "lbl17端末番号から"
-        Me.lbl17端末番号から.Size = New System.Drawing.Size(73, Me.C_委託)
+        Me.lbl17端末番号から.Size = New System.Drawing.Size(73, 22)
         Me.lbl17端末番号から.TabIndex = 126
         Me.lbl17端末番号から.Text = "から"
         Me.lbl17端末番号から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -183,7 +183,7 @@ Partial Class mFrmMT0205
         Me.lbl15レジ番号迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl15レジ番号迄.Location = New System.Drawing.Point(649, 570)
         Me.lbl15レジ番号迄.Name = "lbl15レジ番号迄"
-        Me.lbl15レジ番号迄.Size = New System.Drawing.Size(Me.C_売上_T, Me.C_委託)
+        Me.lbl15レジ番号迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl15レジ番号迄.TabIndex = 132
         Me.lbl15レジ番号迄.Text = "迄"
         Me.lbl15レジ番号迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -196,7 +196,7 @@ Partial Class mFrmMT0205
         Me.lbl15レジ番号から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl15レジ番号から.Location = New System.Drawing.Point(436, 570)
         Me.lbl15レジ番号から.Name = "lbl15レジ番号から"
-        Me.lbl15レジ番号から.Size = New System.Drawing.Size(73, Me.C_委託)
+        Me.lbl15レジ番号から.Size = New System.Drawing.Size(73, 22)
         Me.lbl15レジ番号から.TabIndex = 131
         Me.lbl15レジ番号から.Text = "から"
         Me.lbl15レジ番号から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -267,7 +267,7 @@ Partial Class mFrmMT0205
         Me.lbl15レジ番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl15レジ番号.Location = New System.Drawing.Point(58, 570)
         Me.lbl15レジ番号.Name = "lbl15レジ番号"
-        Me.lbl15レジ番号.Size = New System.Drawing.Size(150, Me.C_委託)
+        Me.lbl15レジ番号.Size = New System.Drawing.Size(150, 22)
         Me.lbl15レジ番号.TabIndex = 128
         Me.lbl15レジ番号.Text = "端末番号:"
         Me.lbl15レジ番号.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -280,7 +280,7 @@ Partial Class mFrmMT0205
         Me.lbl18区分迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl18区分迄.Location = New System.Drawing.Point(649, 570)
         Me.lbl18区分迄.Name = "lbl18区分迄"
-        Me.lbl18区分迄.Size = New System.Drawing.Size(Me.C_売上_T, Me.C_委託)
+        Me.lbl18区分迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl18区分迄.TabIndex = 137
         Me.lbl18区分迄.Text = "迄"
         Me.lbl18区分迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -293,8 +293,8 @@ Partial Class mFrmMT0205
         Me.lbl18区分から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl18区分から.Location = New System.Drawing.Point(436, 570)
         Me.lbl18区分から.Name = "lbl18区分から"
-        Me.lbl18区分から.Size = New System.Drawing.Size(73, Me.C_委託)
-        Me.lbl18区分から.TabIndex = Me.C_CalendarWidth
+        Me.lbl18区分から.Size = New System.Drawing.Size(73, 22)
+        Me.lbl18区分から.TabIndex = 136
         Me.lbl18区分から.Text = "から"
         Me.lbl18区分から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl18区分から.Visible = False
@@ -364,7 +364,7 @@ Partial Class mFrmMT0205
         Me.lbl18区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl18区分.Location = New System.Drawing.Point(58, 570)
         Me.lbl18区分.Name = "lbl18区分"
-        Me.lbl18区分.Size = New System.Drawing.Size(150, Me.C_委託)
+        Me.lbl18区分.Size = New System.Drawing.Size(150, 22)
         Me.lbl18区分.TabIndex = 133
         Me.lbl18区分.Text = "端末番号:"
         Me.lbl18区分.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -377,7 +377,7 @@ Partial Class mFrmMT0205
         Me.lbl19振替区分迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl19振替区分迄.Location = New System.Drawing.Point(649, 570)
         Me.lbl19振替区分迄.Name = "lbl19振替区分迄"
-        Me.lbl19振替区分迄.Size = New System.Drawing.Size(Me.C_売上_T, Me.C_委託)
+        Me.lbl19振替区分迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl19振替区分迄.TabIndex = 142
         Me.lbl19振替区分迄.Text = "迄"
         Me.lbl19振替区分迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -390,7 +390,7 @@ Partial Class mFrmMT0205
         Me.lbl19振替区分から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl19振替区分から.Location = New System.Drawing.Point(436, 570)
         Me.lbl19振替区分から.Name = "lbl19振替区分から"
-        Me.lbl19振替区分から.Size = New System.Drawing.Size(73, Me.C_委託)
+        Me.lbl19振替区分から.Size = New System.Drawing.Size(73, 22)
         Me.lbl19振替区分から.TabIndex = 141
         Me.lbl19振替区分から.Text = "から"
         Me.lbl19振替区分から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -461,7 +461,7 @@ Partial Class mFrmMT0205
         Me.lbl19振替区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl19振替区分.Location = New System.Drawing.Point(58, 570)
         Me.lbl19振替区分.Name = "lbl19振替区分"
-        Me.lbl19振替区分.Size = New System.Drawing.Size(150, Me.C_委託)
+        Me.lbl19振替区分.Size = New System.Drawing.Size(150, 22)
         Me.lbl19振替区分.TabIndex = 138
         Me.lbl19振替区分.Text = "端末番号:"
         Me.lbl19振替区分.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -474,7 +474,7 @@ Partial Class mFrmMT0205
         Me.lbl20伝票番号迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl20伝票番号迄.Location = New System.Drawing.Point(649, 570)
         Me.lbl20伝票番号迄.Name = "lbl20伝票番号迄"
-        Me.lbl20伝票番号迄.Size = New System.Drawing.Size(Me.C_売上_T, Me.C_委託)
+        Me.lbl20伝票番号迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl20伝票番号迄.TabIndex = 147
         Me.lbl20伝票番号迄.Text = "迄"
         Me.lbl20伝票番号迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -487,7 +487,7 @@ Partial Class mFrmMT0205
         Me.lbl20伝票番号から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl20伝票番号から.Location = New System.Drawing.Point(436, 570)
         Me.lbl20伝票番号から.Name = "lbl20伝票番号から"
-        Me.lbl20伝票番号から.Size = New System.Drawing.Size(73, Me.C_委託)
+        Me.lbl20伝票番号から.Size = New System.Drawing.Size(73, 22)
         Me.lbl20伝票番号から.TabIndex = 146
         Me.lbl20伝票番号から.Text = "から"
         Me.lbl20伝票番号から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -517,7 +517,7 @@ Partial Class mFrmMT0205
         Me.txt20伝票番号To.NnsSelAll = True
         Me.txt20伝票番号To.Nnsﾏｲﾅｽ = False
         Me.txt20伝票番号To.Size = New System.Drawing.Size(183, 28)
-        Me.txt20伝票番号To.TabIndex = Me.C_CalendarHeight
+        Me.txt20伝票番号To.TabIndex = 145
         Me.txt20伝票番号To.Tag = "40"
         Me.txt20伝票番号To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txt20伝票番号To.Visible = False
@@ -556,9 +556,9 @@ Partial Class mFrmMT0205
         Me.lbl20伝票番号.BackColor = System.Drawing.Color.Transparent
         Me.lbl20伝票番号.Enabled = False
         Me.lbl20伝票番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl20伝票番号.Location = New System.Drawing.Point(Me.C_顧客, 570)
+        Me.lbl20伝票番号.Location = New System.Drawing.Point(12, 570)
         Me.lbl20伝票番号.Name = "lbl20伝票番号"
-        Me.lbl20伝票番号.Size = New System.Drawing.Size(150, Me.C_委託)
+        Me.lbl20伝票番号.Size = New System.Drawing.Size(150, 22)
         Me.lbl20伝票番号.TabIndex = 143
         Me.lbl20伝票番号.Text = "端末番号:"
         Me.lbl20伝票番号.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -572,7 +572,7 @@ Partial Class mFrmMT0205
         Me.lbl1日付NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl1日付NmFrom.Location = New System.Drawing.Point(168, 121)
         Me.lbl1日付NmFrom.Name = "lbl1日付NmFrom"
-        Me.lbl1日付NmFrom.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl1日付NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl1日付NmFrom.TabIndex = 148
         Me.lbl1日付NmFrom.Text = "test1"
         Me.lbl1日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -586,7 +586,7 @@ Partial Class mFrmMT0205
         Me.lbl2時間NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl2時間NmFrom.Location = New System.Drawing.Point(168, 162)
         Me.lbl2時間NmFrom.Name = "lbl2時間NmFrom"
-        Me.lbl2時間NmFrom.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl2時間NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl2時間NmFrom.TabIndex = 149
         Me.lbl2時間NmFrom.Text = "test1"
         Me.lbl2時間NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -600,7 +600,7 @@ Partial Class mFrmMT0205
         Me.lbl3店舗NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl3店舗NmFrom.Location = New System.Drawing.Point(168, 209)
         Me.lbl3店舗NmFrom.Name = "lbl3店舗NmFrom"
-        Me.lbl3店舗NmFrom.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl3店舗NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl3店舗NmFrom.TabIndex = 150
         Me.lbl3店舗NmFrom.Text = "test1"
         Me.lbl3店舗NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -614,7 +614,7 @@ Partial Class mFrmMT0205
         Me.lbl4大分類NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl4大分類NmFrom.Location = New System.Drawing.Point(168, 253)
         Me.lbl4大分類NmFrom.Name = "lbl4大分類NmFrom"
-        Me.lbl4大分類NmFrom.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl4大分類NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl4大分類NmFrom.TabIndex = 151
         Me.lbl4大分類NmFrom.Text = "test1"
         Me.lbl4大分類NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -628,7 +628,7 @@ Partial Class mFrmMT0205
         Me.lbl5分類NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl5分類NmFrom.Location = New System.Drawing.Point(168, 298)
         Me.lbl5分類NmFrom.Name = "lbl5分類NmFrom"
-        Me.lbl5分類NmFrom.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl5分類NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl5分類NmFrom.TabIndex = 152
         Me.lbl5分類NmFrom.Text = "test1"
         Me.lbl5分類NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -642,7 +642,7 @@ Partial Class mFrmMT0205
         Me.lbl8メーカーNmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl8メーカーNmFrom.Location = New System.Drawing.Point(168, 440)
         Me.lbl8メーカーNmFrom.Name = "lbl8メーカーNmFrom"
-        Me.lbl8メーカーNmFrom.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl8メーカーNmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl8メーカーNmFrom.TabIndex = 155
         Me.lbl8メーカーNmFrom.Text = "test1"
         Me.lbl8メーカーNmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -656,7 +656,7 @@ Partial Class mFrmMT0205
         Me.lbl7仕入NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl7仕入NmFrom.Location = New System.Drawing.Point(168, 395)
         Me.lbl7仕入NmFrom.Name = "lbl7仕入NmFrom"
-        Me.lbl7仕入NmFrom.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl7仕入NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl7仕入NmFrom.TabIndex = 154
         Me.lbl7仕入NmFrom.Text = "test1"
         Me.lbl7仕入NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -670,7 +670,7 @@ Partial Class mFrmMT0205
         Me.lbl6部門NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl6部門NmFrom.Location = New System.Drawing.Point(168, 351)
         Me.lbl6部門NmFrom.Name = "lbl6部門NmFrom"
-        Me.lbl6部門NmFrom.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl6部門NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl6部門NmFrom.TabIndex = 153
         Me.lbl6部門NmFrom.Text = "test1"
         Me.lbl6部門NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -684,8 +684,8 @@ Partial Class mFrmMT0205
         Me.lbl9クラスNmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl9クラスNmFrom.Location = New System.Drawing.Point(168, 489)
         Me.lbl9クラスNmFrom.Name = "lbl9クラスNmFrom"
-        Me.lbl9クラスNmFrom.Size = New System.Drawing.Size(246, Me.C_レジ番号)
-        Me.lbl9クラスNmFrom.TabIndex = Me.C_Left_A
+        Me.lbl9クラスNmFrom.Size = New System.Drawing.Size(246, 15)
+        Me.lbl9クラスNmFrom.TabIndex = 156
         Me.lbl9クラスNmFrom.Text = "test1"
         Me.lbl9クラスNmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lbl9クラスNmFrom.Visible = False
@@ -698,7 +698,7 @@ Partial Class mFrmMT0205
         Me.lbl10商品NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl10商品NmFrom.Location = New System.Drawing.Point(168, 536)
         Me.lbl10商品NmFrom.Name = "lbl10商品NmFrom"
-        Me.lbl10商品NmFrom.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl10商品NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl10商品NmFrom.TabIndex = 157
         Me.lbl10商品NmFrom.Text = "test1"
         Me.lbl10商品NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -712,7 +712,7 @@ Partial Class mFrmMT0205
         Me.lbl10商品NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl10商品NmTo.Location = New System.Drawing.Point(524, 536)
         Me.lbl10商品NmTo.Name = "lbl10商品NmTo"
-        Me.lbl10商品NmTo.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl10商品NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl10商品NmTo.TabIndex = 167
         Me.lbl10商品NmTo.Text = "test1"
         Me.lbl10商品NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -726,7 +726,7 @@ Partial Class mFrmMT0205
         Me.lbl9クラスNmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl9クラスNmTo.Location = New System.Drawing.Point(524, 489)
         Me.lbl9クラスNmTo.Name = "lbl9クラスNmTo"
-        Me.lbl9クラスNmTo.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl9クラスNmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl9クラスNmTo.TabIndex = 166
         Me.lbl9クラスNmTo.Text = "test1"
         Me.lbl9クラスNmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -740,7 +740,7 @@ Partial Class mFrmMT0205
         Me.lbl8メーカーNmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl8メーカーNmTo.Location = New System.Drawing.Point(524, 440)
         Me.lbl8メーカーNmTo.Name = "lbl8メーカーNmTo"
-        Me.lbl8メーカーNmTo.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl8メーカーNmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl8メーカーNmTo.TabIndex = 165
         Me.lbl8メーカーNmTo.Text = "test1"
         Me.lbl8メーカーNmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -754,7 +754,7 @@ Partial Class mFrmMT0205
         Me.lbl7仕入NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl7仕入NmTo.Location = New System.Drawing.Point(524, 395)
         Me.lbl7仕入NmTo.Name = "lbl7仕入NmTo"
-        Me.lbl7仕入NmTo.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl7仕入NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl7仕入NmTo.TabIndex = 164
         Me.lbl7仕入NmTo.Text = "test1"
         Me.lbl7仕入NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -768,7 +768,7 @@ Partial Class mFrmMT0205
         Me.lbl6部門NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl6部門NmTo.Location = New System.Drawing.Point(524, 351)
         Me.lbl6部門NmTo.Name = "lbl6部門NmTo"
-        Me.lbl6部門NmTo.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl6部門NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl6部門NmTo.TabIndex = 163
         Me.lbl6部門NmTo.Text = "test1"
         Me.lbl6部門NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -782,7 +782,7 @@ Partial Class mFrmMT0205
         Me.lbl5分類NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl5分類NmTo.Location = New System.Drawing.Point(524, 298)
         Me.lbl5分類NmTo.Name = "lbl5分類NmTo"
-        Me.lbl5分類NmTo.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl5分類NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl5分類NmTo.TabIndex = 162
         Me.lbl5分類NmTo.Text = "test1"
         Me.lbl5分類NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -796,7 +796,7 @@ Partial Class mFrmMT0205
         Me.lbl4大分類NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl4大分類NmTo.Location = New System.Drawing.Point(524, 253)
         Me.lbl4大分類NmTo.Name = "lbl4大分類NmTo"
-        Me.lbl4大分類NmTo.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl4大分類NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl4大分類NmTo.TabIndex = 161
         Me.lbl4大分類NmTo.Text = "test1"
         Me.lbl4大分類NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -810,7 +810,7 @@ Partial Class mFrmMT0205
         Me.lbl3店舗NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl3店舗NmTo.Location = New System.Drawing.Point(524, 209)
         Me.lbl3店舗NmTo.Name = "lbl3店舗NmTo"
-        Me.lbl3店舗NmTo.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl3店舗NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl3店舗NmTo.TabIndex = 160
         Me.lbl3店舗NmTo.Text = "test1"
         Me.lbl3店舗NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -824,7 +824,7 @@ Partial Class mFrmMT0205
         Me.lbl2時間NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl2時間NmTo.Location = New System.Drawing.Point(452, 161)
         Me.lbl2時間NmTo.Name = "lbl2時間NmTo"
-        Me.lbl2時間NmTo.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl2時間NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl2時間NmTo.TabIndex = 159
         Me.lbl2時間NmTo.Text = "test1"
         Me.lbl2時間NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -838,7 +838,7 @@ Partial Class mFrmMT0205
         Me.lbl1日付NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl1日付NmTo.Location = New System.Drawing.Point(455, 117)
         Me.lbl1日付NmTo.Name = "lbl1日付NmTo"
-        Me.lbl1日付NmTo.Size = New System.Drawing.Size(246, Me.C_レジ番号)
+        Me.lbl1日付NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl1日付NmTo.TabIndex = 158
         Me.lbl1日付NmTo.Text = "test1"
         Me.lbl1日付NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

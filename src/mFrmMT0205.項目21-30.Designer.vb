@@ -86,7 +86,7 @@ Partial Public Class mFrmMT0205
         Me.lbl21特売から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl21特売から.Location = New System.Drawing.Point(394, 570)
         Me.lbl21特売から.Name = "lbl21特売から"
-        Me.lbl21特売から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl21特売から.Size = New System.Drawing.Size(73, 22)
         Me.lbl21特売から.TabIndex = 218
         Me.lbl21特売から.Text = "から"
         Me.lbl21特売から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -99,7 +99,7 @@ Partial Public Class mFrmMT0205
         Me.lbl24年月から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl24年月から.Location = New System.Drawing.Point(394, 572)
         Me.lbl24年月から.Name = "lbl24年月から"
-        Me.lbl24年月から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl24年月から.Size = New System.Drawing.Size(73, 22)
         Me.lbl24年月から.TabIndex = 219
         Me.lbl24年月から.Text = "から"
         Me.lbl24年月から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -112,7 +112,7 @@ Partial Public Class mFrmMT0205
         Me.lbl22委託から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl22委託から.Location = New System.Drawing.Point(394, 569)
         Me.lbl22委託から.Name = "lbl22委託から"
-        Me.lbl22委託から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl22委託から.Size = New System.Drawing.Size(73, 22)
         Me.lbl22委託から.TabIndex = 220
         Me.lbl22委託から.Text = "から"
         Me.lbl22委託から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -125,7 +125,7 @@ Partial Public Class mFrmMT0205
         Me.lbl23移動先店舗から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl23移動先店舗から.Location = New System.Drawing.Point(394, 569)
         Me.lbl23移動先店舗から.Name = "lbl23移動先店舗から"
-        Me.lbl23移動先店舗から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl23移動先店舗から.Size = New System.Drawing.Size(73, 22)
         Me.lbl23移動先店舗から.TabIndex = 221
         Me.lbl23移動先店舗から.Text = "から"
         Me.lbl23移動先店舗から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -138,7 +138,7 @@ Partial Public Class mFrmMT0205
         Me.lbl25伝票日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl25伝票日付から.Location = New System.Drawing.Point(394, 572)
         Me.lbl25伝票日付から.Name = "lbl25伝票日付から"
-        Me.lbl25伝票日付から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl25伝票日付から.Size = New System.Drawing.Size(73, 22)
         Me.lbl25伝票日付から.TabIndex = 222
         Me.lbl25伝票日付から.Text = "から"
         Me.lbl25伝票日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -151,7 +151,7 @@ Partial Public Class mFrmMT0205
         Me.lbl26入荷日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl26入荷日付から.Location = New System.Drawing.Point(394, 572)
         Me.lbl26入荷日付から.Name = "lbl26入荷日付から"
-        Me.lbl26入荷日付から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl26入荷日付から.Size = New System.Drawing.Size(73, 22)
         Me.lbl26入荷日付から.TabIndex = 222
         Me.lbl26入荷日付から.Text = "から"
         Me.lbl26入荷日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -164,7 +164,7 @@ Partial Public Class mFrmMT0205
         Me.lbl27発注日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl27発注日付から.Location = New System.Drawing.Point(394, 572)
         Me.lbl27発注日付から.Name = "lbl27発注日付から"
-        Me.lbl27発注日付から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl27発注日付から.Size = New System.Drawing.Size(73, 22)
         Me.lbl27発注日付から.TabIndex = 222
         Me.lbl27発注日付から.Text = "から"
         Me.lbl27発注日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -177,7 +177,7 @@ Partial Public Class mFrmMT0205
         Me.lbl28ダミー1から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl28ダミー1から.Location = New System.Drawing.Point(394, 572)
         Me.lbl28ダミー1から.Name = "lbl28ダミー1から"
-        Me.lbl28ダミー1から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl28ダミー1から.Size = New System.Drawing.Size(73, 22)
         Me.lbl28ダミー1から.TabIndex = 222
         Me.lbl28ダミー1から.Text = "から"
         Me.lbl28ダミー1から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -190,7 +190,7 @@ Partial Public Class mFrmMT0205
         Me.lbl29ダミー2から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl29ダミー2から.Location = New System.Drawing.Point(394, 572)
         Me.lbl29ダミー2から.Name = "lbl29ダミー2から"
-        Me.lbl29ダミー2から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl29ダミー2から.Size = New System.Drawing.Size(73, 22)
         Me.lbl29ダミー2から.TabIndex = 222
         Me.lbl29ダミー2から.Text = "から"
         Me.lbl29ダミー2から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -203,7 +203,7 @@ Partial Public Class mFrmMT0205
         Me.lbl30ダミー3から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl30ダミー3から.Location = New System.Drawing.Point(394, 572)
         Me.lbl30ダミー3から.Name = "lbl30ダミー3から"
-        Me.lbl30ダミー3から.Size = New System.Drawing.Size(73, C_委託)
+        Me.lbl30ダミー3から.Size = New System.Drawing.Size(73, 22)
         Me.lbl30ダミー3から.TabIndex = 222
         Me.lbl30ダミー3から.Text = "から"
         Me.lbl30ダミー3から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -506,7 +506,7 @@ Partial Public Class mFrmMT0205
         Me.lbl21特売迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl21特売迄.Location = New System.Drawing.Point(723, 565)
         Me.lbl21特売迄.Name = "lbl21特売迄"
-        Me.lbl21特売迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl21特売迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl21特売迄.TabIndex = 228
         Me.lbl21特売迄.Text = "迄"
         Me.lbl21特売迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -519,7 +519,7 @@ Partial Public Class mFrmMT0205
         Me.lbl22委託迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl22委託迄.Location = New System.Drawing.Point(723, 567)
         Me.lbl22委託迄.Name = "lbl22委託迄"
-        Me.lbl22委託迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl22委託迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl22委託迄.TabIndex = 229
         Me.lbl22委託迄.Text = "迄"
         Me.lbl22委託迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -532,7 +532,7 @@ Partial Public Class mFrmMT0205
         Me.lbl23移動先店舗迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl23移動先店舗迄.Location = New System.Drawing.Point(723, 569)
         Me.lbl23移動先店舗迄.Name = "lbl23移動先店舗迄"
-        Me.lbl23移動先店舗迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl23移動先店舗迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl23移動先店舗迄.TabIndex = 230
         Me.lbl23移動先店舗迄.Text = "迄"
         Me.lbl23移動先店舗迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -545,7 +545,7 @@ Partial Public Class mFrmMT0205
         Me.lbl24年月迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl24年月迄.Location = New System.Drawing.Point(723, 570)
         Me.lbl24年月迄.Name = "lbl24年月迄"
-        Me.lbl24年月迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl24年月迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl24年月迄.TabIndex = 231
         Me.lbl24年月迄.Text = "迄"
         Me.lbl24年月迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -558,7 +558,7 @@ Partial Public Class mFrmMT0205
         Me.lbl25伝票日付迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl25伝票日付迄.Location = New System.Drawing.Point(723, 570)
         Me.lbl25伝票日付迄.Name = "lbl25伝票日付迄"
-        Me.lbl25伝票日付迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl25伝票日付迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl25伝票日付迄.TabIndex = 232
         Me.lbl25伝票日付迄.Text = "迄"
         Me.lbl25伝票日付迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -571,7 +571,7 @@ Partial Public Class mFrmMT0205
         Me.lbl26入荷日付迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl26入荷日付迄.Location = New System.Drawing.Point(723, 570)
         Me.lbl26入荷日付迄.Name = "lbl26入荷日付迄"
-        Me.lbl26入荷日付迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl26入荷日付迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl26入荷日付迄.TabIndex = 232
         Me.lbl26入荷日付迄.Text = "迄"
         Me.lbl26入荷日付迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -584,7 +584,7 @@ Partial Public Class mFrmMT0205
         Me.lbl27発注日付迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl27発注日付迄.Location = New System.Drawing.Point(723, 570)
         Me.lbl27発注日付迄.Name = "lbl27発注日付迄"
-        Me.lbl27発注日付迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl27発注日付迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl27発注日付迄.TabIndex = 232
         Me.lbl27発注日付迄.Text = "迄"
         Me.lbl27発注日付迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -597,7 +597,7 @@ Partial Public Class mFrmMT0205
         Me.lbl28ダミー1迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl28ダミー1迄.Location = New System.Drawing.Point(723, 570)
         Me.lbl28ダミー1迄.Name = "lbl28ダミー1迄"
-        Me.lbl28ダミー1迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl28ダミー1迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl28ダミー1迄.TabIndex = 232
         Me.lbl28ダミー1迄.Text = "迄"
         Me.lbl28ダミー1迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -610,7 +610,7 @@ Partial Public Class mFrmMT0205
         Me.lbl29ダミー2迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl29ダミー2迄.Location = New System.Drawing.Point(723, 570)
         Me.lbl29ダミー2迄.Name = "lbl29ダミー2迄"
-        Me.lbl29ダミー2迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl29ダミー2迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl29ダミー2迄.TabIndex = 232
         Me.lbl29ダミー2迄.Text = "迄"
         Me.lbl29ダミー2迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -623,7 +623,7 @@ Partial Public Class mFrmMT0205
         Me.lbl30ダミー3迄.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl30ダミー3迄.Location = New System.Drawing.Point(723, 570)
         Me.lbl30ダミー3迄.Name = "lbl30ダミー3迄"
-        Me.lbl30ダミー3迄.Size = New System.Drawing.Size(C_売上_T, C_委託)
+        Me.lbl30ダミー3迄.Size = New System.Drawing.Size(34, 22)
         Me.lbl30ダミー3迄.TabIndex = 232
         Me.lbl30ダミー3迄.Text = "迄"
         Me.lbl30ダミー3迄.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -637,7 +637,7 @@ Partial Public Class mFrmMT0205
         Me.lbl21特売NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl21特売NmFrom.Location = New System.Drawing.Point(130, 578)
         Me.lbl21特売NmFrom.Name = "lbl21特売NmFrom"
-        Me.lbl21特売NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl21特売NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl21特売NmFrom.TabIndex = 233
         Me.lbl21特売NmFrom.Text = "test1"
         Me.lbl21特売NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -651,7 +651,7 @@ Partial Public Class mFrmMT0205
         Me.lbl22委託NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl22委託NmFrom.Location = New System.Drawing.Point(153, 575)
         Me.lbl22委託NmFrom.Name = "lbl22委託NmFrom"
-        Me.lbl22委託NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl22委託NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl22委託NmFrom.TabIndex = 234
         Me.lbl22委託NmFrom.Text = "test1"
         Me.lbl22委託NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -665,7 +665,7 @@ Partial Public Class mFrmMT0205
         Me.lbl23移動先店舗NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl23移動先店舗NmFrom.Location = New System.Drawing.Point(161, 578)
         Me.lbl23移動先店舗NmFrom.Name = "lbl23移動先店舗NmFrom"
-        Me.lbl23移動先店舗NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl23移動先店舗NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl23移動先店舗NmFrom.TabIndex = 235
         Me.lbl23移動先店舗NmFrom.Text = "test1"
         Me.lbl23移動先店舗NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -679,7 +679,7 @@ Partial Public Class mFrmMT0205
         Me.lbl24年月NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl24年月NmFrom.Location = New System.Drawing.Point(142, 574)
         Me.lbl24年月NmFrom.Name = "lbl24年月NmFrom"
-        Me.lbl24年月NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl24年月NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl24年月NmFrom.TabIndex = 236
         Me.lbl24年月NmFrom.Text = "test1"
         Me.lbl24年月NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -693,7 +693,7 @@ Partial Public Class mFrmMT0205
         Me.lbl25伝票日付NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl25伝票日付NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lbl25伝票日付NmFrom.Name = "lbl25伝票日付NmFrom"
-        Me.lbl25伝票日付NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl25伝票日付NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl25伝票日付NmFrom.TabIndex = 237
         Me.lbl25伝票日付NmFrom.Text = "test1"
         Me.lbl25伝票日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -707,7 +707,7 @@ Partial Public Class mFrmMT0205
         Me.lbl26入荷日付NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl26入荷日付NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lbl26入荷日付NmFrom.Name = "lbl26入荷日付NmFrom"
-        Me.lbl26入荷日付NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl26入荷日付NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl26入荷日付NmFrom.TabIndex = 237
         Me.lbl26入荷日付NmFrom.Text = "test1"
         Me.lbl26入荷日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -721,7 +721,7 @@ Partial Public Class mFrmMT0205
         Me.lbl27発注日付NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl27発注日付NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lbl27発注日付NmFrom.Name = "lbl27発注日付NmFrom"
-        Me.lbl27発注日付NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl27発注日付NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl27発注日付NmFrom.TabIndex = 237
         Me.lbl27発注日付NmFrom.Text = "test1"
         Me.lbl27発注日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -735,7 +735,7 @@ Partial Public Class mFrmMT0205
         Me.lbl28ダミー1NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl28ダミー1NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lbl28ダミー1NmFrom.Name = "lbl28ダミー1NmFrom"
-        Me.lbl28ダミー1NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl28ダミー1NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl28ダミー1NmFrom.TabIndex = 237
         Me.lbl28ダミー1NmFrom.Text = "test1"
         Me.lbl28ダミー1NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -749,7 +749,7 @@ Partial Public Class mFrmMT0205
         Me.lbl29ダミー2NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl29ダミー2NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lbl29ダミー2NmFrom.Name = "lbl29ダミー2NmFrom"
-        Me.lbl29ダミー2NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl29ダミー2NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl29ダミー2NmFrom.TabIndex = 237
         Me.lbl29ダミー2NmFrom.Text = "test1"
         Me.lbl29ダミー2NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -763,7 +763,7 @@ Partial Public Class mFrmMT0205
         Me.lbl30ダミー3NmFrom.ForeColor = System.Drawing.Color.Blue
         Me.lbl30ダミー3NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lbl30ダミー3NmFrom.Name = "lbl30ダミー3NmFrom"
-        Me.lbl30ダミー3NmFrom.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl30ダミー3NmFrom.Size = New System.Drawing.Size(246, 15)
         Me.lbl30ダミー3NmFrom.TabIndex = 237
         Me.lbl30ダミー3NmFrom.Text = "test1"
         Me.lbl30ダミー3NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -777,7 +777,7 @@ Partial Public Class mFrmMT0205
         Me.lbl21特売NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl21特売NmTo.Location = New System.Drawing.Point(559, 568)
         Me.lbl21特売NmTo.Name = "lbl21特売NmTo"
-        Me.lbl21特売NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl21特売NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl21特売NmTo.TabIndex = 238
         Me.lbl21特売NmTo.Text = "test1"
         Me.lbl21特売NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -791,7 +791,7 @@ Partial Public Class mFrmMT0205
         Me.lbl22委託NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl22委託NmTo.Location = New System.Drawing.Point(577, 578)
         Me.lbl22委託NmTo.Name = "lbl22委託NmTo"
-        Me.lbl22委託NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl22委託NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl22委託NmTo.TabIndex = 239
         Me.lbl22委託NmTo.Text = "test1"
         Me.lbl22委託NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -805,7 +805,7 @@ Partial Public Class mFrmMT0205
         Me.lbl23移動先店舗NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl23移動先店舗NmTo.Location = New System.Drawing.Point(559, 568)
         Me.lbl23移動先店舗NmTo.Name = "lbl23移動先店舗NmTo"
-        Me.lbl23移動先店舗NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl23移動先店舗NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl23移動先店舗NmTo.TabIndex = 240
         Me.lbl23移動先店舗NmTo.Text = "test1"
         Me.lbl23移動先店舗NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -819,7 +819,7 @@ Partial Public Class mFrmMT0205
         Me.lbl24年月NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl24年月NmTo.Location = New System.Drawing.Point(524, 569)
         Me.lbl24年月NmTo.Name = "lbl24年月NmTo"
-        Me.lbl24年月NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl24年月NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl24年月NmTo.TabIndex = 241
         Me.lbl24年月NmTo.Text = "test1"
         Me.lbl24年月NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -833,7 +833,7 @@ Partial Public Class mFrmMT0205
         Me.lbl25伝票日付NmTo.ForeColor = System.Drawing.Color.Blue
         Me.lbl25伝票日付NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lbl25伝票日付NmTo.Name = "lbl25伝票日付NmTo"
-        Me.lbl25伝票日付NmTo.Size = New System.Drawing.Size(246, C_レジ番号)
+        Me.lbl25伝票日付NmTo.Size = New System.Drawing.Size(246, 15)
         Me.lbl25伝票日付NmTo.TabIndex = 242
         Me.lbl25伝票日付NmTo.Text = "test1"
         Me.lbl25伝票日付NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
