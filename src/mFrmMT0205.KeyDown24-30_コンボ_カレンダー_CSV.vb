@@ -39,7 +39,7 @@ Partial Public Class mFrmMT0205
                     txt1日付To.Text = Format(g日付管理.mintEnd年日付, "0000/00/00")
                 Else
                     With gobjCommDB
-                        If .FncGET_MSG(C_レジ番号, C_レジ番号) = True Then
+                        If .FncGET_MSG(15, 15) = True Then
                             MsgBox(.mstrMsg_1, , "注意")
                         End If
                     End With
@@ -351,9 +351,9 @@ Partial Public Class mFrmMT0205
                 'tableのdatarowを読む
                 datRow = gdtbTale.Rows(udt_cboE(intcboNo).SelectedIndex)
                 'テキストボックスを書き換える
-                CType(cntTextBox(intIndex + C_ダミー3), TextBox).Text = CStr(datRow.Item("CD"))
+                CType(cntTextBox(intIndex + 30), TextBox).Text = CStr(datRow.Item("CD"))
                 'ラベルを書き換える
-                cntlbl(intIndex + C_ダミー3).Text = datRow.Item("NM").ToString
+                cntlbl(intIndex + 30).Text = datRow.Item("NM").ToString
             End If
         End If
     End Sub
@@ -435,8 +435,8 @@ Partial Public Class mFrmMT0205
             With mclMCalenderTo
                 .Visible = False
                 .Enabled = False
-                If intIndex + C_ダミー3 > 60 Then
-                    intIndex = intIndex - C_ダミー3
+                If intIndex + 30 > 60 Then
+                    intIndex = intIndex - 30
                 End If
                 '選択した日付をテキストボックスに入れる
                 CType(cntTextBox(mintkey), TextBox).Text = .SelectionEnd
@@ -470,7 +470,7 @@ Partial Public Class mFrmMT0205
             ' An end item with no stored Y position takes its start item's Y and keeps it, so both
             ' calendars line up on the same row.
             If gudt項目Data(intIndex).mintPosY = 0 Then
-                gudt項目Data(intIndex).mintPosY = gudt項目Data(intIndex - C_ダミー3).mintPosY
+                gudt項目Data(intIndex).mintPosY = gudt項目Data(intIndex - 30).mintPosY
             End If
             With mclMCalenderTo
                 .Visible = True
@@ -542,7 +542,7 @@ Partial Public Class mFrmMT0205
         Dim m_strPathName As String     'file名返還用
 
         With gobjCommDB
-            If .FncGET_MSG(C_入荷日付, C_入荷日付) = True Then
+            If .FncGET_MSG(26, 26) = True Then
                 CntFP.mcntFPstrMsg = .mstrMsg_1
             End If
         End With
@@ -575,7 +575,7 @@ Partial Public Class mFrmMT0205
                     If fncCSV_Write_Item() = True Then
                         '終了MSG表示
                         With gobjCommDB
-                            If .FncGET_MSG(C_発注日付, C_発注日付) = True Then
+                            If .FncGET_MSG(27, 27) = True Then
                                 CntFP.mcntFPstrMsg = .mstrMsg_1
                             End If
                         End With
@@ -586,7 +586,7 @@ Partial Public Class mFrmMT0205
                 End If
             Case 1  'キャンセル
                 With gobjCommDB
-                    If .FncGET_MSG(C_特売, C_特売) = True Then
+                    If .FncGET_MSG(21, 21) = True Then
                         CntFP.mcntFPstrMsg = .mstrMsg_1
                     End If
                     Call CntFP.cntsubFP_Disp(5)
@@ -594,7 +594,7 @@ Partial Public Class mFrmMT0205
 
             Case 2  '上書不可
                 With gobjCommDB
-                    If .FncGET_MSG(C_委託, C_委託) = True Then
+                    If .FncGET_MSG(22, 22) = True Then
                         CntFP.mcntFPstrMsg = .mstrMsg_1
                     End If
                     Call CntFP.cntsubFP_Disp(5)
@@ -602,7 +602,7 @@ Partial Public Class mFrmMT0205
 
             Case Else  'エラー
                 With gobjCommDB
-                    If .FncGET_MSG(C_伝票番号, C_伝票番号) = True Then
+                    If .FncGET_MSG(20, 20) = True Then
                         CntFP.mcntFPstrMsg = .mstrMsg_1
                     End If
                     Call CntFP.cntsubFP_Disp(5)
@@ -630,7 +630,7 @@ Partial Public Class mFrmMT0205
         Else
             With gobjCommDB
                 '見出し・項目書き込みに失敗しました
-                If .FncGET_MSG(C_伝票番号, C_伝票番号) = True Then
+                If .FncGET_MSG(20, 20) = True Then
                     MsgBox(.mstrMsg_1)
                 End If
             End With
@@ -662,7 +662,7 @@ Partial Public Class mFrmMT0205
         Else
             With gobjCommDB
                 '見出し・項目書き込みに失敗しました
-                If .FncGET_MSG(C_伝票番号, C_伝票番号) = True Then
+                If .FncGET_MSG(20, 20) = True Then
                     MsgBox(.mstrMsg_1)
                 End If
             End With
@@ -784,7 +784,7 @@ Partial Public Class mFrmMT0205
             Else
                 With gobjCommDB
                     '見出し・項目書き込みに失敗しました
-                    If .FncGET_MSG(C_伝票番号, C_伝票番号) = True Then
+                    If .FncGET_MSG(20, 20) = True Then
                         MsgBox(.mstrMsg_1)
                     End If
                 End With

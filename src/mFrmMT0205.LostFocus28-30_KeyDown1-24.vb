@@ -603,7 +603,7 @@ Partial Public Class mFrmMT0205
 							' previous values. The caution box appears only if its message text
 							' can be fetched.
 							With gobjCommDB
-								If .FncGET_MSG(C_レジ番号, C_レジ番号) = True Then MsgBox(.mstrMsg_1, MsgBoxStyle.OkOnly, "注意")
+								If .FncGET_MSG(15, 15) = True Then MsgBox(.mstrMsg_1, MsgBoxStyle.OkOnly, "注意")
 							End With
 						End If
 					End If

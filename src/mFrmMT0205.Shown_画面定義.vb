@@ -48,13 +48,13 @@ Partial Public Class mFrmMT0205
         cntTextBox(C_ダミー3) = Txt30ダミー3From
         cntTextBox(31) = Txt1日付To
         cntTextBox(32) = Txt2時間To
-        cntTextBox(C_発注_T) = Txt3店舗To
-        cntTextBox(C_売上_T) = Txt4大分類To
+        cntTextBox(33) = Txt3店舗To
+        cntTextBox(34) = Txt4大分類To
         cntTextBox(35) = Txt5分類To
-        cntTextBox(C_仕入_T) = Txt6部門To
+        cntTextBox(36) = Txt6部門To
         cntTextBox(37) = Txt7仕入To
-        cntTextBox(C_移動_T) = txt8メーカーTo
-        cntTextBox(C_棚卸_T) = Txt9クラスTo
+        cntTextBox(38) = txt8メーカーTo
+        cntTextBox(39) = Txt9クラスTo
         cntTextBox(40) = Txt10商品To
         cntTextBox(41) = Txt11担当To
         cntTextBox(42) = Txt12顧客To
@@ -158,7 +158,7 @@ Partial Public Class mFrmMT0205
 
         ' The enable flags are saved here only after every flag is set, so that subFkey_Function
         ' can restore exactly this state.
-        For j = 1 To C_年月
+        For j = 1 To 24
             Fkey(j) = CntFP.mcntFPintF_FUNC(j)
         Next
 
@@ -196,7 +196,7 @@ Partial Public Class mFrmMT0205
     ''' </summary>
     Private Sub subFkey_Function()
         Dim j As Integer
-        For j = 1 To C_年月
+        For j = 1 To 24
             CntFP.mcntFPintF_FUNC(j) = Fkey(j)
         Next
         CntFP.cntsubFP_Disp(1)
@@ -270,7 +270,7 @@ Partial Public Class mFrmMT0205
     Private Sub subXml_to_項目Data()
 
         '初期化
-        gudt項目Data(0).mintHome = C_酒級
+        gudt項目Data(0).mintHome = 14
 
         '項目配列用にスキーマ変換
         Dim strArray() As String
@@ -390,7 +390,7 @@ Partial Public Class mFrmMT0205
         intI = 1 'ヘッダー項目の時は常に"1"
 
 
-        ' Reads elements 1 through the C_ダミー3 position, so the header line must hold that many
+        ' Reads elements 1 through 30, so the header line must hold that many
         ' fields after its leading one.
         gudt帳票ヘッダー項目Data(intI).mstrHeaderNm1 = strData(1)
         gudt帳票ヘッダー項目Data(intI).mstrHeaderNm2 = strData(2)
@@ -401,34 +401,34 @@ Partial Public Class mFrmMT0205
         gudt帳票ヘッダー項目Data(intI).mstrHeaderNm7 = strData(7)
         gudt帳票ヘッダー項目Data(intI).mstrHeaderNm8 = strData(8)
         gudt帳票ヘッダー項目Data(intI).mstrHeaderNm9 = strData(9)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm10 = strData(C_商品)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm11 = strData(C_担当)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm12 = strData(C_顧客)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm10 = strData(10)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm11 = strData(11)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm12 = strData(12)
         gudt帳票ヘッダー項目Data(intI).mstrHeaderNm13 = strData(13)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm14 = strData(C_酒級)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm15 = strData(C_レジ番号)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm14 = strData(14)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm15 = strData(15)
         gudt帳票ヘッダー項目Data(intI).mstrHeaderNm16 = strData(16)
         gudt帳票ヘッダー項目Data(intI).mstrHeaderNm17 = strData(17)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm18 = strData(C_区分)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm19 = strData(C_振替区分)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm20 = strData(C_伝票番号)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm21 = strData(C_特売)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm22 = strData(C_委託)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm23 = strData(C_移動先店舗)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm24 = strData(C_年月)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm25 = strData(C_伝票日付)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm26 = strData(C_入荷日付)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm27 = strData(C_発注日付)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm18 = strData(18)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm19 = strData(19)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm20 = strData(20)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm21 = strData(21)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm22 = strData(22)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm23 = strData(23)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm24 = strData(24)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm25 = strData(25)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm26 = strData(26)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm27 = strData(27)
         gudt帳票ヘッダー項目Data(intI).mstrHeaderNm28 = strData(28)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm29 = strData(C_ダミー2)
-        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm30 = strData(C_ダミー3)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm29 = strData(29)
+        gudt帳票ヘッダー項目Data(intI).mstrHeaderNm30 = strData(30)
 
     End Sub
 
     Private Sub subラジオボタン定義変換処理(ByVal strData() As String, ByVal intI As Integer)
 
 
-        ' Fields 1 onward are read up to the C_区分 position. Under Option Strict Off, each string
+        ' Fields 1 to 18 are read. Under Option Strict Off, each string
         ' is converted implicitly to its member's type. Text that will not convert throws to the
         ' Catch in subXml_画面定義_Read.
         gudtラジオボタン項目Data(intI).mintFlag = strData(1)
@@ -440,15 +440,15 @@ Partial Public Class mFrmMT0205
         gudtラジオボタン項目Data(intI).mstrSumNm2 = strData(7)
         gudtラジオボタン項目Data(intI).mstrRbnNm2 = strData(8)
         gudtラジオボタン項目Data(intI).mintRbnFlag3 = strData(9)
-        gudtラジオボタン項目Data(intI).mstrSumNm3 = strData(C_商品)
-        gudtラジオボタン項目Data(intI).mstrRbnNm3 = strData(C_担当)
-        gudtラジオボタン項目Data(intI).mintRbnFlag4 = strData(C_顧客)
+        gudtラジオボタン項目Data(intI).mstrSumNm3 = strData(10)
+        gudtラジオボタン項目Data(intI).mstrRbnNm3 = strData(11)
+        gudtラジオボタン項目Data(intI).mintRbnFlag4 = strData(12)
         gudtラジオボタン項目Data(intI).mstrSumNm4 = strData(13)
-        gudtラジオボタン項目Data(intI).mstrRbnNm4 = strData(C_酒級)
-        gudtラジオボタン項目Data(intI).mintLocationX = strData(C_レジ番号)
+        gudtラジオボタン項目Data(intI).mstrRbnNm4 = strData(14)
+        gudtラジオボタン項目Data(intI).mintLocationX = strData(15)
         gudtラジオボタン項目Data(intI).mintLocationY = strData(16)
         gudtラジオボタン項目Data(intI).mintSizeWidth = strData(17)
-        gudtラジオボタン項目Data(intI).mintSizeHeight = strData(C_区分)
+        gudtラジオボタン項目Data(intI).mintSizeHeight = strData(18)
 
     End Sub
 
@@ -465,15 +465,15 @@ Partial Public Class mFrmMT0205
         gudt項目Data(intI).mintTabStop = strData(7)
         gudt項目Data(intI).mintHome = strData(8)
         gudt項目Data(intI).mintOrder = strData(9)
-        gudt項目Data(intI).mintNoteFlag = strData(C_商品)
-        gudt項目Data(intI).mstrNoteContents = strData(C_担当)
-        gudt項目Data(intI).mintToTxtFlag = strData(C_顧客)
+        gudt項目Data(intI).mintNoteFlag = strData(10)
+        gudt項目Data(intI).mstrNoteContents = strData(11)
+        gudt項目Data(intI).mintToTxtFlag = strData(12)
         gudt項目Data(intI).mlngInitFrom = strData(13)
-        gudt項目Data(intI).mlngInitTo = strData(C_酒級)
-        gudt項目Data(intI).mintNnsMaxByte = strData(C_レジ番号)
+        gudt項目Data(intI).mlngInitTo = strData(14)
+        gudt項目Data(intI).mintNnsMaxByte = strData(15)
         gudt項目Data(intI).mintCopyFlag = strData(16)
         gudt項目Data(intI).mstrMemo1 = strData(17)
-        gudt項目Data(intI).mstrMemo2 = strData(C_区分)
+        gudt項目Data(intI).mstrMemo2 = strData(18)
 
     End Sub
 

@@ -66,7 +66,7 @@ Partial Public Class mFrmMT0205
                 ' example, textbox left 100, combo left 250 and width 20 give left 100 and width
                 ' (250-100)+20 = 170, so the right edge stays at 270.
                 .SetBounds(cntTextBox(intIndex).Left, .Top, (intSaveLeft - cntTextBox(intIndex).Left) + .Size.Width, .Height)
-                .MaxDropDownItems = C_商品
+                .MaxDropDownItems = 10
 
                 ' fncGetTable assigns gdtbTale only for list items. For calendar items it leaves
                 ' gdtbTale as it was.
@@ -81,9 +81,9 @@ Partial Public Class mFrmMT0205
             With udt_cboE(intcboNo)
                 intSaveLeft = .Left
                 intSaveSize = .Width
-                ' The To-side textbox of an item sits C_ダミー3 slots after its From-side textbox.
-                .SetBounds(cntTextBox(intIndex + C_ダミー3).Left, .Top, (intSaveLeft - cntTextBox(intIndex + C_ダミー3).Left) + .Size.Width, .Height)
-                .MaxDropDownItems = C_商品
+                ' The To-side textbox of an item sits 30 slots after its From-side textbox.
+                .SetBounds(cntTextBox(intIndex + 30).Left, .Top, (intSaveLeft - cntTextBox(intIndex + 30).Left) + .Size.Width, .Height)
+                .MaxDropDownItems = 10
 
                 If fncGetTable(intIndex, gdtbTale) = intCalender Then
                     Call subCalender_show(intMode_E, intcboNo, intIndex)
@@ -214,7 +214,7 @@ Partial Public Class mFrmMT0205
     End Function
 
     Private Sub subコンボボタン(ByVal intFlag_Count As Integer)
-        Dim intcCbo As Integer = C_区分
+        Dim intcCbo As Integer = 18
         Dim intIndex As Integer
         Dim i As Integer
 
@@ -358,9 +358,8 @@ Partial Public Class mFrmMT0205
         udt_cboS(7) = cboS7
         udt_cboS(8) = cboS8
         udt_cboS(9) = cboS9
-        ' The loop below covers slots 1 to C_商品, so every slot up to that constant must be filled
-        ' here.
-        udt_cboS(C_商品) = cboS10
+        ' The loop below covers slots 1 to 10, so every slot up to 10 must be filled here.
+        udt_cboS(10) = cboS10
 
 
         udt_cboE(1) = cboE1
@@ -372,10 +371,10 @@ Partial Public Class mFrmMT0205
         udt_cboE(7) = cboE7
         udt_cboE(8) = cboE8
         udt_cboE(9) = cboE9
-        udt_cboE(C_商品) = cboE10
+        udt_cboE(10) = cboE10
 
         Dim A As Integer
-        For A = 1 To C_商品
+        For A = 1 To 10
             ' SelectionChangeCommitted fires only on a user's choice, so binding a DataSource in
             ' subSetSource does not raise it.
             AddHandler udt_cboS(A).SelectionChangeCommitted, AddressOf Me.cboS_SelectedIndexChanged
@@ -394,8 +393,7 @@ Partial Public Class mFrmMT0205
 
     ''' <summary>
     ''' Item n gets Tag 2n-1 on its From textbox and 2n on its To textbox. For example, item 6 gives
-    ''' 11 and 12. Where a C_ constant is used, only its numeric value matters, and it must fit this
-    ''' pattern.
+    ''' 11 and 12.
     ''' </summary>
     Private Sub subTagの修正()
 
@@ -420,7 +418,7 @@ Partial Public Class mFrmMT0205
         End With
 
         With txt6部門From
-            .Tag = C_担当
+            .Tag = 11
         End With
 
         With txt7仕入From
@@ -428,7 +426,7 @@ Partial Public Class mFrmMT0205
         End With
 
         With txt8メーカーFrom
-            .Tag = C_レジ番号
+            .Tag = 15
         End With
 
         With txt9クラスFrom
@@ -436,27 +434,27 @@ Partial Public Class mFrmMT0205
         End With
 
         With txt10商品From
-            .Tag = C_振替区分
+            .Tag = 19
         End With
 
         With txt11担当From
-            .Tag = C_特売
+            .Tag = 21
         End With
 
         With txt12顧客From
-            .Tag = C_移動先店舗
+            .Tag = 23
         End With
 
         With txt13客層From
-            .Tag = C_伝票日付
+            .Tag = 25
         End With
 
         With txt14酒級From
-            .Tag = C_発注日付
+            .Tag = 27
         End With
 
         With txt15レジ番号From
-            .Tag = C_ダミー2
+            .Tag = 29
         End With
 
         With txt16棚番号From
@@ -464,7 +462,7 @@ Partial Public Class mFrmMT0205
         End With
 
         With txt17端末番号From
-            .Tag = C_発注_T
+            .Tag = 33
         End With
 
         With txt18区分From
@@ -476,7 +474,7 @@ Partial Public Class mFrmMT0205
         End With
 
         With txt20伝票番号From
-            .Tag = C_棚卸_T
+            .Tag = 39
         End With
 
         With txt21特売From
@@ -536,15 +534,15 @@ Partial Public Class mFrmMT0205
         End With
 
         With txt5分類To
-            .Tag = C_商品
+            .Tag = 10
         End With
 
         With txt6部門To
-            .Tag = C_顧客
+            .Tag = 12
         End With
 
         With txt7仕入To
-            .Tag = C_酒級
+            .Tag = 14
         End With
 
         With txt8メーカーTo
@@ -552,23 +550,23 @@ Partial Public Class mFrmMT0205
         End With
 
         With txt9クラスTo
-            .Tag = C_区分
+            .Tag = 18
         End With
 
         With txt10商品To
-            .Tag = C_伝票番号
+            .Tag = 20
         End With
 
         With txt11担当To
-            .Tag = C_委託
+            .Tag = 22
         End With
 
         With txt12顧客To
-            .Tag = C_年月
+            .Tag = 24
         End With
 
         With txt13客層To
-            .Tag = C_入荷日付
+            .Tag = 26
         End With
 
         With txt14酒級To
@@ -576,7 +574,7 @@ Partial Public Class mFrmMT0205
         End With
 
         With txt15レジ番号To
-            .Tag = C_ダミー3
+            .Tag = 30
         End With
 
         With txt16棚番号To
@@ -584,15 +582,15 @@ Partial Public Class mFrmMT0205
         End With
 
         With txt17端末番号To
-            .Tag = C_売上_T
+            .Tag = 34
         End With
 
         With txt18区分To
-            .Tag = C_仕入_T
+            .Tag = 36
         End With
 
         With txt19振替区分To
-            .Tag = C_移動_T
+            .Tag = 38
         End With
 
         With txt20伝票番号To
@@ -677,13 +675,13 @@ Partial Public Class mFrmMT0205
         cntlbl(C_ダミー3) = lbl30ダミー3NmFrom
         cntlbl(31) = lbl1日付NmTo
         cntlbl(32) = lbl2時間NmTo
-        cntlbl(C_発注_T) = lbl3店舗NmTo
-        cntlbl(C_売上_T) = lbl4大分類NmTo
+        cntlbl(33) = lbl3店舗NmTo
+        cntlbl(34) = lbl4大分類NmTo
         cntlbl(35) = lbl5分類NmTo
-        cntlbl(C_仕入_T) = lbl6部門NmTo
+        cntlbl(36) = lbl6部門NmTo
         cntlbl(37) = lbl7仕入NmTo
-        cntlbl(C_移動_T) = lbl8メーカーNmTo
-        cntlbl(C_棚卸_T) = lbl9クラスNmTo
+        cntlbl(38) = lbl8メーカーNmTo
+        cntlbl(39) = lbl9クラスNmTo
         cntlbl(40) = lbl10商品NmTo
         cntlbl(41) = lbl11担当NmTo
         cntlbl(42) = lbl12顧客NmTo

@@ -340,13 +340,13 @@ Partial Public Class mFrmMT0205
             If gudt項目Data(inti).mintFlag = 1 Then
                 Select Case inti
                     Case 1, 24, 25, 26, 27
-                        ' The To box of item n sits at cntTextBox(n + C_ダミー3), so with C_ダミー3 = 30
+                        ' The To box of item n sits at cntTextBox(n + 30), so
                         ' the From of item 1 is box 1 and its To is box 31. A date in yyyy/mm/dd
                         ' form loses its slashes and becomes an eight-digit yyyymmdd number.
                         gPara基本(inti).lngFrom = CLng(Replace(cntTextBox(inti).Text, "/", ""))
                         If gudt項目Data(inti).mintToTxtFlag = 1 Then
                             gPara基本(inti).blnWhereFlag = True
-                            gPara基本(inti).lngTo = CLng(Replace(cntTextBox(inti + C_ダミー3).Text, "/", ""))
+                            gPara基本(inti).lngTo = CLng(Replace(cntTextBox(inti + 30).Text, "/", ""))
                         Else
                             ' Without a To range, From is copied into To and the where flag stays
                             ' False, so this item counts as a single value rather than a range.
@@ -359,7 +359,7 @@ Partial Public Class mFrmMT0205
                         gPara基本(inti).lngFrom = CLng(Replace(cntTextBox(inti).Text, ":", ""))
                         If gudt項目Data(inti).mintToTxtFlag = 1 Then
                             gPara基本(inti).blnWhereFlag = True
-                            gPara基本(inti).lngTo = CLng(Replace(cntTextBox(inti + C_ダミー3).Text, ":", ""))
+                            gPara基本(inti).lngTo = CLng(Replace(cntTextBox(inti + 30).Text, ":", ""))
                         Else
                             gPara基本(inti).blnWhereFlag = False
                             gPara基本(inti).lngTo = CLng(Replace(cntTextBox(inti).Text, ":", ""))
@@ -368,7 +368,7 @@ Partial Public Class mFrmMT0205
                         gPara基本(inti).lngFrom = CLng(cntTextBox(inti).Text)
                         If gudt項目Data(inti).mintToTxtFlag = 1 Then
                             gPara基本(inti).blnWhereFlag = True
-                            gPara基本(inti).lngTo = CLng((cntTextBox(inti + C_ダミー3).Text))
+                            gPara基本(inti).lngTo = CLng((cntTextBox(inti + 30).Text))
                         Else
                             gPara基本(inti).blnWhereFlag = False
                             gPara基本(inti).lngTo = CLng((cntTextBox(inti).Text))

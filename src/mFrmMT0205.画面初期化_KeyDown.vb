@@ -202,9 +202,9 @@ Partial Public Class mFrmMT0205
         lblMemo1.Text = gudt項目Data(intNo).mstrMemo1
         '終了項目の場合
         If intNo > 30 Then
-            ' To boxes (31 and above) are shifted down by C_ダミー3, so a To box shows the memo of
+            ' To boxes (31 and above) are shifted down by 30, so a To box shows the memo of
             ' its item.
-            lblMemo1.Text = gudt項目Data(intNo - C_ダミー3).mstrMemo1
+            lblMemo1.Text = gudt項目Data(intNo - 30).mstrMemo1
         End If
     End Sub
 
@@ -246,7 +246,7 @@ Partial Public Class mFrmMT0205
                 ' This uses the same mapping above 30 as subメモ設定, so Home and the memo resolve to
                 ' the same item.
                 If intTagNo > 30 Then
-                    subHome_Key_Down(intTagNo - C_ダミー3)
+                    subHome_Key_Down(intTagNo - 30)
                 Else
                     subHome_Key_Down(intTagNo)
                 End If
