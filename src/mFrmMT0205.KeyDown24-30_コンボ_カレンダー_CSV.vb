@@ -89,7 +89,7 @@ Partial Public Class mFrmMT0205
 #End Region
 #Region "項目２８"
     Private Sub txt28ダミー1From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt28ダミー1From.KeyDown
-        If gudt項目Data(28).mintCopyFlag = 1 Then
+        If gudt項目Data(C_ダミー1).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Return Or e.KeyCode = Keys.Tab Then
                 If txt28ダミー1From.Text = Nothing Then Exit Sub
                 If txt28ダミー1From.Text = "0" Then Exit Sub

@@ -53,7 +53,7 @@ Partial Public Class mFrmMT0205
 					' Resets the array to a single element so the lookup sees only this key; the
 					' name is read back from that same element after the call.
 					ReDim gobjSyohn.mudtSYOHN(0)
-					With gobjSyohn.mudtSYOHN(0)
+					With gobjSyohn.mudtSYOHN(C_DEF)
 						.mintKAISYA = gintIni会社
 						.mintTENPO = intTenpo
 						.mlngCD = lngCD
@@ -83,7 +83,7 @@ Partial Public Class mFrmMT0205
 				lngCD = CLng(Mid(txt10商品From.Text, 1, 13))
 				
 				ReDim gobjSyohn.mudtSYOHN(0)
-				With gobjSyohn.mudtSYOHN(0)
+				With gobjSyohn.mudtSYOHN(C_DEF)
 					.mintKAISYA = gintIni会社
 					.mintTENPO = intTenpo
 					.mlngCD = lngCD
@@ -144,7 +144,7 @@ Partial Public Class mFrmMT0205
 					lngCD = CLng(Mid(txt10商品To.Text, 1, 13))
 					
 					ReDim gobjSyohn.mudtSYOHN(0)
-					With gobjSyohn.mudtSYOHN(0)
+					With gobjSyohn.mudtSYOHN(C_DEF)
 						.mintKAISYA = gintIni会社
 						.mintTENPO = intTenpo
 						.mlngCD = lngCD
@@ -174,7 +174,7 @@ Partial Public Class mFrmMT0205
 				lngCD = CLng(Mid(txt10商品To.Text, 1, 13))
 				
 				ReDim gobjSyohn.mudtSYOHN(0)
-				With gobjSyohn.mudtSYOHN(0)
+				With gobjSyohn.mudtSYOHN(C_DEF)
 					.mintKAISYA = gintIni会社
 					.mintTENPO = intTenpo
 					.mlngCD = lngCD
@@ -359,7 +359,7 @@ Partial Public Class mFrmMT0205
 			Dim lngKOKYAKU As Long = CLng(Mid(txt12顧客From.Text, 1, 13))
 			
 			ReDim gobjKmf.mudtKMF(0)
-			With gobjKmf.mudtKMF(0)
+			With gobjKmf.mudtKMF(C_DEF)
 				.mintKAISYA = gintIni会社
 				.mlngCCD = lngKOKYAKU
 				
@@ -411,7 +411,7 @@ Partial Public Class mFrmMT0205
 			Dim lngKOKYAKU As Long = CLng(Mid(txt12顧客To.Text, 1, 13))
 			
 			ReDim gobjKmf.mudtKMF(0)
-			With gobjKmf.mudtKMF(0)
+			With gobjKmf.mudtKMF(C_DEF)
 				.mintKAISYA = gintIni会社
 				.mlngCCD = lngKOKYAKU
 				
@@ -467,7 +467,7 @@ Partial Public Class mFrmMT0205
 			
 		ElseIf txt13客層From.Text = vbNullString Then
 			' This field has no name lookup; only the default fill applies.
-			txt13客層From.Text = CStr(gudt項目Data(13).mlngInitFrom)
+			txt13客層From.Text = CStr(gudt項目Data(C_客層).mlngInitFrom)
 			txt13客層From.Focus()
 			mblnERR_On = True
 		End If
@@ -487,7 +487,7 @@ Partial Public Class mFrmMT0205
 		Else
 			
 			If txt13客層To.Text = vbNullString Then
-				txt13客層To.Text = CStr(gudt項目Data(13).mlngInitTo)
+				txt13客層To.Text = CStr(gudt項目Data(C_客層).mlngInitTo)
 				txt13客層To.Focus()
 				mblnERR_On = True
 			End If
@@ -603,9 +603,9 @@ Partial Public Class mFrmMT0205
 			txt15レジ番号From.Focus()
 			mblnERR_On = True
 			
-		ElseIf gudt項目Data(3).mintFlag = 1 Then
+		ElseIf gudt項目Data(C_店舗).mintFlag = 1 Then
 			
-			If gudt項目Data(3).mintToTxtFlag = 1 Then
+			If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then
 				
 				' With a store range the register name is cleared rather than looked up, since the
 				' key needs exactly one store.
@@ -690,9 +690,9 @@ Partial Public Class mFrmMT0205
 			txt15レジ番号To.Focus()
 			mblnERR_On = True
 			
-		ElseIf gudt項目Data(3).mintFlag = 1 Then
+		ElseIf gudt項目Data(C_店舗).mintFlag = 1 Then
 			
-			If gudt項目Data(3).mintToTxtFlag = 1 Then
+			If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then
 				
 				If txt3店舗From.Text = txt3店舗To.Text Then
 					

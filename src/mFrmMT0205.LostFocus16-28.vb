@@ -24,7 +24,7 @@ Partial Public Class mFrmMT0205
 			If txt16棚番号From.Text = "" Then
 				' An empty box gets the item's default From value. Focus returns to the box so the
 				' inserted value is seen before moving on.
-				txt16棚番号From.Text = CStr(gudt項目Data(16).mlngInitFrom)
+				txt16棚番号From.Text = CStr(gudt項目Data(C_棚番号).mlngInitFrom)
 				txt16棚番号From.Focus()
 				mblnERR_On = True
 			End If
@@ -49,7 +49,7 @@ Partial Public Class mFrmMT0205
 			If txt16棚番号To.Text = "" Then
 				' The default To value is filled in before the order check, so an empty To box is
 				' compared using its default.
-				txt16棚番号To.Text = CStr(gudt項目Data(16).mlngInitTo)
+				txt16棚番号To.Text = CStr(gudt項目Data(C_棚番号).mlngInitTo)
 				txt16棚番号To.Focus()
 				mblnERR_On = True
 			End If
@@ -89,7 +89,7 @@ Partial Public Class mFrmMT0205
 		mconCONTROL = Me.ActiveControl
 		If Not (mblnChk_Cancel = True Or txt17端末番号From.NnsErrValue = True) Then
 			If txt17端末番号From.Text = "" Then
-				txt17端末番号From.Text = CStr(gudt項目Data(17).mlngInitFrom)
+				txt17端末番号From.Text = CStr(gudt項目Data(C_端末番号).mlngInitFrom)
 				txt17端末番号From.Focus()
 				mblnERR_On = True
 			End If
@@ -110,7 +110,7 @@ Partial Public Class mFrmMT0205
 		If Not (mblnChk_Cancel = True Or txt17端末番号To.NnsErrValue = True) Then
 
 			If txt17端末番号To.Text = "" Then
-				txt17端末番号To.Text = CStr(gudt項目Data(17).mlngInitTo)
+				txt17端末番号To.Text = CStr(gudt項目Data(C_端末番号).mlngInitTo)
 				txt17端末番号To.Focus()
 				mblnERR_On = True
 			End If
@@ -142,8 +142,6 @@ Partial Public Class mFrmMT0205
 		mconCONTROL = Me.ActiveControl
 		If Not (mblnChk_Cancel = True Or txt18区分From.NnsErrValue = True) Then
 			If txt18区分From.Text = "" Then
-				' The item index comes from C_区分 here, while items 16, 17 and 28 use literal
-				' numbers. Either way, the index must be the row of gudt項目Data for this item.
 				txt18区分From.Text = CStr(gudt項目Data(C_区分).mlngInitFrom)
 				txt18区分From.Focus()
 				mblnERR_On = True
@@ -736,7 +734,7 @@ Partial Public Class mFrmMT0205
 			If txt28ダミー1From.Text = "" Then
 				' The default comes from row 28 of gudt項目Data. This box has no order check of its
 				' own.
-				txt28ダミー1From.Text = CStr(gudt項目Data(28).mlngInitFrom)
+				txt28ダミー1From.Text = CStr(gudt項目Data(C_ダミー1).mlngInitFrom)
 				txt28ダミー1From.Focus()
 				mblnERR_On = True
 			End If

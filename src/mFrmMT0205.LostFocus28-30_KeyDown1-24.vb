@@ -27,7 +27,7 @@ Partial Public Class mFrmMT0205
 			If txt28ダミー1To.Text = vbNullString Then
 				' Assigning the numeric default to Text relies on the implicit conversion that
 				' Option Strict Off allows.
-				txt28ダミー1To.Text = gudt項目Data(28).mlngInitTo
+				txt28ダミー1To.Text = gudt項目Data(C_ダミー1).mlngInitTo
 				' Focus comes back here after the fill, so the user sees the default before moving
 				' on. The pass is also marked as an error even though a value was supplied.
 				txt28ダミー1To.Focus()
@@ -214,7 +214,7 @@ Partial Public Class mFrmMT0205
 	''' KeyDown, before focus leaves From. An empty From leaves To unchanged.
 	''' </summary>
 	Private Sub txt1日付From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt1日付From.KeyDown
-		If gudt項目Data(1).mintCopyFlag = 1 Then
+		If gudt項目Data(C_日付).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt1日付From.Text <> vbNullString Then
 					txt1日付To.Text = txt1日付From.Text
@@ -229,7 +229,7 @@ Partial Public Class mFrmMT0205
 	''' Like the date field, a time From of "0" is copied. Only an empty From is skipped.
 	''' </summary>
 	Private Sub txt2時間From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt2時間From.KeyDown
-		If gudt項目Data(2).mintCopyFlag = 1 Then
+		If gudt項目Data(C_時間).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt2時間From.Text <> vbNullString Then
 					txt2時間To.Text = txt2時間From.Text
@@ -244,7 +244,7 @@ Partial Public Class mFrmMT0205
 	''' From here on, a From of "0" is never copied. To keeps its previous value in that case.
 	''' </summary>
 	Private Sub txt3店舗From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt3店舗From.KeyDown
-		If gudt項目Data(3).mintCopyFlag = 1 Then
+		If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt3店舗From.Text <> vbNullString Then
 					If txt3店舗From.Text <> "0" Then
@@ -258,7 +258,7 @@ Partial Public Class mFrmMT0205
 	
 #Region "4 [大分類From]フォーカス処理"
 	Private Sub txt4大分類From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt4大分類From.KeyDown
-		If gudt項目Data(4).mintCopyFlag = 1 Then
+		If gudt項目Data(C_大分類).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt4大分類From.Text <> vbNullString Then
 					If txt4大分類From.Text <> "0" Then
@@ -272,7 +272,7 @@ Partial Public Class mFrmMT0205
 	
 #Region "5 [分類From]フォーカス処理"
 	Private Sub txt5分類From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt5分類From.KeyDown
-		If gudt項目Data(5).mintCopyFlag = 1 Then
+		If gudt項目Data(C_分類).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt5分類From.Text <> vbNullString Then
 					If txt5分類From.Text <> "0" Then
@@ -286,7 +286,7 @@ Partial Public Class mFrmMT0205
 	
 #Region "6 [部門From]フォーカス処理"
 	Private Sub txt6部門From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt6部門From.KeyDown
-		If gudt項目Data(6).mintCopyFlag = 1 Then
+		If gudt項目Data(C_部門).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt6部門From.Text <> vbNullString Then
 					If txt6部門From.Text <> "0" Then
@@ -300,7 +300,7 @@ Partial Public Class mFrmMT0205
 	
 #Region "7_[仕入先From]フォーカス処理"
 	Private Sub txt7仕入From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt7仕入From.KeyDown
-		If gudt項目Data(7).mintCopyFlag = 1 Then
+		If gudt項目Data(C_仕入).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt7仕入From.Text <> vbNullString Then
 					If txt7仕入From.Text <> "0" Then
@@ -314,7 +314,7 @@ Partial Public Class mFrmMT0205
 	
 #Region "8_[メーカーFrom]フォーカス処理"
 	Private Sub txt8メーカーFrom_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt8メーカーFrom.KeyDown
-		If gudt項目Data(8).mintCopyFlag = 1 Then
+		If gudt項目Data(C_メーカー).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt8メーカーFrom.Text <> vbNullString Then
 					If txt8メーカーFrom.Text <> "0" Then
@@ -328,7 +328,7 @@ Partial Public Class mFrmMT0205
 	
 #Region "9_[クラスFrom]フォーカス処理"
 	Private Sub txt9クラスFrom_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt9クラスFrom.KeyDown
-		If gudt項目Data(9).mintCopyFlag = 1 Then
+		If gudt項目Data(C_クラス).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt9クラスFrom.Text <> vbNullString Then
 					If txt9クラスFrom.Text <> "0" Then
@@ -341,10 +341,6 @@ Partial Public Class mFrmMT0205
 #End Region
 	
 #Region "10_[商品From]フォーカス処理"
-	''' <summary>
-	''' This handler looks up its item by constant rather than literal index. The copy rule is the
-	''' same.
-	''' </summary>
 	Private Sub txt10商品From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt10商品From.KeyDown
 		If gudt項目Data(C_商品).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
@@ -388,7 +384,7 @@ Partial Public Class mFrmMT0205
 	
 #Region "13_[客層From]フォーカス処理"
 	Private Sub txt13客層From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt13客層From.KeyDown
-		If gudt項目Data(13).mintCopyFlag = 1 Then
+		If gudt項目Data(C_客層).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt13客層From.Text <> vbNullString Then
 					If txt13客層From.Text <> "0" Then
@@ -430,7 +426,7 @@ Partial Public Class mFrmMT0205
 	
 #Region "16_[棚番号From]フォーカス処理"
 	Private Sub txt16棚番号From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt16棚番号From.KeyDown
-		If gudt項目Data(16).mintCopyFlag = 1 Then
+		If gudt項目Data(C_棚番号).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt16棚番号From.Text <> vbNullString Then
 					If txt16棚番号From.Text <> "0" Then
@@ -444,7 +440,7 @@ Partial Public Class mFrmMT0205
 	
 #Region "17_[端末番号From]フォーカス処理"
 	Private Sub txt17端末番号From_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt17端末番号From.KeyDown
-		If gudt項目Data(17).mintCopyFlag = 1 Then
+		If gudt項目Data(C_端末番号).mintCopyFlag = 1 Then
 			If e.KeyCode = System.Windows.Forms.Keys.Return Or e.KeyCode = System.Windows.Forms.Keys.Tab Then
 				If txt17端末番号From.Text <> vbNullString Then
 					If txt17端末番号From.Text <> "0" Then
@@ -567,7 +563,7 @@ Partial Public Class mFrmMT0205
 				' to be set on the new row before fncシステム_get reads it.
 				ReDim gobjSystm.mudtSYSTM(0)
 				With gobjSystm
-					.mudtSYSTM(0).mintKAISYA = gintIni会社
+					.mudtSYSTM(C_DEF).mintKAISYA = gintIni会社
 					blnRtn = gobjSystm.fncシステム_get
 					' If the settings fetch fails, the date fields are left as they were and no
 					' message is shown.
@@ -586,8 +582,8 @@ Partial Public Class mFrmMT0205
 						' The fiscal start month and closing day must be set along with both
 						' year-months before Fnc年月範囲取得 is called, because the range depends on all
 						' four values.
-						g日付管理.mint期首 = .mudtSYSTM(0).mintHAJIME
-						g日付管理.mint締日 = .mudtSYSTM(0).mintSIME
+						g日付管理.mint期首 = .mudtSYSTM(C_DEF).mintHAJIME
+						g日付管理.mint締日 = .mudtSYSTM(C_DEF).mintSIME
 						g日付管理.mintStart年月度 = StrHAT1
 						g日付管理.mintEnd年月度 = StrEND1
 

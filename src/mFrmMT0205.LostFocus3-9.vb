@@ -31,7 +31,7 @@ Partial Public Class mFrmMT0205
                 ' Defaults come from gudt項目Data, indexed by the item number in the control name (3
                 ' for store). Focus returns to the box and the error flag is set. No name lookup
                 ' is done for the default.
-                txt3店舗From.Text = CType(gudt項目Data(3).mlngInitFrom, String)
+                txt3店舗From.Text = CType(gudt項目Data(C_店舗).mlngInitFrom, String)
                 txt3店舗From.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
 
@@ -86,7 +86,7 @@ Partial Public Class mFrmMT0205
             ElseIf txt3店舗To.Text = vbNullString Then
                 ' Uses mlngInitTo, not mlngInitFrom, so an empty To box gets the upper end of the
                 ' default range.
-                txt3店舗To.Text = CType(gudt項目Data(3).mlngInitTo, String)
+                txt3店舗To.Text = CType(gudt項目Data(C_店舗).mlngInitTo, String)
                 txt3店舗To.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
 
@@ -132,7 +132,7 @@ Partial Public Class mFrmMT0205
 
     ''' <summary>
     ''' Major category From box. Same steps as the store box, with a four-character code looked up
-    ''' in gdtbDbnri and the default from gudt項目Data(4).
+    ''' in gdtbDbnri and the default from gudt項目Data(C_大分類).
     ''' </summary>
     Private Sub txt4大分類From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt4大分類From.LostFocus
         Dim KeyValue(0) As Object   ' ｷｰ項目数分の配列を確保
@@ -152,7 +152,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt4大分類From.Text = vbNullString Then
-                txt4大分類From.Text = CType(gudt項目Data(4).mlngInitFrom, String)
+                txt4大分類From.Text = CType(gudt項目Data(C_大分類).mlngInitFrom, String)
                 txt4大分類From.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
 
@@ -199,7 +199,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt4大分類To.Text = vbNullString Then
-                txt4大分類To.Text = CType(gudt項目Data(4).mlngInitTo, String)
+                txt4大分類To.Text = CType(gudt項目Data(C_大分類).mlngInitTo, String)
                 txt4大分類To.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
 
@@ -239,7 +239,7 @@ Partial Public Class mFrmMT0205
     End Sub
 
     ''' <summary>
-    ''' Category From box. Four-character code, looked up in gdtbBunri, default from gudt項目Data(5).
+    ''' Category From box. Four-character code, looked up in gdtbBunri, default from gudt項目Data(C_分類).
     ''' </summary>
     Private Sub txt5分類From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt5分類From.LostFocus
         Dim KeyValue(0) As Object   ' ｷｰ項目数分の配列を確保
@@ -259,7 +259,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt5分類From.Text = vbNullString Then
-                txt5分類From.Text = CType(gudt項目Data(5).mlngInitFrom, String)
+                txt5分類From.Text = CType(gudt項目Data(C_分類).mlngInitFrom, String)
                 txt5分類From.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
 
@@ -305,7 +305,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt5分類To.Text = vbNullString Then
-                txt5分類To.Text = CType(gudt項目Data(5).mlngInitTo, String)
+                txt5分類To.Text = CType(gudt項目Data(C_分類).mlngInitTo, String)
                 txt5分類To.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
             Else
@@ -343,7 +343,7 @@ Partial Public Class mFrmMT0205
 
     ''' <summary>
     ''' Department From box. Four-character code, looked up in gdtbBumon, default from
-    ''' gudt項目Data(6).
+    ''' gudt項目Data(C_部門).
     ''' </summary>
     Private Sub txt6部門From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt6部門From.LostFocus
         Dim KeyValue(0) As Object   ' ｷｰ項目数分の配列を確保
@@ -363,7 +363,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt6部門From.Text = vbNullString Then
-                txt6部門From.Text = CType(gudt項目Data(6).mlngInitFrom, String)
+                txt6部門From.Text = CType(gudt項目Data(C_部門).mlngInitFrom, String)
                 txt6部門From.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
 
@@ -409,7 +409,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt6部門To.Text = vbNullString Then
-                txt6部門To.Text = CType(gudt項目Data(6).mlngInitTo, String)
+                txt6部門To.Text = CType(gudt項目Data(C_部門).mlngInitTo, String)
                 txt6部門To.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
 
@@ -448,7 +448,7 @@ Partial Public Class mFrmMT0205
     End Sub
 
     ''' <summary>
-    ''' Supplier From box. Six-character code, looked up in gdtbSiire, default from gudt項目Data(7).
+    ''' Supplier From box. Six-character code, looked up in gdtbSiire, default from gudt項目Data(C_仕入).
     ''' </summary>
     Private Sub txt7仕入From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt7仕入From.LostFocus
         Dim KeyValue(0) As Object   ' ｷｰ項目数分の配列を確保
@@ -468,7 +468,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt7仕入From.Text = vbNullString Then
-                txt7仕入From.Text = CType(gudt項目Data(7).mlngInitFrom, String)
+                txt7仕入From.Text = CType(gudt項目Data(C_仕入).mlngInitFrom, String)
                 txt7仕入From.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
             Else
@@ -514,7 +514,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt7仕入To.Text = vbNullString Then
-                txt7仕入To.Text = CType(gudt項目Data(7).mlngInitTo, String)
+                txt7仕入To.Text = CType(gudt項目Data(C_仕入).mlngInitTo, String)
                 txt7仕入To.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
 
@@ -554,7 +554,7 @@ Partial Public Class mFrmMT0205
     End Sub
 
     ''' <summary>
-    ''' Maker From box. Nine-character code, looked up in gdtbMaker, default from gudt項目Data(8).
+    ''' Maker From box. Nine-character code, looked up in gdtbMaker, default from gudt項目Data(C_メーカー).
     ''' </summary>
     Private Sub txt8メーカーFrom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt8メーカーFrom.LostFocus
         Dim KeyValue(0) As Object   ' ｷｰ項目数分の配列を確保
@@ -574,7 +574,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt8メーカーFrom.Text = vbNullString Then
-                txt8メーカーFrom.Text = CType(gudt項目Data(8).mlngInitFrom, String)
+                txt8メーカーFrom.Text = CType(gudt項目Data(C_メーカー).mlngInitFrom, String)
                 txt8メーカーFrom.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
             Else
@@ -621,7 +621,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt8メーカーTo.Text = vbNullString Then
-                txt8メーカーTo.Text = CType(gudt項目Data(8).mlngInitTo, String)
+                txt8メーカーTo.Text = CType(gudt項目Data(C_メーカー).mlngInitTo, String)
                 txt8メーカーTo.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
             Else
@@ -659,7 +659,7 @@ Partial Public Class mFrmMT0205
     End Sub
 
     ''' <summary>
-    ''' Class From box. Four-character code, looked up in gdtbClass, default from gudt項目Data(9).
+    ''' Class From box. Four-character code, looked up in gdtbClass, default from gudt項目Data(C_クラス).
     ''' </summary>
     Private Sub txt9クラスFrom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt9クラスFrom.LostFocus
         Dim KeyValue(0) As Object   ' ｷｰ項目数分の配列を確保
@@ -679,7 +679,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt9クラスFrom.Text = vbNullString Then
-                txt9クラスFrom.Text = CType(gudt項目Data(9).mlngInitFrom, String)
+                txt9クラスFrom.Text = CType(gudt項目Data(C_クラス).mlngInitFrom, String)
                 txt9クラスFrom.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
             Else
@@ -724,7 +724,7 @@ Partial Public Class mFrmMT0205
 
             '■未入力時のｱﾗｰﾑ処理
             ElseIf txt9クラスTo.Text = vbNullString Then
-                txt9クラスTo.Text = CType(gudt項目Data(9).mlngInitTo, String)
+                txt9クラスTo.Text = CType(gudt項目Data(C_クラス).mlngInitTo, String)
                 txt9クラスTo.Focus()
                 mblnERR_On = True     '入力ｴﾗｰ有
 

@@ -14,25 +14,25 @@ Partial Public Class mFrmMT0205
     ''' </summary>
     Private Sub FrmMT0205_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         'TextBoxセット
-        cntTextBox(1) = Txt1日付From
+        cntTextBox(C_日付) = Txt1日付From
         ' Slots 1-30 hold the From boxes and slots 31-60 the To boxes, each To box thirty slots
         ' above its From box. The named constants index these same slots.
-        cntTextBox(2) = Txt2時間From
-        cntTextBox(3) = Txt3店舗From
-        cntTextBox(4) = Txt4大分類From
-        cntTextBox(5) = Txt5分類From
-        cntTextBox(6) = Txt6部門From
-        cntTextBox(7) = Txt7仕入From
-        cntTextBox(8) = txt8メーカーFrom
-        cntTextBox(9) = Txt9クラスFrom
+        cntTextBox(C_時間) = Txt2時間From
+        cntTextBox(C_店舗) = Txt3店舗From
+        cntTextBox(C_大分類) = Txt4大分類From
+        cntTextBox(C_分類) = Txt5分類From
+        cntTextBox(C_部門) = Txt6部門From
+        cntTextBox(C_仕入) = Txt7仕入From
+        cntTextBox(C_メーカー) = txt8メーカーFrom
+        cntTextBox(C_クラス) = Txt9クラスFrom
         cntTextBox(C_商品) = Txt10商品From
         cntTextBox(C_担当) = Txt11担当From
         cntTextBox(C_顧客) = Txt12顧客From
-        cntTextBox(13) = Txt13客層From
+        cntTextBox(C_客層) = Txt13客層From
         cntTextBox(C_酒級) = Txt14酒級From
         cntTextBox(C_レジ番号) = Txt15レジ番号From
-        cntTextBox(16) = Txt16棚番号From
-        cntTextBox(17) = Txt17端末番号From
+        cntTextBox(C_棚番号) = Txt16棚番号From
+        cntTextBox(C_端末番号) = Txt17端末番号From
         cntTextBox(C_区分) = Txt18区分From
         cntTextBox(C_振替区分) = Txt19振替区分From
         cntTextBox(C_伝票番号) = Txt20伝票番号From
@@ -43,7 +43,7 @@ Partial Public Class mFrmMT0205
         cntTextBox(C_伝票日付) = Txt25伝票日付From
         cntTextBox(C_入荷日付) = Txt26入荷日付From
         cntTextBox(C_発注日付) = Txt27発注日付From
-        cntTextBox(28) = Txt28ダミー1From
+        cntTextBox(C_ダミー1) = Txt28ダミー1From
         cntTextBox(C_ダミー2) = Txt29ダミー2From
         cntTextBox(C_ダミー3) = Txt30ダミー3From
         cntTextBox(31) = Txt1日付To
@@ -278,31 +278,31 @@ Partial Public Class mFrmMT0205
         sub各項目定義変換処理(strArray, 0)
 
         strArray = Split(mXml画面定義.Xml日付, ",")
-        sub各項目定義変換処理(strArray, 1)
+        sub各項目定義変換処理(strArray, C_日付)
 
         strArray = Split(mXml画面定義.Xml時間, ",")
-        sub各項目定義変換処理(strArray, 2)
+        sub各項目定義変換処理(strArray, C_時間)
 
         strArray = Split(mXml画面定義.Xml店舗, ",")
-        sub各項目定義変換処理(strArray, 3)
+        sub各項目定義変換処理(strArray, C_店舗)
 
         strArray = Split(mXml画面定義.Xml大分類, ",")
-        sub各項目定義変換処理(strArray, 4)
+        sub各項目定義変換処理(strArray, C_大分類)
 
         strArray = Split(mXml画面定義.Xml分類, ",")
-        sub各項目定義変換処理(strArray, 5)
+        sub各項目定義変換処理(strArray, C_分類)
 
         strArray = Split(mXml画面定義.Xml部門, ",")
-        sub各項目定義変換処理(strArray, 6)
+        sub各項目定義変換処理(strArray, C_部門)
 
         strArray = Split(mXml画面定義.Xml仕入, ",")
-        sub各項目定義変換処理(strArray, 7)
+        sub各項目定義変換処理(strArray, C_仕入)
 
         strArray = Split(mXml画面定義.Xmlメーカー, ",")
-        sub各項目定義変換処理(strArray, 8)
+        sub各項目定義変換処理(strArray, C_メーカー)
 
         strArray = Split(mXml画面定義.Xmlクラス, ",")
-        sub各項目定義変換処理(strArray, 9)
+        sub各項目定義変換処理(strArray, C_クラス)
 
         strArray = Split(mXml画面定義.Xml商品, ",")
         sub各項目定義変換処理(strArray, C_商品)
@@ -314,7 +314,7 @@ Partial Public Class mFrmMT0205
         sub各項目定義変換処理(strArray, C_顧客)
 
         strArray = Split(mXml画面定義.Xml客層, ",")
-        sub各項目定義変換処理(strArray, 13)
+        sub各項目定義変換処理(strArray, C_客層)
 
         strArray = Split(mXml画面定義.Xml酒級, ",")
         sub各項目定義変換処理(strArray, C_酒級)
@@ -323,10 +323,10 @@ Partial Public Class mFrmMT0205
         sub各項目定義変換処理(strArray, C_レジ番号)
 
         strArray = Split(mXml画面定義.Xml棚番号, ",")
-        sub各項目定義変換処理(strArray, 16)
+        sub各項目定義変換処理(strArray, C_棚番号)
 
         strArray = Split(mXml画面定義.Xml端末番号, ",")
-        sub各項目定義変換処理(strArray, 17)
+        sub各項目定義変換処理(strArray, C_端末番号)
 
         strArray = Split(mXml画面定義.Xml区分, ",")
         sub各項目定義変換処理(strArray, C_区分)
@@ -359,7 +359,7 @@ Partial Public Class mFrmMT0205
         sub各項目定義変換処理(strArray, C_発注日付)
 
         strArray = Split(mXml画面定義.Xmlダミー1, ",")
-        sub各項目定義変換処理(strArray, 28)
+        sub各項目定義変換処理(strArray, C_ダミー1)
 
         strArray = Split(mXml画面定義.Xmlダミー2, ",")
         sub各項目定義変換処理(strArray, C_ダミー2)

@@ -643,23 +643,23 @@ Partial Public Class mFrmMT0205
     ''' item n's To label is at n+30. Constants used as indexes must equal their position.
     ''' </summary>
     Private Sub sublbl_Init()
-        cntlbl(1) = lbl1日付NmFrom
-        cntlbl(2) = lbl2時間NmFrom
-        cntlbl(3) = lbl3店舗NmFrom
-        cntlbl(4) = lbl4大分類NmFrom
-        cntlbl(5) = lbl5分類NmFrom
-        cntlbl(6) = lbl6部門NmFrom
-        cntlbl(7) = lbl7仕入NmFrom
-        cntlbl(8) = lbl8メーカーNmFrom
-        cntlbl(9) = lbl9クラスNmFrom
+        cntlbl(C_日付) = lbl1日付NmFrom
+        cntlbl(C_時間) = lbl2時間NmFrom
+        cntlbl(C_店舗) = lbl3店舗NmFrom
+        cntlbl(C_大分類) = lbl4大分類NmFrom
+        cntlbl(C_分類) = lbl5分類NmFrom
+        cntlbl(C_部門) = lbl6部門NmFrom
+        cntlbl(C_仕入) = lbl7仕入NmFrom
+        cntlbl(C_メーカー) = lbl8メーカーNmFrom
+        cntlbl(C_クラス) = lbl9クラスNmFrom
         cntlbl(C_商品) = lbl10商品NmFrom
         cntlbl(C_担当) = lbl11担当NmFrom
         cntlbl(C_顧客) = lbl12顧客NmFrom
-        cntlbl(13) = lbl13客層NmFrom
+        cntlbl(C_客層) = lbl13客層NmFrom
         cntlbl(C_酒級) = lbl14酒級NmFrom
         cntlbl(C_レジ番号) = lbl15レジ番号NmFrom
-        cntlbl(16) = lbl16棚番号NmFrom
-        cntlbl(17) = lbl17端末番号NmFrom
+        cntlbl(C_棚番号) = lbl16棚番号NmFrom
+        cntlbl(C_端末番号) = lbl17端末番号NmFrom
         cntlbl(C_区分) = lbl18区分NmFrom
         cntlbl(C_振替区分) = lbl19振替区分NmFrom
         cntlbl(C_伝票番号) = lbl20伝票番号NmFrom
@@ -670,7 +670,7 @@ Partial Public Class mFrmMT0205
         cntlbl(C_伝票日付) = lbl25伝票日付NmFrom
         cntlbl(C_入荷日付) = lbl26入荷日付NmFrom
         cntlbl(C_発注日付) = lbl27発注日付NmFrom
-        cntlbl(28) = lbl28ダミー1NmFrom
+        cntlbl(C_ダミー1) = lbl28ダミー1NmFrom
         cntlbl(C_ダミー2) = lbl29ダミー2NmFrom
         cntlbl(C_ダミー3) = lbl30ダミー3NmFrom
         cntlbl(31) = lbl1日付NmTo

@@ -31,11 +31,11 @@ Partial Public Class mFrmMT0205
         Me.CntFP.cntsubFP_Disp(6)
         Me.CntFP.mcntFPstrMsg = ""
         Me.CntFP.cntsubFP_Disp(5)
-        If e = 1 Then
+        If e = F終了 Then
             Me.Close()                      'screen close
-        ElseIf e = 3 Then
+        ElseIf e = F中止 Then
             sub画面初期化()                 '//クリアー
-        ElseIf e = 5 Then                   '//プレビュー
+        ElseIf e = F印刷 Then               '//プレビュー
             ' While the error flag is set, or the staff in the header is not the one subTANTO_OK
             ' confirmed, output is refused and message 17 is shown.
             If mblnERR_On Or CntHP.mcntHP_NAME(8) <> Format(glngIni担当者, "00000") Then
@@ -65,7 +65,7 @@ Partial Public Class mFrmMT0205
                 End If
             End If
 
-        ElseIf e = 6 Then                   '//印刷
+        ElseIf e = F即印刷 Then               '//印刷
             If mblnERR_On Or CntHP.mcntHP_NAME(8) <> Format(glngIni担当者, "00000") Then
                 With gobjCommDB
                     If .FncGET_MSG(17, 17) Then
@@ -92,7 +92,7 @@ Partial Public Class mFrmMT0205
                 End If
             End If
 
-        ElseIf e = 7 Then                   '//ＰＤＦ書出し
+        ElseIf e = FＰＤＦ Then               '//ＰＤＦ書出し
             If mblnERR_On Or CntHP.mcntHP_NAME(8) <> Format(glngIni担当者, "00000") Then
                 With gobjCommDB
                     If .FncGET_MSG(17, 17) Then
@@ -138,7 +138,7 @@ Partial Public Class mFrmMT0205
 
             End If
 
-        ElseIf e = 8 Then                   'ＣＳＶ書出し
+        ElseIf e = FＣＳＶ Then               'ＣＳＶ書出し
             If mblnERR_On Or CntHP.mcntHP_NAME(8) <> Format(glngIni担当者, "00000") Then
                 With gobjCommDB
                     If .FncGET_MSG(17, 17) Then
@@ -421,8 +421,8 @@ Partial Public Class mFrmMT0205
         '//マスタ検索フォームより
         '//取引先の時は、条件によりメーカーの場合があるため、特別処理
         If strMasterSet = 4 Then
-            If gudt項目Data(3).mintFlag = 1 Then        '//メーカー項目がONの時
-                If gudt項目Data(3).mintToTxtFlag = 1 Then    '//条件有り
+            If gudt項目Data(C_店舗).mintFlag = 1 Then        '//メーカー項目がONの時
+                If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then    '//条件有り
                     '//ToとFromが同一な時のみ
                     If txt15レジ番号From.Text = txt15レジ番号To.Text Then
                         objFrmMs_Get.mlngInCond1_From = CLng(txt3店舗From.Text)
@@ -436,8 +436,8 @@ Partial Public Class mFrmMT0205
             End If
             '//メーカーの時は、条件によりメーカーの場合があるため、特別処理
         ElseIf strMasterSet = 10 Then
-            If gudt項目Data(3).mintFlag = 1 Then        '//メーカー項目がONの時
-                If gudt項目Data(3).mintToTxtFlag = 1 Then    '//条件有り
+            If gudt項目Data(C_店舗).mintFlag = 1 Then        '//メーカー項目がONの時
+                If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then    '//条件有り
                     '//ToとFromが同一な時のみ
                     If txt10商品From.Text = txt10商品To.Text Then
                         objFrmMs_Get.mlngInCond1_From = CLng(txt3店舗From.Text)

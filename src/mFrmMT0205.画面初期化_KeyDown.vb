@@ -33,25 +33,25 @@ Partial Public Class mFrmMT0205
         ' The value 99999 makes the store range come from the item defaults. Any other value sets
         ' both From and To to that one store, as the To branch below also does.
         If gintIni処理店舗 = 99999 Then
-            txt3店舗From.Text = gudt項目Data(3).mlngInitFrom
+            txt3店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
         Else
             txt3店舗From.Text = gintIni処理店舗
         End If
 
-        txt4大分類From.Text = gudt項目Data(4).mlngInitFrom
-        txt5分類From.Text = gudt項目Data(5).mlngInitFrom
-        txt6部門From.Text = gudt項目Data(6).mlngInitFrom
-        txt7仕入From.Text = gudt項目Data(7).mlngInitFrom
-        txt8メーカーFrom.Text = gudt項目Data(8).mlngInitFrom
-        txt9クラスFrom.Text = gudt項目Data(9).mlngInitFrom
+        txt4大分類From.Text = gudt項目Data(C_大分類).mlngInitFrom
+        txt5分類From.Text = gudt項目Data(C_分類).mlngInitFrom
+        txt6部門From.Text = gudt項目Data(C_部門).mlngInitFrom
+        txt7仕入From.Text = gudt項目Data(C_仕入).mlngInitFrom
+        txt8メーカーFrom.Text = gudt項目Data(C_メーカー).mlngInitFrom
+        txt9クラスFrom.Text = gudt項目Data(C_クラス).mlngInitFrom
         txt10商品From.Text = gudt項目Data(C_商品).mlngInitFrom
         txt11担当From.Text = gudt項目Data(C_担当).mlngInitFrom
         txt12顧客From.Text = gudt項目Data(C_顧客).mlngInitFrom
-        txt13客層From.Text = gudt項目Data(13).mlngInitFrom
+        txt13客層From.Text = gudt項目Data(C_客層).mlngInitFrom
         txt14酒級From.Text = gudt項目Data(C_酒級).mlngInitFrom
         txt15レジ番号From.Text = gudt項目Data(C_レジ番号).mlngInitFrom
-        txt16棚番号From.Text = gudt項目Data(16).mlngInitFrom
-        txt17端末番号From.Text = gudt項目Data(17).mlngInitFrom
+        txt16棚番号From.Text = gudt項目Data(C_棚番号).mlngInitFrom
+        txt17端末番号From.Text = gudt項目Data(C_端末番号).mlngInitFrom
         txt18区分From.Text = gudt項目Data(C_区分).mlngInitFrom
         txt19振替区分From.Text = gudt項目Data(C_振替区分).mlngInitFrom
         txt20伝票番号From.Text = gudt項目Data(C_伝票番号).mlngInitFrom
@@ -64,32 +64,32 @@ Partial Public Class mFrmMT0205
         txt25伝票日付From.Text = Format(gintSTART_Date, "0000/00/00")
         txt26入荷日付From.Text = Format(gintSTART_Date, "0000/00/00")
         txt27発注日付From.Text = Format(gintSTART_Date, "0000/00/00")
-        txt28ダミー1From.Text = gudt項目Data(28).mlngInitFrom
+        txt28ダミー1From.Text = gudt項目Data(C_ダミー1).mlngInitFrom
         txt29ダミー2From.Text = gudt項目Data(C_ダミー2).mlngInitFrom
         txt30ダミー3From.Text = gudt項目Data(C_ダミー3).mlngInitFrom
 
         txt1日付To.Text = Format(gintSTART_Date, "0000/00/00")
         txt2時間To.Text = Format(CInt(Mid(Format(gintSTART_Time, "000000"), 1, 4)), "00:00")
         If gintIni処理店舗 = 99999 Then
-            txt3店舗To.Text = gudt項目Data(3).mlngInitTo
+            txt3店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
         Else
             txt3店舗To.Text = gintIni処理店舗
         End If
 
-        txt4大分類To.Text = gudt項目Data(4).mlngInitTo
-        txt5分類To.Text = gudt項目Data(5).mlngInitTo
-        txt6部門To.Text = gudt項目Data(6).mlngInitTo
-        txt7仕入To.Text = gudt項目Data(7).mlngInitTo
-        txt8メーカーTo.Text = gudt項目Data(8).mlngInitTo
-        txt9クラスTo.Text = gudt項目Data(9).mlngInitTo
+        txt4大分類To.Text = gudt項目Data(C_大分類).mlngInitTo
+        txt5分類To.Text = gudt項目Data(C_分類).mlngInitTo
+        txt6部門To.Text = gudt項目Data(C_部門).mlngInitTo
+        txt7仕入To.Text = gudt項目Data(C_仕入).mlngInitTo
+        txt8メーカーTo.Text = gudt項目Data(C_メーカー).mlngInitTo
+        txt9クラスTo.Text = gudt項目Data(C_クラス).mlngInitTo
         txt10商品To.Text = gudt項目Data(C_商品).mlngInitTo
         txt11担当To.Text = gudt項目Data(C_担当).mlngInitTo
         txt12顧客To.Text = gudt項目Data(C_顧客).mlngInitTo
-        txt13客層To.Text = gudt項目Data(13).mlngInitTo
+        txt13客層To.Text = gudt項目Data(C_客層).mlngInitTo
         txt14酒級To.Text = gudt項目Data(C_酒級).mlngInitTo
         txt15レジ番号To.Text = gudt項目Data(C_レジ番号).mlngInitTo
-        txt16棚番号To.Text = gudt項目Data(16).mlngInitTo
-        txt17端末番号To.Text = gudt項目Data(17).mlngInitTo
+        txt16棚番号To.Text = gudt項目Data(C_棚番号).mlngInitTo
+        txt17端末番号To.Text = gudt項目Data(C_端末番号).mlngInitTo
         txt18区分To.Text = gudt項目Data(C_区分).mlngInitTo
         txt19振替区分To.Text = gudt項目Data(C_振替区分).mlngInitTo
         txt20伝票番号To.Text = gudt項目Data(C_伝票番号).mlngInitTo
@@ -100,7 +100,7 @@ Partial Public Class mFrmMT0205
         txt25伝票日付To.Text = Format(gintSTART_Date, "0000/00/00")
         txt26入荷日付To.Text = Format(gintSTART_Date, "0000/00/00")
         txt27発注日付To.Text = Format(gintSTART_Date, "0000/00/00")
-        txt28ダミー1To.Text = gudt項目Data(28).mlngInitTo
+        txt28ダミー1To.Text = gudt項目Data(C_ダミー1).mlngInitTo
         txt29ダミー2To.Text = gudt項目Data(C_ダミー2).mlngInitTo
         txt30ダミー3To.Text = gudt項目Data(C_ダミー3).mlngInitTo
 
@@ -228,14 +228,14 @@ Partial Public Class mFrmMT0205
                 ' subCalender_close writes the picked date into cntTextBox(mintkey).
                 mintkey = fncChangeTagNo(CInt(Me.ActiveControl.Tag))
                 ' Home on a date or year-month box opens the calendar. From boxes use intMode_S.
-                If cntTextBox(1).Focused Then subCalender_show(intMode_S, 1, 1)
+                If cntTextBox(C_日付).Focused Then subCalender_show(intMode_S, 1, C_日付)
                 If cntTextBox(C_年月).Focused Then subCalender_show(intMode_S, 1, C_年月)
                 If cntTextBox(C_伝票日付).Focused Then subCalender_show(intMode_S, 1, C_伝票日付)
                 If cntTextBox(C_入荷日付).Focused Then subCalender_show(intMode_S, 1, C_入荷日付)
                 If cntTextBox(C_発注日付).Focused Then subCalender_show(intMode_S, 5, C_発注日付)
                 ' Indexes 31 and 54 to 57 are the To boxes of the same fields, so they open with
                 ' intMode_E and the same field constant.
-                If cntTextBox(31).Focused Then subCalender_show(intMode_E, 1, 1)
+                If cntTextBox(31).Focused Then subCalender_show(intMode_E, 1, C_日付)
                 If cntTextBox(54).Focused Then subCalender_show(intMode_E, 1, C_年月)
                 If cntTextBox(55).Focused Then subCalender_show(intMode_E, 1, C_伝票日付)
                 If cntTextBox(56).Focused Then subCalender_show(intMode_E, 1, C_入荷日付)
@@ -364,7 +364,7 @@ Partial Public Class mFrmMT0205
             txt28ダミー1To.NnsExitCheck = True
             txt29ダミー2To.NnsExitCheck = True
             txt30ダミー3To.NnsExitCheck = True
-        ElseIf 1 = intI Or 3 = intI Or 13 = intI Then
+        ElseIf F終了 = intI Or F中止 = intI Or F担当 = intI Then
             ' Tags 1 to 60 run in From/To pairs: an odd tag is the From box and an even tag the To
             ' box of field (tag + 1) \ 2. Tag 47, for example, is the From box of field 24.
             Select Case CInt(Me.ActiveControl.Tag)

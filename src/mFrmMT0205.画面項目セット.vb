@@ -70,9 +70,9 @@ Partial Public Class mFrmMT0205
                         ' The name and note labels sit 28 pixels below the row; a row at Y 100
                         ' puts them at Y 128. Rows configured less than 28 apart place these
                         ' labels onto the next row.
-                        Me.lbl1日付NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl1日付NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl1日付Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl1日付NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl1日付NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl1日付Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         ' 99999 is the one value of gintIni処理店舗 under which the store range stays
                         ' editable (see item 3). In that case the From box of the item with tab
@@ -179,9 +179,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl2時間NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl2時間Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl2時間NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl2時間NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl2時間Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl2時間NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl2時間NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl2時間Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -261,9 +261,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl3店舗NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl3店舗Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl3店舗NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl3店舗NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl3店舗Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl3店舗NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl3店舗NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl3店舗Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         ' The store item takes part in the mTxtBox choice like any other. Under a
                         ' fixed store its boxes are disabled further down, after this choice has
@@ -368,9 +368,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl4大分類NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl4大分類Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl4大分類NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl4大分類NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl4大分類Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl4大分類NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl4大分類NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl4大分類Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -455,9 +455,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl5分類NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl5分類Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl5分類NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl5分類NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl5分類Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl5分類NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl5分類NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl5分類Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -538,9 +538,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl6部門NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl6部門Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl6部門NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl6部門NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl6部門Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl6部門NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl6部門NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl6部門Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -621,9 +621,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl7仕入NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl7仕入Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl7仕入NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl7仕入NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl7仕入Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl7仕入NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl7仕入NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl7仕入Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -704,9 +704,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl8メーカーNmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl8メーカーNote.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl8メーカーNmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl8メーカーNmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl8メーカーNote.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl8メーカーNmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl8メーカーNmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl8メーカーNote.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -787,9 +787,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl9クラスNmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl9クラスNote.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl9クラスNmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl9クラスNmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl9クラスNote.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl9クラスNmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl9クラスNmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl9クラスNote.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -870,9 +870,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl10商品NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl10商品Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl10商品NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl10商品NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl10商品Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl10商品NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl10商品NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl10商品Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -952,9 +952,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl11担当NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl11担当Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl11担当NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl11担当NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl11担当Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl11担当NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl11担当NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl11担当Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1034,9 +1034,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl12顧客NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl12顧客Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl12顧客NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl12顧客NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl12顧客Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl12顧客NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl12顧客NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl12顧客Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1116,9 +1116,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl13客層NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl13客層Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl13客層NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl13客層NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl13客層Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl13客層NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl13客層NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl13客層Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1198,9 +1198,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl14酒級NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl14酒級Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl14酒級NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl14酒級NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl14酒級Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl14酒級NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl14酒級NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl14酒級Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1280,9 +1280,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl15レジ番号NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl15レジ番号Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl15レジ番号NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl15レジ番号NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl15レジ番号Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl15レジ番号NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl15レジ番号NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl15レジ番号Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1362,9 +1362,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl16棚番号NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl16棚番号Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl16棚番号NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl16棚番号NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl16棚番号Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl16棚番号NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl16棚番号NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl16棚番号Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1444,9 +1444,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl17端末番号NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl17端末番号Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl17端末番号NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl17端末番号NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl17端末番号Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl17端末番号NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl17端末番号NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl17端末番号Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1526,9 +1526,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl18区分NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl18区分Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl18区分NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl18区分NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl18区分Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl18区分NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl18区分NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl18区分Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1608,9 +1608,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl19振替区分NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl19振替区分Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl19振替区分NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl19振替区分NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl19振替区分Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl19振替区分NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl19振替区分NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl19振替区分Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1691,9 +1691,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl20伝票番号NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl20伝票番号Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl20伝票番号NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl20伝票番号NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl20伝票番号Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl20伝票番号NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl20伝票番号NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl20伝票番号Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1773,9 +1773,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl21特売NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl21特売Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl21特売NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl21特売NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl21特売Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl21特売NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl21特売NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl21特売Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1855,9 +1855,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl22委託NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl22委託Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl22委託NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl22委託NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl22委託Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl22委託NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl22委託NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl22委託Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -1939,9 +1939,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl23移動先店舗NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl23移動先店舗Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl23移動先店舗NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl23移動先店舗NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl23移動先店舗Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl23移動先店舗NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl23移動先店舗NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl23移動先店舗Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -2022,9 +2022,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl24年月NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl24年月Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl24年月NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl24年月NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl24年月Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl24年月NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl24年月NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl24年月Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -2104,9 +2104,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl25伝票日付NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl25伝票日付Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl25伝票日付NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl25伝票日付NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl25伝票日付Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl25伝票日付NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl25伝票日付NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl25伝票日付Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -2187,9 +2187,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl26入荷日付NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl26入荷日付Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl26入荷日付NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl26入荷日付NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl26入荷日付Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl26入荷日付NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl26入荷日付NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl26入荷日付Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -2284,9 +2284,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl27発注日付NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl27発注日付Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl27発注日付NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl27発注日付NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl27発注日付Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl27発注日付NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl27発注日付NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl27発注日付Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -2363,9 +2363,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl28ダミー1NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl28ダミー1Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl28ダミー1NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl28ダミー1NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl28ダミー1Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl28ダミー1NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl28ダミー1NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl28ダミー1Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -2440,9 +2440,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl29ダミー2NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl29ダミー2Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl29ダミー2NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl29ダミー2NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl29ダミー2Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl29ダミー2NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl29ダミー2NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl29ダミー2Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
@@ -2518,9 +2518,9 @@ Partial Public Class mFrmMT0205
                         Me.lbl30ダミー3NmTo.Left = gudt項目Data(i).mintPosX + C_Left_C
                         Me.lbl30ダミー3Note.Left = gudt項目Data(i).mintPosX + C_Left_A
 
-                        Me.lbl30ダミー3NmFrom.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl30ダミー3NmTo.Top = gudt項目Data(i).mintPosY + 28
-                        Me.lbl30ダミー3Note.Top = gudt項目Data(i).mintPosY + 28
+                        Me.lbl30ダミー3NmFrom.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl30ダミー3NmTo.Top = gudt項目Data(i).mintPosY + C_Top_A
+                        Me.lbl30ダミー3Note.Top = gudt項目Data(i).mintPosY + C_Top_A
 
                         If (gintIni処理店舗 = 99999) Then
                             If gudt項目Data(i).mintIndex = 1 Then
