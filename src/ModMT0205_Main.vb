@@ -21,7 +21,7 @@ Module ModMT0205_Main
     Public gstrIni端末名称 As String
     Public glngIni担当者 As Long
 
-    Public gintInt複数起動 As Integer
+    Public gintIni複数起動 As Integer
     Public gstrIniオラクル As String
 
     Public gstrIniCSV_READ_PATH As String
@@ -264,7 +264,7 @@ Module ModMT0205_Main
             gstrIni端末名称 = .Xml初期設定.Xml端末名称
             glngIni担当者 = .Xml初期設定.Xml担当者
 
-            gintInt複数起動 = .Xml初期設定.Xml複数起動
+            gintIni複数起動 = .Xml初期設定.Xml複数起動
 
             gstrIniオラクル = .Xml初期設定.Xmlオラクル
             gstrIniCSV_READ_PATH = .Xml初期設定.XmlCSV_READ_PATH

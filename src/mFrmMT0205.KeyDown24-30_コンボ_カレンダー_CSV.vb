@@ -681,11 +681,11 @@ Partial Public Class mFrmMT0205
         '** 機能説明   : 項目をCSVファイルに書き込む
         '** 備考       : 
         '****************************************************************************
-        Dim m_inti           As Integer         'テーブルカラムカウント
+        Dim m_intI           As Integer         'テーブルカラムカウント
         Dim m_lngCount      As Integer         '明細表示数
         Dim m_bln As Boolean
         Dim m_strItems(0) As Object
-        Dim m_strRegmfItems(0) As Object
+        Dim m_strSiireItems(0) As Object
         Dim strline As String
         Dim rowName As DataRow
 
@@ -725,8 +725,8 @@ Partial Public Class mFrmMT0205
             strline = strline & rowM("S_DATE").ToString & ","
             '仕入先
             strline = strline & rowM("SIIRE").ToString & ","
-            m_strRegmfItems(0) = CType(rowM("SIIRE"), Integer)
-            rowName = gdtbSiire.Rows.Find(m_strRegmfItems)
+            m_strSiireItems(0) = CType(rowM("SIIRE"), Integer)
+            rowName = gdtbSiire.Rows.Find(m_strSiireItems)
             If rowName Is Nothing Then
                 strline = strline & "未登録" & ","
             Else

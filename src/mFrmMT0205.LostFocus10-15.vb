@@ -581,7 +581,7 @@ Partial Public Class mFrmMT0205
 	
 	Private Sub txt15レジ番号From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt15レジ番号From.LostFocus
 		Dim intTenpo As Integer
-		Dim intJigyo As Integer
+		Dim intRegi As Integer
 		
 		Dim aryKEY(1) As Object
 		
@@ -612,12 +612,12 @@ Partial Public Class mFrmMT0205
 				If txt3店舗From.Text = txt3店舗To.Text Then
 					
 					intTenpo = CInt(Mid(txt3店舗From.Text, 1, 5))
-					intJigyo = CInt(Mid(txt15レジ番号From.Text, 1, 4))
+					intRegi = CInt(Mid(txt15レジ番号From.Text, 1, 4))
 					
 					' Rows.Find takes key values in primary key column order: store first, then
 					' register.
 					aryKEY(0) = intTenpo
-					aryKEY(1) = intJigyo
+					aryKEY(1) = intRegi
 					
 					Dim drwWK As DataRow = Nothing
 					drwWK = gdtbRegmf.Rows.Find(aryKEY)
@@ -640,10 +640,10 @@ Partial Public Class mFrmMT0205
 			Else
 				
 				intTenpo = CInt(Mid(txt3店舗From.Text, 1, 5))
-				intJigyo = CInt(Mid(txt15レジ番号From.Text, 1, 4))
+				intRegi = CInt(Mid(txt15レジ番号From.Text, 1, 4))
 				
 				aryKEY(0) = intTenpo
-				aryKEY(1) = intJigyo
+				aryKEY(1) = intRegi
 				
 				Dim drwWK As DataRow = Nothing
 				drwWK = gdtbRegmf.Rows.Find(aryKEY)
@@ -668,7 +668,7 @@ Partial Public Class mFrmMT0205
 	Private Sub txt15レジ番号To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt15レジ番号To.LostFocus
 		
 		Dim intTenpo As Integer
-		Dim intJigyo As Integer
+		Dim intRegi As Integer
 		Dim aryKEY(1) As Object
 		Dim drwWK As DataRow
 		
@@ -697,10 +697,10 @@ Partial Public Class mFrmMT0205
 				If txt3店舗From.Text = txt3店舗To.Text Then
 					
 					intTenpo = CInt(Mid(txt3店舗From.Text, 1, 5))
-					intJigyo = CInt(Mid(txt15レジ番号To.Text, 1, 4))
+					intRegi = CInt(Mid(txt15レジ番号To.Text, 1, 4))
 					
 					aryKEY(0) = intTenpo
-					aryKEY(1) = intJigyo
+					aryKEY(1) = intRegi
 					
 					drwWK = gdtbRegmf.Rows.Find(aryKEY)
 					
@@ -723,10 +723,10 @@ Partial Public Class mFrmMT0205
 				
 				' The register key always takes the store from txt3店舗From, even for the To field.
 				intTenpo = CInt(Mid(txt3店舗From.Text, 1, 5))
-				intJigyo = CInt(Mid(txt15レジ番号To.Text, 1, 4))
+				intRegi = CInt(Mid(txt15レジ番号To.Text, 1, 4))
 				
 				aryKEY(0) = intTenpo
-				aryKEY(1) = intJigyo
+				aryKEY(1) = intRegi
 				drwWK = Nothing
 				drwWK = gdtbRegmf.Rows.Find(aryKEY)
 				

@@ -570,22 +570,22 @@ Partial Public Class mFrmMT0205
 					If blnRtn = True Then
 						' Slashes are removed before conversion, so "2023/04" becomes 202304. Replace
 						' gives Nothing for empty text, which CInt reads as 0 (no year-month).
-						Dim StrHAT1 As Integer = CInt(Replace(txt24年月From.Text.Trim, "/", ""))
-						Dim StrEND1 As Integer
+						Dim intHAT1 As Integer = CInt(Replace(txt24年月From.Text.Trim, "/", ""))
+						Dim intEND1 As Integer
 						If gudt項目Data(C_年月).mintToTxtFlag = 1 Then
-							StrEND1 = CInt(Replace(txt24年月To.Text.Trim, "/", ""))
+							intEND1 = CInt(Replace(txt24年月To.Text.Trim, "/", ""))
 						Else
 							' With one year-month, start and end are the same, so the resulting
 							' range covers that single fiscal month.
-							StrEND1 = CInt(Replace(txt24年月From.Text.Trim, "/", ""))
+							intEND1 = CInt(Replace(txt24年月From.Text.Trim, "/", ""))
 						End If
 						' The fiscal start month and closing day must be set along with both
 						' year-months before Fnc年月範囲取得 is called, because the range depends on all
 						' four values.
 						g日付管理.mint期首 = .mudtSYSTM(C_DEF).mintHAJIME
 						g日付管理.mint締日 = .mudtSYSTM(C_DEF).mintSIME
-						g日付管理.mintStart年月度 = StrHAT1
-						g日付管理.mintEnd年月度 = StrEND1
+						g日付管理.mintStart年月度 = intHAT1
+						g日付管理.mintEnd年月度 = intEND1
 
 						blnRtn = g日付管理.Fnc年月範囲取得()
 						If blnRtn = True Then

@@ -405,22 +405,22 @@ Partial Public Class mFrmMT0205
 
 #Region "ＨＯＭＥキー押下時の処理"
     Private Sub subHome_Key_Down(ByVal intTag As Integer)
-        Dim strMasterSet As Integer                     '//変更するマスター
+        Dim intMasterSet As Integer                     '//変更するマスター
         Dim objFrmMs_Get As frmMASTER_GET.mfrmMASTER_GET          'マスター検索用
 
-        strMasterSet = gudt項目Data(intTag).mintHome
+        intMasterSet = gudt項目Data(intTag).mintHome
         mstrCd = ""
         mstrNm = ""
         mintHomeFlag = 0
 
         If intTag = 0 Then
-            strMasterSet = 14   '//Home時にＣＤ−実名称マスタを検索
+            intMasterSet = 14   '//Home時にＣＤ−実名称マスタを検索
         End If
 
         objFrmMs_Get = gFrmMs_Get
         '//マスタ検索フォームより
         '//取引先の時は、条件によりメーカーの場合があるため、特別処理
-        If strMasterSet = 4 Then
+        If intMasterSet = 4 Then
             If gudt項目Data(C_店舗).mintFlag = 1 Then        '//メーカー項目がONの時
                 If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then    '//条件有り
                     '//ToとFromが同一な時のみ
@@ -435,7 +435,7 @@ Partial Public Class mFrmMT0205
                 End If
             End If
             '//メーカーの時は、条件によりメーカーの場合があるため、特別処理
-        ElseIf strMasterSet = 10 Then
+        ElseIf intMasterSet = 10 Then
             If gudt項目Data(C_店舗).mintFlag = 1 Then        '//メーカー項目がONの時
                 If gudt項目Data(C_店舗).mintToTxtFlag = 1 Then    '//条件有り
                     '//ToとFromが同一な時のみ
@@ -460,7 +460,7 @@ Partial Public Class mFrmMT0205
         objFrmMs_Get.mstrInCond2_Name = ""
         objFrmMs_Get.mlngInCond2_From = 0
         objFrmMs_Get.mlngInCond2_To = 0
-        objFrmMs_Get.mintInMaster = strMasterSet    '//検索マスター
+        objFrmMs_Get.mintInMaster = intMasterSet    '//検索マスター
         objFrmMs_Get.mintInKaisya = gintIni会社     '//会社
 
         ' This flag makes the LostFocus checks fired while the lookup dialog takes focus skip
@@ -544,7 +544,7 @@ Partial Public Class mFrmMT0205
 
 #Region "担当者チェック処理"
     Private Sub subTANTO_Get(ByVal blnCheck As Boolean)
-        Dim objTANTO_Check As Boolean
+        Dim blnTANTO_Check As Boolean
         Dim lngTANTO As Long
 
         ' The error flag is raised first and subTANTO_OK clears it. Leaving any box clears it too,
@@ -558,9 +558,9 @@ Partial Public Class mFrmMT0205
             gobjTanto.mintKAISYA = gintIni会社
             gobjTanto.mlngCD = lngTANTO
 
-            objTANTO_Check = gobjTanto.fncTANTO_Check()
+            blnTANTO_Check = gobjTanto.fncTANTO_Check()
 
-            If objTANTO_Check = True Then
+            If blnTANTO_Check = True Then
                 If blnCheck = False Then
                     Call subTANTO_OK(lngTANTO)
                 Else
