@@ -344,14 +344,14 @@ Partial Public Class mFrmMT0205
                 'tableのdatarowを読む
                 datRow = gdtbTale.Rows(udt_cboS(intcboNo).SelectedIndex)
                 'テキストボックスを書き換える
-                CType(cntTextBox(intIndex), TextBox).Text = CStr(datRow.Item("CD"))
+                cntTextBox(intIndex).Text = CStr(datRow.Item("CD"))
                 'ラベルを書き換える
                 cntlbl(intIndex).Text = datRow.Item("NM").ToString
             Else
                 'tableのdatarowを読む
                 datRow = gdtbTale.Rows(udt_cboE(intcboNo).SelectedIndex)
                 'テキストボックスを書き換える
-                CType(cntTextBox(intIndex + 30), TextBox).Text = CStr(datRow.Item("CD"))
+                cntTextBox(intIndex + 30).Text = CStr(datRow.Item("CD"))
                 'ラベルを書き換える
                 cntlbl(intIndex + 30).Text = datRow.Item("NM").ToString
             End If
@@ -426,7 +426,7 @@ Partial Public Class mFrmMT0205
                 .Visible = False
                 .Enabled = False
                 '選択した日付をテキストボックスに入れる
-                CType(cntTextBox(mintkey), TextBox).Text = .SelectionEnd
+                cntTextBox(mintkey).Text = .SelectionEnd
                 'フォーカス移動
                 Call Me.SelectNextControl(cntTextBox(mintkey), True, True, True, True)
             End With
@@ -439,7 +439,7 @@ Partial Public Class mFrmMT0205
                     intIndex = intIndex - 30
                 End If
                 '選択した日付をテキストボックスに入れる
-                CType(cntTextBox(mintkey), TextBox).Text = .SelectionEnd
+                cntTextBox(mintkey).Text = .SelectionEnd
                 'フォーカス移動
                 Call Me.SelectNextControl(cntTextBox(mintkey), True, True, True, True)
             End With

@@ -6,7 +6,6 @@ Partial Public Class mFrmMT0205
 	Inherits System.Windows.Forms.Form
 
 #Region "項目レスポンダー関連"
-	'Responder 実システムでは、項目Noの重複が発生しないように番号を一元管理する。
 	'************************************************************
 	' メソッド名　：txt16棚番号From_LostFocus  項目No（16）
 	' 処理内容　　：数値のセットと校正

@@ -130,9 +130,7 @@ Partial Public Class mFrmMT0205
                     End If
 
                 Else
-                    With gobjCommDB
-                        Me.CntFP.mcntFPstrMsg = ""
-                    End With
+                    Me.CntFP.mcntFPstrMsg = ""
                     Me.CntFP.cntsubFP_Disp(5)
                 End If
 
@@ -368,10 +366,10 @@ Partial Public Class mFrmMT0205
                         gPara基本(inti).lngFrom = CLng(cntTextBox(inti).Text)
                         If gudt項目Data(inti).mintToTxtFlag = 1 Then
                             gPara基本(inti).blnWhereFlag = True
-                            gPara基本(inti).lngTo = CLng((cntTextBox(inti + 30).Text))
+                            gPara基本(inti).lngTo = CLng(cntTextBox(inti + 30).Text)
                         Else
                             gPara基本(inti).blnWhereFlag = False
-                            gPara基本(inti).lngTo = CLng((cntTextBox(inti).Text))
+                            gPara基本(inti).lngTo = CLng(cntTextBox(inti).Text)
                         End If
                 End Select
             End If

@@ -196,9 +196,7 @@ Partial Public Class mFrmMT0205
     ''' </summary>
     Private Sub subメモ設定(ByVal intTag As Integer)
         Dim intNo As Integer
-        Dim intTagNo As Integer
-        intTagNo = fncChangeTagNo(intTag)
-        intNo = intTagNo
+        intNo = fncChangeTagNo(intTag)
         lblMemo1.Text = gudt項目Data(intNo).mstrMemo1
         '終了項目の場合
         If intNo > 30 Then

@@ -1,7 +1,6 @@
 Partial Public Class mFrmMT0205
     Inherits System.Windows.Forms.Form
 
-    '挿入
     'この呼び出しは Windows フォーム デザイナで必要です。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart5()
@@ -844,6 +843,5 @@ Partial Public Class mFrmMT0205
         Me.lbl26入荷日付NmTo.BackColor = System.Drawing.Color.Transparent
         Me.lbl26入荷日付NmTo.Enabled = False
     End Sub
-    '挿入
 
 End Class
