@@ -438,7 +438,7 @@ Module ModMT0205_Main
     Public gpara取得M(60) As Frmモニター明細.mFrmモニター明細.取得項目
     Public gpara取得T(60) As Frmモニター明細.mFrmモニター明細.取得項目
 
-    Public gdtbTale As New DataTable
+    Public gdtbTable As New DataTable
 
     ''' <summary>
     ''' This gives 61 item slots, 11 key slots, 3 radio groups and 2 report header sets.

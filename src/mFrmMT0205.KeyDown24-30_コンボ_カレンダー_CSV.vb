@@ -338,18 +338,18 @@ Partial Public Class mFrmMT0205
     Private Sub subSelectedIndexChanged(ByVal intMode As Integer, ByVal intcboNo As Integer, ByVal intIndex As Integer)
         Dim datRow As DataRow = Nothing
         ' Row lookup uses the combo's SelectedIndex directly, so the combo items must be in the
-        ' same order as the rows of gdtbTale. An index of -1 has no row.
-        If fncGetTable(intIndex, gdtbTale) = intTable Then '商品（テーブルを持っている）
+        ' same order as the rows of gdtbTable. An index of -1 has no row.
+        If fncGetTable(intIndex, gdtbTable) = intTable Then '商品（テーブルを持っている）
             If intMode = intMode_S Then
                 'tableのdatarowを読む
-                datRow = gdtbTale.Rows(udt_cboS(intcboNo).SelectedIndex)
+                datRow = gdtbTable.Rows(udt_cboS(intcboNo).SelectedIndex)
                 'テキストボックスを書き換える
                 cntTextBox(intIndex).Text = CStr(datRow.Item("CD"))
                 'ラベルを書き換える
                 cntlbl(intIndex).Text = datRow.Item("NM").ToString
             Else
                 'tableのdatarowを読む
-                datRow = gdtbTale.Rows(udt_cboE(intcboNo).SelectedIndex)
+                datRow = gdtbTable.Rows(udt_cboE(intcboNo).SelectedIndex)
                 'テキストボックスを書き換える
                 cntTextBox(intIndex + 30).Text = CStr(datRow.Item("CD"))
                 'ラベルを書き換える

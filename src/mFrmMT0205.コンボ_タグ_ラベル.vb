@@ -68,9 +68,9 @@ Partial Public Class mFrmMT0205
                 .SetBounds(cntTextBox(intIndex).Left, .Top, (intSaveLeft - cntTextBox(intIndex).Left) + .Size.Width, .Height)
                 .MaxDropDownItems = 10
 
-                ' fncGetTable assigns gdtbTale only for list items. For calendar items it leaves
-                ' gdtbTale as it was.
-                If fncGetTable(intIndex, gdtbTale) = intCalender Then
+                ' fncGetTable assigns gdtbTable only for list items. For calendar items it leaves
+                ' gdtbTable as it was.
+                If fncGetTable(intIndex, gdtbTable) = intCalender Then
                     Call subCalender_show(intMode_S, intcboNo, intIndex)
                 End If
 
@@ -85,7 +85,7 @@ Partial Public Class mFrmMT0205
                 .SetBounds(cntTextBox(intIndex + 30).Left, .Top, (intSaveLeft - cntTextBox(intIndex + 30).Left) + .Size.Width, .Height)
                 .MaxDropDownItems = 10
 
-                If fncGetTable(intIndex, gdtbTale) = intCalender Then
+                If fncGetTable(intIndex, gdtbTable) = intCalender Then
                     Call subCalender_show(intMode_E, intcboNo, intIndex)
                 End If
 
